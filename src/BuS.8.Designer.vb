@@ -1,0 +1,53 @@
+Partial Class BuS
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents SNL_SP8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents mnuListeSeiteS1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuListeSeiteÖffnen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSVLts1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSVLöffnen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EinUpdate As System.Windows.Forms.TabPage
+    Public WithEvents UpdateBeschreibung As System.Windows.Forms.WebBrowser
+    Friend WithEvents ScaleW As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ScaleT As System.Windows.Forms.Label
+    Friend WithEvents InsUnitsAK As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents mnuSVLStandard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSVLNurAktuelle As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSVLts2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuDiaS1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents nmuDiaHilfe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSVLts3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSVLhilfe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuListeSeiteHilfe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSeite1 As ToolStripMenuItem
+    Friend WithEvents mnuSeite2 As ToolStripMenuItem
+    Friend WithEvents mnuSeite3 As ToolStripMenuItem
+    Friend WithEvents mnuSeite4 As ToolStripMenuItem
+    Friend WithEvents mnuSeite5 As ToolStripMenuItem
+    Friend WithEvents mnuSeite6 As ToolStripMenuItem
+    Friend WithEvents mnuSeite7 As ToolStripMenuItem
+    Friend WithEvents mnuSeite8 As ToolStripMenuItem
+    Friend WithEvents mnuSeiteOpD As ToolStripMenuItem
+    Friend WithEvents mnuSeiteOpE As ToolStripMenuItem
+    Friend WithEvents mnuSeiteOpL As ToolStripMenuItem
+    Friend WithEvents mnuSeiteOpF As ToolStripMenuItem
+    Friend WithEvents mnuSeiteOpX As ToolStripMenuItem
+    Friend WithEvents mnuListeSeiteS3 As ToolStripSeparator
+    Friend WithEvents mnuSVLpfad As ToolStripMenuItem
+    Friend WithEvents mnuSVLts4 As ToolStripSeparator
+    Public WithEvents UpdatePrüfen As CheckBox
+    Friend WithEvents UpdateDatenEinmalPrüfen As Button
+    Friend WithEvents mnuSVLoBibi As ToolStripMenuItem
+    Friend WithEvents mnuSVLts0 As ToolStripSeparator
+    Public WithEvents StartOnlineBibliothek As Button
+    Friend WithEvents PgButtonSOBAnzeigen As CheckBox
+    Friend WithEvents mnuTsAttListe As ToolStripButton
+    Friend WithEvents CAD_AttinVor As CheckBox
+    Friend WithEvents mnuAlleSpaltenEin As ToolStripMenuItem
+    Friend WithEvents mnuListeSeiteS4 As ToolStripSeparator
+    Friend WithEvents mnuTsNeu As ToolStripButton
+    Friend WithEvents mnuTsBereinig As ToolStripButton
+    Friend WithEvents mnuTsOnlineBil As ToolStripButton
+    Friend WithEvents CAD_T2 As Label
+End Class
