@@ -506,7 +506,7 @@ Partial Class BuS
     Private Sub mnuDiaZoom_Click(sender As System.Object, e As System.EventArgs) Handles mnuDiaZoom.Click
         ' Image.FromFile keeps the WMF file open while the image exists, so moving that tile's
         ' files can fail while the zoom window shows it.
-        ZoomWmf.Show() : ZoomWmf.Bild.Image = Image.FromFile(DiaSelectObj.Tag & ".WMF") : ZoomWmf.Bild.BackColor = Color.FromArgb(CInt(Reg.Lesen("Einstellungen", "HFB")))
+        ZoomWmf.Show() : ZoomWmf.Bild.Image = Image.FromFile((DiaSelectObj.Tag & ".WMF").Replace("\", "/")) : ZoomWmf.Bild.BackColor = Color.FromArgb(CInt(Reg.Lesen("Einstellungen", "HFB")))
     End Sub
 
     Private Sub mnuDiaLöschen_Click(sender As System.Object, e As System.EventArgs) Handles mnuDiaLöschen.Click

@@ -259,7 +259,7 @@ Partial Class BuS
             InfoTextMnuAnzeigen()
             If ZoomWmf.Visible Then
                 ' Tag holds the base file name set in DIA_ListeAk, without extension.
-                ZoomWmf.Bild.Image = Image.FromFile(BildObj.Tag & ".WMF")
+                ZoomWmf.Bild.Image = Image.FromFile((BildObj.Tag & ".WMF").Replace("\", "/"))
                 ZoomWmf.Bild.BackColor = Color.FromArgb(Reg.Lesen("Einstellungen", "HFB"))
             End If
         Catch ex As Exception
@@ -343,17 +343,17 @@ Partial Class BuS
                     ElseIf editWFM = True And editDWG = True Then
 
                         pBox.BackColor = tcolinp
-                        pBox.Image = Image.FromFile(fBName & DateiNamen(0))
+                        pBox.Image = Image.FromFile((fBName & DateiNamen(0)).Replace("\", "/"))
                     ElseIf editWFM = True And editASK = True Then
 
                         pBox.BackColor = tcolinp
-                        pBox.Image = Image.FromFile(fBName & DateiNamen(0))
+                        pBox.Image = Image.FromFile((fBName & DateiNamen(0)).Replace("\", "/"))
                     ElseIf editWFM = False Then
-                        pBox.Image = Image.FromFile(Reg.Lesen("Pfad", "App") & "ErrorWMF.wmf")
+                        pBox.Image = Image.FromFile((Reg.Lesen("Pfad", "App") & "ErrorWMF.wmf").Replace("\", "/"))
                     ElseIf editDWG = False Or editASK = False Then
-                        pBox.Image = Image.FromFile(Reg.Lesen("Pfad", "App") & "ErrorDWG.wmf")
+                        pBox.Image = Image.FromFile((Reg.Lesen("Pfad", "App") & "ErrorDWG.wmf").Replace("\", "/"))
                     Else
-                        pBox.Image = Image.FromFile(Reg.Lesen("Pfad", "App") & "Error.wmf")
+                        pBox.Image = Image.FromFile((Reg.Lesen("Pfad", "App") & "Error.wmf").Replace("\", "/"))
                     End If
                 End If
                 '-----------------------öffnen_Inhalt_rein

@@ -7,7 +7,7 @@ Friend Class CAD
 	''' Never launches the program. Returns True only for codes 1 and 2, and for 1 only when
 	''' PrüfenZeichnungVorhanden is False.
 	''' </summary>
-	Public Shared Function Start(ByVal InVordergund As Boolean, ByVal PrüfenZeichnungVorhanden As Boolean) As Boolean
+	Public Shared Function Start(ByVal InVordergund As Boolean, Optional ByVal PrüfenZeichnungVorhanden As Boolean = False) As Boolean
 		Dim BcadSchlüsselName As Array
 		Dim PfadApplikation As String
 		Dim BricscadPrg As Boolean = False
@@ -359,7 +359,7 @@ Friend Class CAD
 	''' Filter turns backslashes into slashes for paths placed in Lisp strings, where backslash
 	''' escapes. Befehl is ByRef, so the caller's string changes too.
 	''' </summary>
-	Public Shared Sub CommandSend(ByRef Befehl As String, ByRef Filter As Boolean)
+	Public Shared Sub CommandSend(ByRef Befehl As String, Optional ByRef Filter As Boolean = False)
 		Try
 			If Filter = True Then Befehl = Replace(Befehl, "\", "/")
 			' Escape first cancels any pending command so Befehl starts at an empty prompt.
