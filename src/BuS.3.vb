@@ -145,7 +145,7 @@ Partial Class BuS
 
         InsUnits.Items.Clear()
         For sh = 13 To 33
-            InsUnits.Items.Add(CAD(sh))
+            InsUnits.Items.Add(Sp.CAD(sh))
         Next
 
         ' InsUnits holds the 21 entries CAD(13) to CAD(33), so the stored index must lie in 0 to
