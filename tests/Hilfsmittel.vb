@@ -1,0 +1,67 @@
+Imports System.Net.Sockets
+
+''' <summary>
+''' Test helpers: the vendor's server stand-in (stubs/Webserver) served on 127.0.0.1:80 while the
+''' tests run, and a small tile library on disk.
+''' </summary>
+Friend Module Hilfsmittel
+    Private Dienst As Process
+
+    Public Sub WebserverStarten()
+        If Dienst IsNot Nothing OrElse Erreichbar() Then Return
+        Dim Ordner = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/Webserver"))
+        Dienst = Process.Start(New ProcessStartInfo("python3", "-m http.server 80 --bind 127.0.0.1 --directory """ & Ordner & """") With {.UseShellExecute = False, .RedirectStandardError = True})
+        Dienst.BeginErrorReadLine()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Dienst.Kill()
+        For i = 1 To 50
+            If Erreichbar() Then Return
+            Threading.Thread.Sleep(100)
+        Next
+    End Sub
+
+    Private Function Erreichbar() As Boolean
+        Try
+            Using c As New TcpClient("127.0.0.1", 80)
+                Return True
+            End Using
+        Catch
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' A library folder (path ending in "/") with the page "Seite" of 2 x 2 tiles: tile 0 with
+    ''' .WMF and .DWG, tile 1 with .WMF and .ASK, the others empty; Zeilen are the page file's lines
+    ''' 2 to 9 (SP2 … SP9).
+    ''' </summary>
+    Public Function BibliothekAnlegen(Optional Zeilen As String = "False|False|False|2|2|False|0|False") As String
+        Dim Ordner = Path.Combine(Path.GetTempPath, "SelvoTra.Bib." & Guid.NewGuid.ToString("N")) & "/"
+        Directory.CreateDirectory(Ordner)
+        File.WriteAllLines(Ordner & "AskPbl_Seite_.TXT", ("Seite|01.01.2017|" & Zeilen).Split("|"c))
+        Dim Bild = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Error.wmf")
+        File.Copy(Bild, Ordner & "AskPbl_Seite_00000.WMF")
+        File.WriteAllText(Ordner & "AskPbl_Seite_00000.DWG", "AC1015")
+        File.Copy(Bild, Ordner & "AskPbl_Seite_00001.WMF")
+        File.WriteAllText(Ordner & "AskPbl_Seite_00001.ASK", "AC1015")
+        Return Ordner
+    End Function
+
+    ''' <summary>Opens the main window behind the licence on the given folder list.</summary>
+    Public Function HauptfensterÖffnen(Ordner As String, Optional VersionsNr As Short = 2) As BuS
+        Programm(VersionsNr)
+        Dim f As BuS = Nothing
+        Ausführen(Sub()
+                      Reg.Schreiben("BuS", "VerzeichnisListe", "Bibliothek|" & Ordner & "|Seite")
+                      Reg.Schreiben("BuS", "VerzeichnisListeIndex", 0)
+                      Reg.Schreiben("Einstellungen", "BeimStartPrüfen", False)
+                      Reg.Schreiben("Update", "Prüfen", False)
+                      f = Global.SelvoTra.My.MyProject.Forms.BuS
+                      f.Show()
+                  End Sub)
+        Return f
+    End Function
+
+    Public Sub HauptfensterSchließen()
+        Ausführen(Sub() If Global.SelvoTra.My.MyProject.Forms.m_BuS IsNot Nothing Then Global.SelvoTra.My.MyProject.Forms.BuS.Close())
+    End Sub
+End Module
