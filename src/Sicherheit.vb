@@ -97,6 +97,7 @@ Friend Class Sicherheit
 
         Catch ex As Exception
             VersionsNr = 0
+            If DateTime.Now.Year > 2017 Then VersionsNr = -1 'demo nur zeitlich begrenzt, auch wenn der Code nicht gebildet werden kann
         End Try
 
     End Sub

@@ -104,7 +104,7 @@ Public Class _start
             ' The counters are Short, so CShort throws if there are more than 32767 entries.
             For i As Short = 0 To CShort(Dateien.Length - 1)
                 PB1.Visible = True : PB1.Value = 0
-                Aufgeteilt = CType(CStr(Dateien(i)).TrimEnd("\"c).Split("\"c), System.Array)
+                Aufgeteilt = CType(CStr(Dateien(i)).TrimEnd("\"c).Split("\"c, "/"c), System.Array)
                 ' BlockName is joined without a separator, so the registry path must end in a
                 ' backslash.
                 GeneratedDirectory = BlockName & CStr(Aufgeteilt(Aufgeteilt.Length - 1))
@@ -122,7 +122,7 @@ Public Class _start
                 For j As Short = 0 To CShort(Ordner.Length - 1)
                     Anhalten(0.01) '!!!Nicht löschen!!!
 
-                    Aufgeteilt = CType(CStr(Ordner(j)).split("\"c), System.Array)
+                    Aufgeteilt = CType(CStr(Ordner(j)).split("\"c, "/"c), System.Array)
                     ZielVerzeichnis = GeneratedDirectory & "\" & CStr(Aufgeteilt(Aufgeteilt.Length - 1))
                     ' The question is asked only once, at the first target file that already
                     ' exists. Its answer holds for every later file in every folder. If no target
