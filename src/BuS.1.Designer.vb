@@ -4,6 +4,8 @@ Partial Class BuS
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Mono hebt beim Löschen der Listen die Auswahl auf; die Ereignisse sollen dann nichts mehr tun.
+        aktuall = False
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

@@ -30,12 +30,12 @@ Friend Module Hilfsmittel
     End Function
 
     ''' <summary>
-    ''' A library folder (path ending in "/") with the page "Seite" of 2 x 2 tiles: tile 0 with
+    ''' A library folder (path ending in "\", as the program keeps them) with the page "Seite" of 2 x 2 tiles: tile 0 with
     ''' .WMF and .DWG, tile 1 with .WMF and .ASK, the others empty; Zeilen are the page file's lines
     ''' 2 to 9 (SP2 … SP9).
     ''' </summary>
     Public Function BibliothekAnlegen(Optional Zeilen As String = "False|False|False|2|2|False|0|False") As String
-        Dim Ordner = Path.Combine(Path.GetTempPath, "SelvoTra.Bib." & Guid.NewGuid.ToString("N")) & "/"
+        Dim Ordner = Path.Combine(Path.GetTempPath, "SelvoTra.Bib." & Guid.NewGuid.ToString("N")) & "\"
         Directory.CreateDirectory(Ordner)
         File.WriteAllLines(Ordner & "AskPbl_Seite_.TXT", ("Seite|01.01.2017|" & Zeilen).Split("|"c))
         Dim Bild = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Error.wmf")

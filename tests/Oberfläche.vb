@@ -12,18 +12,23 @@ Friend Module Oberfläche
     Public ReadOnly Meldungen As New List(Of String)
     ''' <summary>Runs on the next other modal dialog while it is open.</summary>
     Public BeiDialog As Action(Of Form)
+    ''' <summary>An exception the program's event handlers let through, thrown by the next Ausführen.</summary>
+    Private Ausnahme As Exception
 
     Public Sub Ausführen(Aktion As Action)
         If Fenster Is Nothing Then Starten()
         Dim Fehler As Exception = Nothing
-        Fenster.Invoke(New MethodInvoker(Sub()
-                                             Try
-                                                 Aktion()
-                                             Catch ex As Exception
-                                                 Fehler = ex
-                                             End Try
-                                         End Sub))
-        If Fehler IsNot Nothing Then Throw New Exception(Fehler.Message, Fehler)
+        Dim Lauf = Fenster.BeginInvoke(New MethodInvoker(Sub()
+                                                             Try
+                                                                 Aktion()
+                                                             Catch ex As Exception
+                                                                 Fehler = ex
+                                                             End Try
+                                                         End Sub))
+        If Not Lauf.AsyncWaitHandle.WaitOne(120000) Then Throw New TimeoutException("the program did not return within 2 minutes")
+        If Fehler Is Nothing Then Fehler = Ausnahme
+        Ausnahme = Nothing
+        If Fehler IsNot Nothing Then Throw New Exception(Fehler.ToString, Fehler)
     End Sub
 
     ''' <summary>Starts the program state a test begins behind the licence with.</summary>
@@ -39,6 +44,7 @@ Friend Module Oberfläche
     Private Sub Starten()
         Dim Bereit As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
+                                AddHandler Application.ThreadException, Sub(s, e) Ausnahme = e.Exception
                                 Fenster = New Form With {.ShowInTaskbar = False}
                                 Dim h = Fenster.Handle
                                 Dim Uhr As New Windows.Forms.Timer With {.Interval = 200}
