@@ -364,7 +364,7 @@ Partial Class BuS
     End Sub
 
     Private Sub SNL_SelectionChanged(sender As Object, e As EventArgs) Handles SNL.SelectionChanged
-        If aktuall Then
+        If aktuall AndAlso SNL.SelectedCells.Count > 0 Then
             'Datei mit den alten Inhalten schließen
             InfoTextSichern()
             ' The row of the first selected cell decides the page.

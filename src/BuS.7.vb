@@ -30,7 +30,7 @@ Partial Class BuS
             Dim pflo() As String = Nothing
             Dim prob() As String = Nothing
             ' The last path segment becomes the label, e.g. "C:\Lib\Pages" gives "Pages".
-            pflo = SelectedPath.Split(New Char() {"\"c})
+            pflo = SelectedPath.Split(New Char() {"\"c, "/"c})
 
             ' aktuall is False only while the row is added and is set back right after.
             aktuall = False
