@@ -486,7 +486,7 @@ Friend Class CAD
 
             ' Images from all subfolders land flat in one folder so the toolbar finds them by bare
             ' file name; equal names overwrite, the last one copied wins.
-            Dim FileBMP17 As Array = IO.Directory.GetFiles(PfadApp, "*.BMP", IO.SearchOption.AllDirectories)
+            Dim FileBMP17 As Array = IO.Directory.GetFiles(PfadApp, "*.bmp", IO.SearchOption.AllDirectories)
             For i As Short = 0 To FileBMP17.Length - 1
                 PfadDatei = FileBMP17(i).ToString
                 ' InStrRev is 1-based and Substring is 0-based, so the cut starts just after the

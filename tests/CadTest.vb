@@ -1,0 +1,232 @@
+Imports BricscadApp
+Imports BricscadDb
+
+Public Class CadTest
+    Implements IDisposable
+
+    Private f As BuS
+    Private App As AcadApplication
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        HauptfensterSchließen()
+        If App IsNot Nothing Then App.Quit()
+    End Sub
+
+    ''' <summary>Main window on a new library, BricsCAD V17 chosen; Läuft: a running BricsCAD with one drawing.</summary>
+    Private Function Öffnen(Optional Zeilen As String = "False|False|False|2|2|False|0|False", Optional VersionsNr As Short = 2, Optional Läuft As Boolean = True) As String
+        Dim Ordner = BibliothekAnlegen(Zeilen)
+        f = HauptfensterÖffnen(Ordner, VersionsNr)
+        Ausführen(Sub()
+                      Reg.Schreiben("CAD", "BcadVersion", 0)
+                      Definitionen.BCadVersion = 0
+                      Meldungen.Clear()
+                  End Sub)
+        App = New AcadApplication
+        If Not Läuft Then App.Quit()
+        Return Ordner
+    End Function
+
+    ''' <summary>A click on a tile, as the user selects it.</summary>
+    Private Sub Wählen(Feld As PictureBox)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Feld, {EventArgs.Empty})
+    End Sub
+
+    Private Function Verlauf() As String
+        Return String.Join(vbLf, App.ActiveDocument.Verlauf)
+    End Function
+
+    ''' <summary>
+    ''' JOBS.md 12: without BricsCAD the menu button says so; "BricsCAD starten" makes the running
+    ''' application with a drawing; the menu button then writes the .mns and loads it.
+    ''' </summary>
+    <Fact>
+    Public Sub BricsCAD_starten_und_Menü_laden()
+        Öffnen(Läuft:=False)
+        Ausführen(Sub()
+                      Dim Daten = Reg.Lesen("Pfad", "AppDataPfad")
+                      For Each Datei In {"BuS_Manger16.mns", "ASK_BUS_START.bmp"}
+                          File.Delete(Daten & Datei)
+                      Next
+                      f.EinstellungenÖffnen()
+                      f.CAD_Menü.PerformClick()
+                      Assert.Contains(Sp.BuS(7), Meldungen)
+                      f.CAD_Start.PerformClick()
+                      Assert.Contains(Sp.BuS(11), Meldungen)
+                      Assert.Equal(2S, CAD.ObjektSuchen)
+                      App = BCadObj
+                      f.CAD_Menü.PerformClick()
+                      Assert.Contains(Sp.CAD(44), Meldungen)
+                      Dim Mns = File.ReadAllText(Daten & "BuS_Manger16.mns")
+                      Assert.Contains("***MENUGROUP=BuS_Manger", Mns)
+                      Assert.Contains("""ASK_BUS_START.bmp""", Mns)
+                      Assert.True(File.Exists(Daten & "ASK_BUS_START.bmp"))
+                  End Sub)
+        Assert.Contains("(command""_MENULOAD""""", Verlauf)
+        Assert.Equal("BuS_Manger", App.MenuGroups.Item(0).Name)
+    End Sub
+
+    ''' <summary>
+    ''' JOBS.md 8: inserting a tile sends _insert with its path, the scale and the page's angle with
+    ''' ATTREQ 0 and INSUNITS from the setting, restores ATTREQ, and with the page's 3D option turns
+    ''' the inserted block into one solid of height LG, the inner piece cut out, with the part number.
+    ''' </summary>
+    <Fact>
+    Public Sub Einfügen_macht_Körper_mit_Teilenummer()
+        Dim Ordner = Öffnen("False|True|True|2|2|False|90|False")
+        File.WriteAllText(Ordner & "AskPbl_Seite_00000.INFO", "Flansch|4711|DN50")
+        Dim Doc = App.ActiveDocument
+        Doc.ModelSpace.Add(New AcadBlockReference("Teil", {New AcadLWPolyline(True, New AcadLine, New AcadLine) With {.Layer = "Teil_01"}, New AcadCircle With {.Layer = "Teil_02"}}))
+        Dim Attreq As Object = Nothing
+        AddHandler App.EndLisp, Sub() Attreq = Doc.GetVariable("ATTREQ")
+        Ausführen(Sub()
+                      Reg.Schreiben("CAD", "InsUnits", 0)
+                      f.ScaleW.Value = 2.5D
+                      f.LG_Wert.Value = 30
+                      Wählen(f.PB1)
+                      f.mnuDiaEinfügen.PerformClick()
+                  End Sub)
+        Assert.Contains("(command""_insert""""" & Ordner.Replace("\", "/") & "AskPbl_Seite_00000.DWG""""\\"" 2.5 2.5 90)", Verlauf)
+        Assert.Equal(0, CInt(Attreq))
+        Assert.Equal(1, CInt(Doc.GetVariable("ATTREQ")))
+        Assert.Equal(0, CInt(Doc.GetVariable("INSUNITS")))
+        Dim Körper = Assert.IsType(Of Acad3DSolid)(Doc.ModelSpace.Item(Doc.ModelSpace.Count - 1))
+        Assert.Equal(1, Doc.ModelSpace.Count)
+        Assert.Equal("Teil_01", Körper.Layer)
+        Assert.Equal(30.0, Körper.Height)
+        Assert.Equal("Teil_02", Körper.Abgezogen.Single.Profile.Kurven.Single.Layer)
+        Assert.Equal(New Object() {"ASK_PM_TEILE_NR", "4711", "DN50", 30.0, 0.0, 0.0}, CType(Körper.XDataValue, Object()))
+    End Sub
+
+    ''' <summary>
+    ''' JOBS.md 8: a full version turns a tile with only .ASK into a temporary .DWG (version bytes
+    ''' from byte 9, last byte from byte 3), inserts and deletes it; byte 10 of 18 or more is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub ASK_Feld_wird_umgewandelt_oder_abgelehnt()
+        Dim Ordner = Öffnen()
+        Dim Ask = Ordner & "AskPbl_Seite_00001.ASK"
+        Dim Dwg = Ordner & "AskPbl_Seite_00001.DWG"
+        Dim Bytes As Byte() = Nothing
+        AddHandler App.EndLisp, Sub() If File.Exists(Dwg) Then Bytes = File.ReadAllBytes(Dwg)
+        For Each Fall In {({0, 49}), ({1, 52}), ({2, 55})}
+            File.WriteAllBytes(Ask, {1, 2, 3, 4, 5, 6, 7, 8, 9, CByte(Fall(0)), 17, 12, 13})
+            Ausführen(Sub()
+                          Wählen(f.PB2)
+                          f.mnuTsOK.PerformClick()
+                      End Sub)
+            Assert.Equal(New Byte() {65, 67, 49, 48, 50, CByte(Fall(1)), 0, 0, 0, 0, 0, 12, 4}, Bytes)
+            Assert.False(File.Exists(Dwg))
+        Next
+        Assert.Contains(Dwg.Replace("\", "/") & """""\\""", Verlauf)
+        Dim Gesendet = App.ActiveDocument.Verlauf.Count
+        File.WriteAllBytes(Ask, {1, 2, 3, 4, 5, 6, 7, 8, 9, 0, 18, 12, 13})
+        Ausführen(Sub() f.mnuTsOK.PerformClick())
+        Assert.Contains(Sp.CAD(38), Meldungen)
+        Assert.Equal(Gesendet, App.ActiveDocument.Verlauf.Count)
+        Assert.True(File.Exists(Ask))
+    End Sub
+
+    ''' <summary>
+    ''' JOBS.md 8: without the full version a tile with only .ASK is refused and a .DWG insert gets
+    ''' the hyperlink.
+    ''' </summary>
+    <Fact>
+    Public Sub Ohne_Vollversion_kein_ASK_aber_Hyperlink()
+        Öffnen(VersionsNr:=1)
+        Dim Teil As New AcadBlockReference("Teil", {})
+        App.ActiveDocument.ModelSpace.Add(Teil)
+        Ausführen(Sub()
+                      Wählen(f.PB2)
+                      f.mnuTsOK.PerformClick()
+                      Assert.Contains(Sp.Fe(6), Meldungen)
+                      Assert.Equal(0, Teil.Hyperlinks.Count)
+                      Wählen(f.PB1)
+                      f.mnuTsOK.PerformClick()
+                  End Sub)
+        Assert.Equal("http://www.muster-technik.example", Teil.Hyperlinks.Item(0).URL)
+    End Sub
+
+    ''' <summary>
+    ''' JOBS.md 7: creating a block into an empty tile sends the BS_MakeBlock Lisp with wblock of the
+    ''' tile's .DWG and WMFOUT of its .Wmf, then runs it.
+    ''' </summary>
+    <Fact>
+    Public Sub Leeres_Feld_erstellt_Block()
+        Dim Ordner = Öffnen()
+        Ausführen(Sub()
+                      Wählen(f.PB9)
+                      f.mnuDiaErstellen.PerformClick()
+                  End Sub)
+        Dim Weg = Ordner.Replace("\", "/") & "AskPbl_Seite_00002"
+        Assert.Contains("(command""_wblock"" """ & Weg & ".DWG"" """"", Verlauf)
+        Assert.Contains("(COMMAND""_WMFOUT""""" & Weg & ".Wmf"")", Verlauf)
+        Assert.Equal("(BS_MakeBlock) ", App.ActiveDocument.Verlauf.Last)
+    End Sub
+
+    ''' <summary>JOBS.md 9: a tile's drawing opens in BricsCAD; a missing .DWG is reported.</summary>
+    <Fact>
+    Public Sub Zeichnung_des_Feldes_öffnen()
+        Öffnen()
+        Ausführen(Sub()
+                      Wählen(f.PB1)
+                      f.mnuDiaÖffnen.PerformClick()
+                      Assert.Equal(2, App.Documents.Count)
+                      Assert.Equal("AskPbl_Seite_00000.DWG", App.ActiveDocument.Name)
+                      Wählen(f.PB2)
+                      f.mnuDiaÖffnen.PerformClick()
+                      Assert.Equal(2, App.Documents.Count)
+                      Assert.StartsWith(Sp.Fe(8), Meldungen.Single)
+                  End Sub)
+    End Sub
+
+    ''' <summary>JOBS.md 15: new drawing from the template, then purge and audit of the drawing.</summary>
+    <Fact>
+    Public Sub Neue_Zeichnung_und_Bereinigen()
+        Öffnen()
+        Ausführen(Sub()
+                      f.mnuTsNeu.PerformClick()
+                      Assert.Equal(2, App.Documents.Count)
+                      Assert.Contains(Sp.Ts(11), Meldungen)
+                      f.mnuTsBereinig.PerformClick()
+                      Assert.Contains(Sp.Ts(13), Meldungen)
+                  End Sub)
+        Assert.Contains("(command""_purge""""_ALL""""*""""_N""""_AUDIT""""_Y""""_zoom""""_E"") ", App.ActiveDocument.Verlauf)
+    End Sub
+
+    ''' <summary>JOBS.md 17: measuring takes the distance of two points into LG, at most its Maximum.</summary>
+    <Fact>
+    Public Sub Länge_messen_begrenzt()
+        Öffnen("False|True|False|2|2|False|0|False")
+        Dim Eingaben = App.ActiveDocument.Utility.Eingaben
+        Ausführen(Sub()
+                      Eingaben.Enqueue(New Double() {1, 1, 0})
+                      Eingaben.Enqueue(New Double() {4, 5, 0})
+                      f.LG_Messen.PerformClick()
+                      Assert.Equal(5D, f.LG_Wert.Value)
+                      Eingaben.Enqueue(New Double() {0, 0, 0})
+                      Eingaben.Enqueue(New Double() {0, 20000, 0})
+                      f.LG_Messen.PerformClick()
+                      Assert.Equal(f.LG_Wert.Maximum, f.LG_Wert.Value)
+                  End Sub)
+    End Sub
+
+    ''' <summary>JOBS.md 19: the attribute list shows block, tag and value; without BricsCAD it says so.</summary>
+    <Fact>
+    Public Sub Attributliste_zeigt_Attribute()
+        Öffnen()
+        App.ActiveDocument.ModelSpace.Add(New AcadLine)
+        App.ActiveDocument.ModelSpace.Add(New AcadBlockReference("Teil", {}, New AcadAttributeReference("POS", "1"), New AcadAttributeReference("NR", "4711")))
+        Dim Zeilen As New List(Of String)
+        BeiDialog = Sub(d)
+                        For Each z As DataGridViewRow In CType(d.Controls.Find("Liste", True)(0), DataGridView).Rows
+                            If Not z.IsNewRow Then Zeilen.Add(String.Join("|", z.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value)))
+                        Next
+                        d.Close()
+                    End Sub
+        Ausführen(Sub() f.mnuTsAttListe.PerformClick())
+        Assert.Equal({"Teil|POS|1", "Teil|NR|4711"}, Zeilen)
+        App.Quit()
+        Ausführen(Sub() f.mnuTsAttListe.PerformClick())
+        Assert.Contains(Sp.BuS(7), Meldungen)
+    End Sub
+End Class
