@@ -1,0 +1,99 @@
+Imports System.Reflection
+
+Public Class OnlineTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        HauptfensterSchließen()
+    End Sub
+
+    ''' <summary>
+    ''' The update check's result: under Mono UpdateBeschreibung keeps no DocumentText, so the
+    ''' private PrüfenUpdate is asked for it.
+    ''' </summary>
+    Private Shared Function UpdateGefunden(f As BuS) As Boolean
+        Return CBool(GetType(BuS).GetMethod("PrüfenUpdate", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {True}))
+    End Function
+
+    ''' <summary>
+    ''' JOBS.md 14: "check now" reads the vendor's update file (version 17.0.1.0, newer than the
+    ''' installed 17.0.0.0), finds the update and stores the date of the check.
+    ''' </summary>
+    <Fact>
+    Public Sub Update_jetzt_prüfen_findet_neue_Version()
+        WebserverStarten()
+        ' The settings panel on its update tab, where the button is.
+        Ausführen(Sub()
+                      Reg.Schreiben("BuS", "TsErw", True)
+                      Reg.Schreiben("BuS", "mnuTsWahl", 2)
+                      Reg.Schreiben("Einstellungen", "TabIndex", 5)
+                  End Sub)
+        Dim f = HauptfensterÖffnen(BibliothekAnlegen())
+        Ausführen(Sub()
+                      Reg.Schreiben("Update", "Datum", "")
+                      f.UpdateDatenEinmalPrüfen.PerformClick()
+                      Assert.NotEqual("", Reg.Lesen("Update", "Datum"))
+                      Assert.True(UpdateGefunden(f))
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' JOBS.md 14: a newer major, minor, build or revision part is an update; the same version or
+    ''' an update file without a version is none.
+    ''' </summary>
+    <Fact>
+    Public Sub Versionsvergleich_über_vier_Stellen()
+        Dim Ordner = BibliothekAnlegen()
+        Dim f = HauptfensterÖffnen(Ordner)
+        Dim Url = Definitionen.UrlDatenPfad2
+        Ausführen(Sub()
+                      Try
+                          Definitionen.UrlDatenPfad2 = "file://" & Ordner.Replace("\", "/")
+                          For Each Version In {"18.0.0.0", "17.1.0.0", "17.0.1.0", "17.0.0.1", "17.0.0.0", ""}
+                              File.WriteAllText(Ordner & "BuS.Info", Version & vbCrLf & "a" & vbCrLf & "b" & vbCrLf & "c" & vbCrLf & "d")
+                              Assert.Equal(Version <> "" And Version <> "17.0.0.0", UpdateGefunden(f))
+                          Next
+                      Finally
+                          Definitionen.UrlDatenPfad2 = Url
+                      End Try
+                  End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' JOBS.md 18: the online library lists the vendor's folders and a folder's files, downloads
+    ''' them into Block\&lt;folder&gt;\ and adds the folder with its page to the folder list.
+    ''' </summary>
+    <Fact>
+    Public Sub Online_Bibliothek_lädt_Verzeichnis_herunter()
+        WebserverStarten()
+        Ausführen(Sub() Reg.Schreiben("Einstellungen", "ButtonSOBAnzeigen", True))
+        Dim f = HauptfensterÖffnen(BibliothekAnlegen())
+        Dim Block = Path.Combine(Path.GetTempPath, "SelvoTra.Block." & Guid.NewGuid.ToString("N")) & "\"
+        Dim Dateien As New List(Of String), Status = ""
+        Ausführen(Sub()
+                      Reg.Schreiben("Pfad", "Block", Block)
+                      ' The start creates the temporary folder the lists are read into.
+                      Directory.CreateDirectory(Reg.Lesen("Pfad", "Temp"))
+                      BeiDialog = Sub(d)
+                                      Dim o = CType(d, OnlineBibliothek)
+                                      Try
+                                          o.Verzeichnisse.SelectedItem = "Flansche"
+                                          Dateien.AddRange(o.Dateien.Items.Cast(Of String))
+                                          o.Herunterladen.PerformClick()
+                                          Status = o.Status.Text
+                                      Finally
+                                          o.Schließen.PerformClick()
+                                      End Try
+                                  End Sub
+                      f.StartOnlineBibliothek.PerformClick()
+                      Assert.Equal(Sp.OB(6), Status)
+                      Assert.Equal(4, Dateien.Count)
+                      For Each Datei In Dateien
+                          Assert.True(File.Exists(Block & "Flansche\" & Datei), Datei)
+                      Next
+                      Dim Zeile = f.SVL.Rows.Cast(Of DataGridViewRow).Single(Function(z) CStr(z.Cells("SVL_Pfad").Value) = Block & "Flansche\")
+                      Assert.Equal("Flansche", Zeile.Cells("SVL_Bezeichnung").Value)
+                      Assert.Equal("Flansche", Zeile.Cells("SVL_SNgewählt").Value)
+                  End Sub)
+    End Sub
+End Class
