@@ -94,7 +94,7 @@ Partial Class BuS
             ' ****** Internet ist vorhanden *********
             UpdatePrüfen.Visible = False
             text = text & "<b>Programm-Info</b>" & TrennzeichenSatz
-            text = text & Leerschritte & "Installierte Version: " & Me.GetType.Assembly.GetName.Version.ToString & TrennzeichenSatz
+            text = text & Leerschritte & "Installierte Version: " & Me.ProductVersion & TrennzeichenSatz
 
             If CBool(Reg.Lesen("Update", "Prüfen")) Or ImmerPrüfen Then
                 ' Informationstext / Update prüfen
@@ -125,7 +125,7 @@ Partial Class BuS
 
                     ' Both version strings must have at least four numeric parts separated by
                     ' dots, or the indexing and CInt below throw.
-                    installV = Me.GetType.Assembly.GetName.Version.ToString.Split(CChar("."))
+                    installV = Me.ProductVersion.Split(CChar("."))
                     updateV = UpdateDateiInhalt(0).Split(".")
 
                     ' STELLEN:   A. B . C . D

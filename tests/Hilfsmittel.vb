@@ -10,8 +10,8 @@ Friend Module Hilfsmittel
     Public Sub WebserverStarten()
         If Dienst IsNot Nothing OrElse Erreichbar() Then Return
         Dim Ordner = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/Webserver"))
-        Dienst = Process.Start(New ProcessStartInfo("python3", "-m http.server 80 --bind 127.0.0.1 --directory """ & Ordner & """") With {.UseShellExecute = False, .RedirectStandardError = True})
-        Dienst.BeginErrorReadLine()
+        ' Its request log goes nowhere, so a server left from an earlier run still answers.
+        Dienst = Process.Start(New ProcessStartInfo("sh", "-c ""exec python3 -m http.server 80 --bind 127.0.0.1 --directory '" & Ordner & "' >/dev/null 2>&1""") With {.UseShellExecute = False})
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Dienst.Kill()
         For i = 1 To 50
             If Erreichbar() Then Return

@@ -17,7 +17,7 @@ Public Class OnlineTest
 
     ''' <summary>
     ''' JOBS.md 14: "check now" reads the vendor's update file (version 17.0.1.0, newer than the
-    ''' installed 17.0.0.0), finds the update and stores the date of the check.
+    ''' installed 17.0.0.0; Mono reads 1.0.0.0), finds the update and stores the date of the check.
     ''' </summary>
     <Fact>
     Public Sub Update_jetzt_prüfen_findet_neue_Version()
@@ -49,9 +49,15 @@ Public Class OnlineTest
         Ausführen(Sub()
                       Try
                           Definitionen.UrlDatenPfad2 = "file://" & Ordner.Replace("\", "/")
-                          For Each Version In {"18.0.0.0", "17.1.0.0", "17.0.1.0", "17.0.0.1", "17.0.0.0", ""}
+                          ' Relative to the version the program reads of itself (Mono's ProductVersion gives 1.0.0.0).
+                          Dim Teile = f.ProductVersion.Split("."c).Select(Function(t) CInt(t)).ToArray
+                          Dim Versionen As New List(Of String) From {f.ProductVersion, ""}
+                          For k = 0 To 3
+                              Versionen.Add(String.Join(".", Teile.Select(Function(t, i) If(i = k, t + 1, t))))
+                          Next
+                          For Each Version In Versionen
                               File.WriteAllText(Ordner & "BuS.Info", Version & vbCrLf & "a" & vbCrLf & "b" & vbCrLf & "c" & vbCrLf & "d")
-                              Assert.Equal(Version <> "" And Version <> "17.0.0.0", UpdateGefunden(f))
+                              Assert.Equal(Version <> "" And Version <> f.ProductVersion, UpdateGefunden(f))
                           Next
                       Finally
                           Definitionen.UrlDatenPfad2 = Url
