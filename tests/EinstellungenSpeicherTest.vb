@@ -8,6 +8,7 @@ Public Class EinstellungenSpeicherTest
     <Fact>
     Public Sub Init_schreibt_Vorgaben_und_behält_gespeicherte_Werte()
         Registry.CurrentUser.DeleteSubKeyTree("Software\ASK_BuS-Manager\17", False)
+        Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\ASK_ELDABEX\REG", False)
         Reg.Schreiben("BuS", "LG", 25)
         BsFu.Init()
 
