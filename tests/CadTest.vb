@@ -229,4 +229,35 @@ Public Class CadTest
         Ausführen(Sub() f.mnuTsAttListe.PerformClick())
         Assert.Contains(Sp.BuS(7), Meldungen)
     End Sub
+    ''' <summary>
+    ''' JOBS.md 12: the 21 insert units, the scale only for unitless, the stored CAD settings, the
+    ''' drawing's INSUNITS shown by its name, and a BricsCAD version that is not registered here.
+    ''' </summary>
+    <Fact>
+    Public Sub CAD_Einstellungen_gespeichert()
+        Öffnen()
+        App.ActiveDocument.SetVariable("INSUNITS", 6)
+        Ausführen(Sub()
+                      f.EinstellungenÖffnen()
+                      Assert.Equal(21, f.InsUnits.Items.Count)
+                      f.InsUnits.SelectedIndex = 0
+                      Assert.True(f.ScaleW.Enabled)
+                      f.ScaleW.Value = 2.5D
+                      Assert.Equal(2.5D, CDec(Reg.Lesen("CAD", "Scale")))
+                      f.InsUnits.SelectedIndex = 4
+                      Assert.False(f.ScaleW.Enabled)
+                      Assert.Equal(4, Reg.Lesen("CAD", "InsUnits"))
+                      f.CAD_Layer0Ein.Checked = Not f.CAD_Layer0Ein.Checked
+                      Assert.Equal(f.CAD_Layer0Ein.Checked, CBool(Reg.Lesen("Einstellungen", "Layer0")))
+                      f.CAD_AttinVor.Checked = Not f.CAD_AttinVor.Checked
+                      Assert.Equal(f.CAD_AttinVor.Checked, CBool(Reg.Lesen("Einstellungen", "AttinVor")))
+                      f.InsUnitsAK.PerformClick()
+                      Assert.Contains(Sp.CAD(19) & " (6)", Meldungen.Last)
+                      f.CAD_VL2.SelectedIndex = 1
+                      Assert.Equal(1, Reg.Lesen("CAD", "BcadVersion"))
+                      Assert.Contains(Sp.CAD(41), Meldungen)
+                      Assert.Contains(Sp.CAD(42), Meldungen)
+                      f.CAD_VL2.SelectedIndex = 0
+                  End Sub)
+    End Sub
 End Class

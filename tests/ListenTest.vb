@@ -210,4 +210,21 @@ Public Class ListenTest
                       Assert.Equal(False, z.Cells("SNL_SP9").Value)
                   End Sub)
     End Sub
+    ''' <summary>
+    ''' JOBS.md 15: the toolbar's folder combo switches the folder, its pages and tiles. (The page combo
+    ''' cannot switch under Mono: there the page row SN_ListeAK selects stays selected.)
+    ''' </summary>
+    <Fact>
+    Public Sub Ordner_über_die_Werkzeugleiste()
+        Dim Zweiter = BibliothekAnlegen()
+        File.Move(Zweiter & "AskPbl_Seite_.TXT", Zweiter & "AskPbl_Blatt_.TXT")
+        ' A second folder record rides on the folder argument.
+        Dim f = HauptfensterÖffnen(BibliothekAnlegen() & "|Seite♪Zweite|" & Zweiter)
+        Ausführen(Sub()
+                      f.mnuTsSVL.SelectedIndex = f.mnuTsSVL.Items.IndexOf("Zweite")
+                      Assert.Equal("Zweite", f.SVL.SelectedRows(0).Cells("SVL_Bezeichnung").Value)
+                      Assert.Equal({"Blatt"}, f.mnuTsSNL.Items.Cast(Of String))
+                      Assert.Equal(Zweiter & "AskPbl_Seite_00000", f.PB1.Tag)
+                  End Sub)
+    End Sub
 End Class

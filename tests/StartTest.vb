@@ -25,6 +25,46 @@ Public Class StartTest
         Assert.EndsWith("Vorgaben\", Wert(Heim, "pfad", "Vorgaben"))
     End Sub
 
+    ''' <summary>
+    ''' JOBS.md 1: behind the licence, with "check at start" the start copies the template folders into
+    ''' the user's Block folder and opens the main window; at a later such start it asks once whether to
+    ''' overwrite, and No keeps the user's files.
+    ''' </summary>
+    <Fact>
+    Public Sub Start_kopiert_Vorlagen_einmal_und_fragt_vor_dem_Überschreiben()
+        Programm()
+        Dim Block As String = Nothing
+        Ausführen(Sub() Block = Reg.Lesen("Pfad", "Block"))
+        For Each Vorlage In {"- DEMO", "- Registriert"}
+            If Directory.Exists(Block & Vorlage) Then Directory.Delete(Block & Vorlage, True)
+        Next
+        Dim Ziel = Block & "- DEMO\AskPbl_Attribut_.TXT"
+        For Durchgang = 1 To 2
+            Meldungen.Clear()
+            ' The test host's own arguments give VersionsArt's parameter message (OK); then the question.
+            Antworten.Enqueue(DialogResult.OK)
+            Antworten.Enqueue(DialogResult.No)
+            Ausführen(Sub()
+                          Reg.Schreiben("Einstellungen", "BeimStartPrüfen", True)
+                          Global.SelvoTra.My.MyProject.Forms._start.Show()
+                      End Sub)
+            Dim Offen = False
+            For i = 1 To 150
+                Threading.Thread.Sleep(200)
+                Ausführen(Sub() Offen = Global.SelvoTra.My.MyProject.Forms.m_BuS IsNot Nothing AndAlso Global.SelvoTra.My.MyProject.Forms.BuS.Visible)
+                If Offen Then Exit For
+            Next
+            Assert.True(Offen, "the main window did not open")
+            Ausführen(Sub() Assert.False(CBool(Reg.Lesen("Einstellungen", "BeimStartPrüfen"))))
+            Assert.Equal(If(Durchgang = 1, 0, 1), Meldungen.Where(Function(m) m.StartsWith(Sp.Info(15))).Count)
+            Assert.True(File.Exists(Ziel))
+            File.WriteAllText(Ziel, "eigene")
+            HauptfensterSchließen()
+        Next
+        Assert.Equal("eigene", File.ReadAllText(Ziel))
+        Antworten.Clear()
+    End Sub
+
     ''' <summary>A value as the child's registry store keeps it on disk (Mono: one values.xml a key).</summary>
     Private Function Wert(Heim As String, Abschnitt As String, Name As String) As String
         Dim Datei = Path.Combine(Heim, ".mono/registry/CurrentUser/software/ask_bus-manager/17", Abschnitt, "values.xml")
