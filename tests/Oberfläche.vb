@@ -33,6 +33,8 @@ Friend Module Oberfläche
 
     ''' <summary>Starts the program state a test begins behind the licence with.</summary>
     Public Sub Programm(Optional VersionsNr As Short = 2)
+        Antworten.Clear()
+        Meldungen.Clear()
         Ausführen(Sub()
                       BsFu.Init()
                       Definitionen.SpracheNr = 0

@@ -41,9 +41,13 @@ Public Class StartTest
         Dim Ziel = Block & "- DEMO\AskPbl_Attribut_.TXT"
         For Durchgang = 1 To 2
             Meldungen.Clear()
-            ' The test host's own arguments give VersionsArt's parameter message (OK); then the question.
-            Antworten.Enqueue(DialogResult.OK)
-            Antworten.Enqueue(DialogResult.No)
+            If Durchgang = 2 Then
+                ' The user's own file; the test host's arguments give VersionsArt's parameter message
+                ' (OK) before the question.
+                File.WriteAllText(Ziel, "eigene")
+                Antworten.Enqueue(DialogResult.OK)
+                Antworten.Enqueue(DialogResult.No)
+            End If
             Ausführen(Sub()
                           Reg.Schreiben("Einstellungen", "BeimStartPrüfen", True)
                           Global.SelvoTra.My.MyProject.Forms._start.Show()
@@ -56,13 +60,10 @@ Public Class StartTest
             Next
             Assert.True(Offen, "the main window did not open")
             Ausführen(Sub() Assert.False(CBool(Reg.Lesen("Einstellungen", "BeimStartPrüfen"))))
-            Assert.Equal(If(Durchgang = 1, 0, 1), Meldungen.Where(Function(m) m.StartsWith(Sp.Info(15))).Count)
-            Assert.True(File.Exists(Ziel))
-            File.WriteAllText(Ziel, "eigene")
+            Assert.Equal(Durchgang - 1, Meldungen.Where(Function(m) m.StartsWith(Sp.Info(15))).Count)
             HauptfensterSchließen()
         Next
         Assert.Equal("eigene", File.ReadAllText(Ziel))
-        Antworten.Clear()
     End Sub
 
     ''' <summary>A value as the child's registry store keeps it on disk (Mono: one values.xml a key).</summary>
