@@ -57,11 +57,18 @@ Friend Module Hilfsmittel
                       Reg.Schreiben("Update", "Prüfen", False)
                       f = Global.SelvoTra.My.MyProject.Forms.BuS
                       f.Show()
+                      ' Mono raises Shown after Show returns; a user acts once the window is there.
+                      Application.DoEvents()
                   End Sub)
         Return f
     End Function
 
     Public Sub HauptfensterSchließen()
-        Ausführen(Sub() If Global.SelvoTra.My.MyProject.Forms.m_BuS IsNot Nothing Then Global.SelvoTra.My.MyProject.Forms.BuS.Close())
+        ' Every window of the program closes, as when it ends, so no test leaves one to the next.
+        Ausführen(Sub()
+                      For Each Fenster In Application.OpenForms.Cast(Of Form).Where(Function(o) o.GetType.Assembly Is GetType(BuS).Assembly).ToList
+                          Fenster.Close()
+                      Next
+                  End Sub)
     End Sub
 End Module
