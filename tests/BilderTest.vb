@@ -1,15 +1,8 @@
-Imports System.Reflection
-
 Public Class BilderTest
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
         HauptfensterSchließen()
-    End Sub
-
-    ''' <summary>Raises a control's event as Windows Forms does, e.g. "Click" through OnClick.</summary>
-    Private Shared Sub Auslösen(c As Control, Ereignis As String, e As EventArgs)
-        GetType(Control).GetMethod("On" & Ereignis, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     ''' <summary>The program's placeholder picture with another width, so that pictures can be told apart.</summary>

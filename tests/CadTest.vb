@@ -26,11 +26,6 @@ Public Class CadTest
         Return Ordner
     End Function
 
-    ''' <summary>A click on a tile, as the user selects it.</summary>
-    Private Sub Wählen(Feld As PictureBox)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Feld, {EventArgs.Empty})
-    End Sub
-
     Private Function Verlauf() As String
         Return String.Join(vbLf, App.ActiveDocument.Verlauf)
     End Function
@@ -82,7 +77,7 @@ Public Class CadTest
                       Reg.Schreiben("CAD", "InsUnits", 0)
                       f.ScaleW.Value = 2.5D
                       f.LG_Wert.Value = 30
-                      Wählen(f.PB1)
+                      Auslösen(f.PB1, "Click", EventArgs.Empty)
                       f.mnuDiaEinfügen.PerformClick()
                   End Sub)
         Assert.Contains("(command""_insert""""" & Ordner.Replace("\", "/") & "AskPbl_Seite_00000.DWG""""\\"" 2.5 2.5 90)", Verlauf)
@@ -111,7 +106,7 @@ Public Class CadTest
         For Each Fall In {({0, 49}), ({1, 52}), ({2, 55})}
             File.WriteAllBytes(Ask, {1, 2, 3, 4, 5, 6, 7, 8, 9, CByte(Fall(0)), 17, 12, 13})
             Ausführen(Sub()
-                          Wählen(f.PB2)
+                          Auslösen(f.PB2, "Click", EventArgs.Empty)
                           f.mnuTsOK.PerformClick()
                       End Sub)
             Assert.Equal(New Byte() {65, 67, 49, 48, 50, CByte(Fall(1)), 0, 0, 0, 0, 0, 12, 4}, Bytes)
@@ -136,11 +131,11 @@ Public Class CadTest
         Dim Teil As New AcadBlockReference("Teil", {})
         App.ActiveDocument.ModelSpace.Add(Teil)
         Ausführen(Sub()
-                      Wählen(f.PB2)
+                      Auslösen(f.PB2, "Click", EventArgs.Empty)
                       f.mnuTsOK.PerformClick()
                       Assert.Contains(Sp.Fe(6), Meldungen)
                       Assert.Equal(0, Teil.Hyperlinks.Count)
-                      Wählen(f.PB1)
+                      Auslösen(f.PB1, "Click", EventArgs.Empty)
                       f.mnuTsOK.PerformClick()
                   End Sub)
         Assert.Equal("http://www.muster-technik.example", Teil.Hyperlinks.Item(0).URL)
@@ -154,7 +149,7 @@ Public Class CadTest
     Public Sub Leeres_Feld_erstellt_Block()
         Dim Ordner = Öffnen()
         Ausführen(Sub()
-                      Wählen(f.PB9)
+                      Auslösen(f.PB9, "Click", EventArgs.Empty)
                       f.mnuDiaErstellen.PerformClick()
                   End Sub)
         Dim Weg = Ordner.Replace("\", "/") & "AskPbl_Seite_00002"
@@ -168,11 +163,11 @@ Public Class CadTest
     Public Sub Zeichnung_des_Feldes_öffnen()
         Öffnen()
         Ausführen(Sub()
-                      Wählen(f.PB1)
+                      Auslösen(f.PB1, "Click", EventArgs.Empty)
                       f.mnuDiaÖffnen.PerformClick()
                       Assert.Equal(2, App.Documents.Count)
                       Assert.Equal("AskPbl_Seite_00000.DWG", App.ActiveDocument.Name)
-                      Wählen(f.PB2)
+                      Auslösen(f.PB2, "Click", EventArgs.Empty)
                       f.mnuDiaÖffnen.PerformClick()
                       Assert.Equal(2, App.Documents.Count)
                       Assert.StartsWith(Sp.Fe(8), Meldungen.Single)

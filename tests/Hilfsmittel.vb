@@ -46,6 +46,11 @@ Friend Module Hilfsmittel
         Return Ordner
     End Function
 
+    ''' <summary>Raises a control's event as Windows Forms does, e.g. "Click" through OnClick.</summary>
+    Public Sub Auslösen(c As Control, Ereignis As String, e As EventArgs)
+        c.GetType.GetMethod("On" & Ereignis, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
     ''' <summary>Opens the main window behind the licence on the given folder list.</summary>
     Public Function HauptfensterÖffnen(Ordner As String, Optional VersionsNr As Short = 2) As BuS
         Programm(VersionsNr)

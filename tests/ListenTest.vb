@@ -156,7 +156,7 @@ Public Class ListenTest
                       Assert.True(f.SNL.Columns("SNL_SP8").Visible)
                       Dim Spalte = f.SNL.Columns("SNL_SP2").Index
                       f.SNL.CurrentCell = f.SNL.Rows(0).Cells(Spalte)
-                      GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.SNL, {New DataGridViewCellEventArgs(Spalte, 0)})
+                      Auslösen(f.SNL, "CellClick", New DataGridViewCellEventArgs(Spalte, 0))
                       Assert.Equal("True", Zeile(2))
                       Menü(f, "SNL_SP1", f.mnuSeiteOpX)
                       Assert.Equal("True", Zeile(9))
