@@ -71,9 +71,9 @@ Public Class ListenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 4: folders that vanished are dropped, the standard list comes back, and opening the
-    ''' folder in Explorer shows the code's own error message (Explorer is Windows only). (Removing an
-    ''' entry by its menu fails now and then under Mono, inside the code's own Try: not tested.)
+    ''' JOBS.md 4: an entry is removed after the question, folders that vanished are dropped, the
+    ''' standard list comes back, and opening the folder in Explorer shows the code's own error
+    ''' message (Explorer is Windows only).
     ''' </summary>
     <Fact>
     Public Sub Ordnerliste_pflegen()
@@ -84,9 +84,15 @@ Public Class ListenTest
         Dim Namen = Function() f.SVL.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("SVL_Bezeichnung").Value))
         Meldungen.Clear()
         Ausführen(Sub()
+                      ' The list shows its rows: an earlier test may leave its panel lower than a row, and
+                      ' Mono's grid then fails to remove the current row (inside the code's Try).
+                      f.SC2.SplitterDistance = 120
+                      f.mnuSVLlöschen.PerformClick()
+                      Assert.StartsWith(Sp.Lv(4), Meldungen.Single)
+                      Assert.Equal({"Weg", "Zweite"}, Namen())
                       f.mnuSVLNurAktuelle.PerformClick()
-                      Assert.Equal({"Bibliothek", "Zweite"}, Namen())
-                      Assert.Equal("Bibliothek|" & Ordner & "|Seite♪Zweite|" & Ordner & "|Seite", Reg.Lesen("BuS", "VerzeichnisListe"))
+                      Assert.Equal({"Zweite"}, Namen())
+                      Assert.Equal("Zweite|" & Ordner & "|Seite", Reg.Lesen("BuS", "VerzeichnisListe"))
                       f.mnuSVLStandard.PerformClick()
                       Dim Standard = BsFu.StandardVerzeichnisListeErstellen(Reg.Lesen("Pfad", "Block"))
                       Assert.Equal(Standard, Reg.Lesen("BuS", "VerzeichnisListe"))
