@@ -215,7 +215,7 @@ Public Class ListenTest
     End Sub
     ''' <summary>
     ''' JOBS.md 15: the toolbar's folder combo switches the folder, its pages and tiles. (The page combo
-    ''' cannot switch under Mono: there the page row SN_ListeAK selects stays selected.)
+    ''' cannot switch under Mono: selecting a grid cell there raises no SelectionChanged.)
     ''' </summary>
     <Fact>
     Public Sub Ordner_über_die_Werkzeugleiste()
