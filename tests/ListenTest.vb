@@ -79,14 +79,19 @@ Public Class ListenTest
     Public Sub Ordnerliste_pflegen()
         Dim Ordner = BibliothekAnlegen()
         Dim Weg = Path.Combine(Path.GetTempPath, "SelvoTra.Weg." & Guid.NewGuid.ToString("N")) & "\"
+        ' The folder list shows its rows, as in the standard layout: an earlier test may leave a panel
+        ' open above it or its splitter low, and Mono's grid then fails to remove the current row
+        ' (inside the code's Try).
+        Ausführen(Sub()
+                      Reg.Schreiben("BuS", "mnuTsWahl", 0)
+                      Reg.Schreiben("BuS", "TsErw", True)
+                      Reg.Schreiben("BuS", "SD2", 120)
+                  End Sub)
         ' "Bibliothek|<Ordner>|Seite♪Weg|<Weg>|Seite♪Zweite|<Ordner>|Seite", Bibliothek selected.
         Dim f = HauptfensterÖffnen(Ordner & "|Seite♪Weg|" & Weg & "|Seite♪Zweite|" & Ordner)
         Dim Namen = Function() f.SVL.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("SVL_Bezeichnung").Value))
         Meldungen.Clear()
         Ausführen(Sub()
-                      ' The list shows its rows: an earlier test may leave its panel lower than a row, and
-                      ' Mono's grid then fails to remove the current row (inside the code's Try).
-                      f.SC2.SplitterDistance = 120
                       f.mnuSVLlöschen.PerformClick()
                       Assert.StartsWith(Sp.Lv(4), Meldungen.Single)
                       Assert.Equal({"Weg", "Zweite"}, Namen())
