@@ -19,7 +19,6 @@
 '   Element.XDataType, Element.XDataValue            ' was SetXData zuletzt gespeichert hat
 '   Solid.Abgezogen, Solid.Profile, Solid.Height     ' Acad3DSolid: abgezogene Körper, Region und Höhe
 '   Region.Kurven                                    ' AcadRegion: die Objekte, aus denen AddRegion sie machte
-'   Element.Verschiebung                             ' Summe aller Move-Verschiebungen {dx, dy, dz}
 
 Imports System.Runtime.InteropServices
 

@@ -45,8 +45,6 @@ Namespace BricscadDb
 
         Public Property Layer As String = "0"
         Public Property Thickness As Double
-        ' Die Summe aller Move-Verschiebungen {dx, dy, dz}.
-        Public ReadOnly Property Verschiebung As Double() = {0, 0, 0}
 
         Protected Sub New(ByVal ObjectName As String)
             MyBase.New(ObjectName)
@@ -58,10 +56,8 @@ Namespace BricscadDb
             End Get
         End Property
 
+        ' Ohne Geometrie gibt es nichts zu verschieben.
         Public Sub Move(ByVal FromPoint As Object, ByVal ToPoint As Object)
-            For i As Integer = 0 To 2
-                Verschiebung(i) += ToPoint(i) - FromPoint(i)
-            Next
         End Sub
 
         ' Ohne Ansicht gibt es nichts neu zu zeichnen.
@@ -79,7 +75,6 @@ Namespace BricscadDb
             Dim Neu As AcadEntity = CType(MemberwiseClone(), AcadEntity)
             Neu.Besitzer = Nothing
             Neu.mHyperlinks = mHyperlinks.Kopie()
-            Neu._Verschiebung = CType(Verschiebung.Clone(), Double())
             Return Neu
         End Function
 
@@ -137,7 +132,7 @@ Namespace BricscadDb
         End Function
 
         Public Function AddExtrudedSolid(ByVal Profile As AcadRegion, ByVal Height As Double, ByVal TaperAngle As Double) As Acad3DSolid
-            Dim Körper As New Acad3DSolid(Profile, Height, TaperAngle)
+            Dim Körper As New Acad3DSolid(Profile, Height)
             Neu(Körper)
             Return Körper
         End Function
@@ -244,15 +239,13 @@ Namespace BricscadDb
 
         Public ReadOnly Property Profile As AcadRegion
         Public ReadOnly Property Height As Double
-        Public ReadOnly Property TaperAngle As Double
         ' Die mit Boolean(acSubtraction, …) abgezogenen Körper, in der Reihenfolge der Aufrufe.
         Public ReadOnly Property Abgezogen As New List(Of Acad3DSolid)
 
-        Public Sub New(ByVal Profile As AcadRegion, ByVal Height As Double, ByVal TaperAngle As Double)
+        Public Sub New(ByVal Profile As AcadRegion, ByVal Height As Double)
             MyBase.New("AcDb3dSolid")
             Me.Profile = Profile
             Me.Height = Height
-            Me.TaperAngle = TaperAngle
         End Sub
 
         ' Nur das Abziehen wird nachgebildet; der abgezogene Körper verlässt wie im Host den Bereich.
