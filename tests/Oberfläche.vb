@@ -37,6 +37,8 @@ Friend Module Oberfläche
         Meldungen.Clear()
         Ausführen(Sub()
                       BsFu.Init()
+                      ' The start window makes the temp folder (the Lisp and download files go there).
+                      Directory.CreateDirectory(CStr(Reg.Lesen("Pfad", "Temp")))
                       Definitionen.SpracheNr = 0
                       Sp.AktuelleSpracheEinlesen()
                       Definitionen.VersionsNr = VersionsNr
