@@ -90,6 +90,7 @@ Partial Class BuS
         PB61.AllowDrop = True
         PB62.AllowDrop = True
         PB63.AllowDrop = True
+        PB64.AllowDrop = True
 
         mnuTS.Cursor = Cursors.Hand
 

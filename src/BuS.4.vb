@@ -41,7 +41,7 @@ Partial Class BuS
 
         ' aktuall is False while the add, delete and rename handlers change rows. This stops the
         ' save and reload below from running on a half-changed list.
-        If aktuall Then
+        If aktuall AndAlso SVL.SelectedRows.Count > 0 Then
             'Ist das Verzeichnis noch vorhanden?
             Dim selektiertesVerzeichnis = SVL.SelectedRows.Item(0).Cells("SVL_Pfad").Value.ToString
             If Directory.Exists(selektiertesVerzeichnis) Then
@@ -114,8 +114,10 @@ Partial Class BuS
         OnlineBibliothek.ShowDialog()
     End Sub
 
-    Private Sub mnuSVLhinzu_Click(sender As Object, e As EventArgs) Handles mnuSVLhinzu.Click
-
+    ''' <summary>
+    ''' Ob die Version ein weiteres Verzeichnis in der Liste erlaubt; sonst kommt die Meldung.
+    ''' </summary>
+    Friend Function VerzeichnisHinzuFreigabe() As Boolean
         Dim VerzeichnisFreigabe As Boolean = False  'Erkennungsvariable, ob neues Verzeichins frein gegeben werden kann
         ' This sets the folder limits per VersionsNr: -1, 0, 11 and 21 allow 2 folders, 1 allows
         ' 4, and 2, 12 and 22 have no limit. Any other value leaves VerzeichnisFreigabe False, so
@@ -140,9 +142,13 @@ Partial Class BuS
             Case 2, 12, 22  'Standard+, (Profi - Lehrer)
                 VerzeichnisFreigabe = True
         End Select
+        Return VerzeichnisFreigabe
+    End Function
+
+    Private Sub mnuSVLhinzu_Click(sender As Object, e As EventArgs) Handles mnuSVLhinzu.Click
 
         'Dialog öffnen
-        If VerzeichnisFreigabe Then
+        If VerzeichnisHinzuFreigabe() Then
             Try
                 ' aktuall is reset on both the success and the error path, so the list does not
                 ' stay locked after an exception.

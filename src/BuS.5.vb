@@ -203,7 +203,6 @@ Partial Friend Class BuS
     End Sub
 
     Private Sub mnuListeSeiteLöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuListeSeiteLöschen.Click
-        aktuall = False
         Dim SnlName, SnlPfad As String
         ' The value of the first selected cell is taken as the page name.
         SnlName = SNL.SelectedCells(0).Value.ToString
@@ -211,6 +210,7 @@ Partial Friend Class BuS
 
         ' Any answer other than No continues to the deletion.
         If MsgBox(Sp.Ln(16) & ControlChars.CrLf & ControlChars.CrLf & VB.Chr(9) & "(" & SnlName & ")", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, Sp.BuS(0)) = vbNo Then Exit Sub
+        aktuall = False
 
         '--------------------------------------------------------------------------------------------------------------------------------------
         '               SEITEN DATEIEN LÖSCHEN

@@ -94,7 +94,7 @@ Partial Class BuS
             ' ****** Internet ist vorhanden *********
             UpdatePrüfen.Visible = False
             text = text & "<b>Programm-Info</b>" & TrennzeichenSatz
-            text = text & Leerschritte & "Installierte Version: " & Me.ProductVersion & TrennzeichenSatz
+            text = text & Leerschritte & "Installierte Version: " & My.Application.Info.Version.ToString & TrennzeichenSatz
 
             If CBool(Reg.Lesen("Update", "Prüfen")) Or ImmerPrüfen Then
                 ' Informationstext / Update prüfen
@@ -125,7 +125,7 @@ Partial Class BuS
 
                     ' Both version strings must have at least four numeric parts separated by
                     ' dots, or the indexing and CInt below throw.
-                    installV = Me.ProductVersion.Split(CChar("."))
+                    installV = My.Application.Info.Version.ToString.Split(CChar("."))
                     updateV = UpdateDateiInhalt(0).Split(".")
 
                     ' STELLEN:   A. B . C . D
@@ -427,7 +427,7 @@ Partial Class BuS
     Private Sub mnuTsSVL_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTsSVL.SelectedIndexChanged
         ' The combo index is used as the grid row index, so the combo items and the SVL rows must
         ' be in the same order and of the same count.
-        If aktuall Then SVL.Rows(mnuTsSVL.SelectedIndex).Selected = True 'Sprache von
+        If aktuall Then SVL.CurrentCell = SVL.Rows(mnuTsSVL.SelectedIndex).Cells("SVL_Bezeichnung") 'Sprache von
     End Sub
 
     Private Sub mnuTsSVL_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuTsSVL.MouseHover
@@ -439,7 +439,7 @@ Partial Class BuS
     Private Sub mnuTsSNL_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTsSNL.SelectedIndexChanged
         ' As with SVL, the combo items and the SNL rows must match one to one. The row must also
         ' have a column named SNL_SP1.
-        If aktuall Then SNL.Rows(mnuTsSNL.SelectedIndex).Cells("SNL_SP1").Selected = True 'Sprache nach
+        If aktuall Then SNL.CurrentCell = SNL.Rows(mnuTsSNL.SelectedIndex).Cells("SNL_SP1") 'Sprache nach
     End Sub
 
     Private Sub mnuTsSNL_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuTsSNL.MouseHover

@@ -43,9 +43,9 @@ Partial Class BuS
 
                     ' A stored index past the end falls back to the last row.
                     If (SVL_index < SVL.Rows.Count) Then
-                        SVL.Rows(SVL_index).Selected = True
+                        SVL.CurrentCell = SVL.Rows(SVL_index).Cells("SVL_Bezeichnung")
                     Else
-                        SVL.Rows(SVL.Rows.Count - 1).Selected = True
+                        SVL.CurrentCell = SVL.Rows(SVL.Rows.Count - 1).Cells("SVL_Bezeichnung")
                         Reg.Schreiben(Key, "VerzeichnisListeIndex", SVL_index)
                     End If
                     '=======================================================================
@@ -175,8 +175,7 @@ Partial Class BuS
                 Dim PfadzuSN_Bezeichnung As String = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_SNgewählt").Value.ToString
                 For SN As Int16 = 0 To SNL.Rows.Count - 1
                     If SNL.Rows(SN).Cells("SNL_SP1").Value.ToString = PfadzuSN_Bezeichnung Then
-                        SNL.Rows(SN).Selected = True
-                        SNL.Rows(SN).Cells("SNL_SP1").Selected = True
+                        SNL.CurrentCell = SNL.Rows(SN).Cells("SNL_SP1")
                         ' Column SP3 decides whether LG is shown.
                         LG.Visible = SNL.Rows(SN).Cells("SNL_SP3").Value         'Lagebesichtigung
                         Exit For

@@ -17,11 +17,6 @@ Public Class Hilfe
     ''' </summary>
     Private Sub WebBrowser_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser.DocumentCompleted
         If Me.Visible = False Then
-            If CStr(Me.Tag) = "INFO" Then
-                Me.Size = New System.Drawing.Size(520, 420)
-            Else
-                Me.Size = New System.Drawing.Size(900, 700)
-            End If
             SprachUpdate()
             Me.Show()
         End If

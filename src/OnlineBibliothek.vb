@@ -64,6 +64,10 @@ Public Class OnlineBibliothek
         Dim Verzeichnis As String = Verzeichnisse.SelectedItem.ToString
         Dim ZielVerzeichnis As String = Reg.Lesen("Pfad", "Block") & Verzeichnis & "\"
 
+        ' Ein neues Verzeichnis nur im Rahmen der Version, ein schon gelistetes immer.
+        If Not BuS.SVL.Rows.Cast(Of DataGridViewRow).Any(Function(z) z.Cells("SVL_Pfad").Value.ToString = ZielVerzeichnis) _
+            AndAlso Not BuS.VerzeichnisHinzuFreigabe() Then Exit Sub
+
         Status.Text = Sp.OB(7)
         Status.Refresh()
         Me.Cursor = Cursors.WaitCursor

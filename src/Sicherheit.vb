@@ -15,9 +15,9 @@ Friend Class Sicherheit
                     AnCode = AnCodeErstellen()
                     RegCode = RegCodeErstellen(AnCode)
                     AkCode = AkCodeErstellen(AnCode)
-                    If Reg.Lesen("BuS", "AKCODE") = AkCode Then
+                    If Reg.Lesen("BuS", "AkCode") = AkCode Then
                         VersionsNr = 2
-                    ElseIf Reg.Lesen("BuS", "RECODE") = RegCode Then
+                    ElseIf Reg.Lesen("BuS", "ReCode") = RegCode Then
                         VersionsNr = 1
                     Else
                         VersionsNr = 0

@@ -68,12 +68,12 @@ Public Class BilderTest
 
     ''' <summary>
     ''' JOBS.md 6: dragging starts only when moving is allowed; a filled tile refuses the drop, an
-    ''' empty one takes it and the tile's four files are renamed into it.
+    ''' empty one, here the last of an 8 x 8 page, takes it and the tile's four files are renamed into it.
     ''' </summary>
     <Fact>
     Public Sub Kachel_verschieben_auf_leere_Kachel()
-        Dim Ordner = BibliothekAnlegen()
-        Dim Von = Ordner & "AskPbl_Seite_00000", Nach = Ordner & "AskPbl_Seite_00002"
+        Dim Ordner = BibliothekAnlegen("False|False|False|8|8|False|0|False")
+        Dim Von = Ordner & "AskPbl_Seite_00000", Nach = Ordner & "AskPbl_Seite_00063"
         File.WriteAllText(Von & ".ASK", "AC1015")
         File.WriteAllText(Von & ".INFO", "Flansch")
         Ausführen(Sub() Reg.Schreiben("Einstellungen", "BilderVerschieben", False))
@@ -89,12 +89,14 @@ Public Class BilderTest
                       Assert.Equal(DragDropEffects.None, Ziehen.Effect)
                       Auslösen(f.PB2, "DragDrop", Ziehen)
                       Assert.True(File.Exists(Von & ".WMF"))
-                      Auslösen(f.PB9, "DragOver", Ziehen)
+                      ' Windows raises the drag events only on a control that allows dropping.
+                      Assert.True(f.PB64.AllowDrop)
+                      Auslösen(f.PB64, "DragOver", Ziehen)
                       Assert.Equal(DragDropEffects.Move, Ziehen.Effect)
-                      Auslösen(f.PB9, "DragDrop", Ziehen)
+                      Auslösen(f.PB64, "DragDrop", Ziehen)
                       Assert.Null(f.PB1.Image)
-                      Assert.NotNull(f.PB9.Image)
-                      Assert.Same(f.PB9, f.DiaSelectObj)
+                      Assert.NotNull(f.PB64.Image)
+                      Assert.Same(f.PB64, f.DiaSelectObj)
                       For Each Endung In {".DWG", ".ASK", ".INFO", ".WMF"}
                           Assert.False(File.Exists(Von & Endung))
                           Assert.True(File.Exists(Nach & Endung))

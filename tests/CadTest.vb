@@ -9,7 +9,12 @@ Public Class CadTest
 
     Public Sub Dispose() Implements IDisposable.Dispose
         HauptfensterSchließen()
-        If App IsNot Nothing Then App.Quit()
+        Beenden()
+    End Sub
+
+    ''' <summary>BricsCAD ends: the stand-in's GetObject finds no running application.</summary>
+    Private Shared Sub Beenden()
+        GetType(AcadApplication).GetField("Laufend", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, Nothing)
     End Sub
 
     ''' <summary>Main window on a new library, BricsCAD V17 chosen; Läuft: a running BricsCAD with one drawing.</summary>
@@ -22,7 +27,7 @@ Public Class CadTest
                       Meldungen.Clear()
                   End Sub)
         App = New AcadApplication
-        If Not Läuft Then App.Quit()
+        If Not Läuft Then Beenden()
         Return Ordner
     End Function
 
@@ -32,7 +37,8 @@ Public Class CadTest
 
     ''' <summary>
     ''' JOBS.md 12: without BricsCAD the menu button says so; "BricsCAD starten" makes the running
-    ''' application with a drawing; the menu button then writes the .mns and loads it.
+    ''' application with a drawing; the menu button then writes the .mns, whose button starts the
+    ''' program beside it, and loads it.
     ''' </summary>
     <Fact>
     Public Sub BricsCAD_starten_und_Menü_laden()
@@ -53,6 +59,7 @@ Public Class CadTest
                       Assert.Contains(Sp.CAD(44), Meldungen)
                       Dim Mns = File.ReadAllText(Daten & "BuS_Manger16.mns")
                       Assert.Contains("***MENUGROUP=BuS_Manger", Mns)
+                      Assert.True(File.Exists(Text.RegularExpressions.Regex.Match(Mns, "\(startapp""([^""]+)""").Groups(1).Value))
                       Assert.Contains("""ASK_BUS_START.bmp""", Mns)
                       Assert.True(File.Exists(Daten & "ASK_BUS_START.bmp"))
                   End Sub)
@@ -134,7 +141,7 @@ Public Class CadTest
                       Auslösen(f.PB2, "Click", EventArgs.Empty)
                       f.mnuTsOK.PerformClick()
                       Assert.Contains(Sp.Fe(6), Meldungen)
-                      Assert.Equal(0, Teil.Hyperlinks.Count)
+                      Assert.Throws(Of ArgumentOutOfRangeException)(Function() Teil.Hyperlinks.Item(0))
                       Auslösen(f.PB1, "Click", EventArgs.Empty)
                       f.mnuTsOK.PerformClick()
                   End Sub)
@@ -220,7 +227,7 @@ Public Class CadTest
                     End Sub
         Ausführen(Sub() f.mnuTsAttListe.PerformClick())
         Assert.Equal({"Teil|POS|1", "Teil|NR|4711"}, Zeilen)
-        App.Quit()
+        Beenden()
         Ausführen(Sub() f.mnuTsAttListe.PerformClick())
         Assert.Contains(Sp.BuS(7), Meldungen)
     End Sub

@@ -135,12 +135,19 @@ Public Class EinstellungenTest
     ''' </summary>
     <Fact>
     Public Sub Hilfe_und_Werbung_für_die_Demo()
+        WebserverStarten()
         Dim f = HauptfensterÖffnen(BibliothekAnlegen())
         Ausführen(Sub()
                       Dim Hilfe = Global.SelvoTra.My.MyProject.Forms.Hilfe
                       f.mnuTsHilf.PerformClick()
                       Assert.Equal("HILFE", Hilfe.Tag)
                       Assert.True(Hilfe.WebBrowser.ScrollBarsEnabled)
+                      ' Online (the internet check answers here), a help page and the info page come from the vendor's server.
+                      Using w As New Net.WebClient
+                          For Each Seite In {"BuS17/D/beschreibung.htm", "PI/info.html"}
+                              Assert.NotEmpty(w.DownloadString("http://www.vendor.example/Info/" & Seite))
+                          Next
+                      End Using
                       Definitionen.VersionsNr = 0
                       f.TimerWerbung.Interval = 1800000
                       For Each Minuten In {20, 10, 10}

@@ -51,13 +51,13 @@ Friend Module Hilfsmittel
         c.GetType.GetMethod("On" & Ereignis, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
-    ''' <summary>Opens the main window behind the licence on the given folder list.</summary>
-    Public Function HauptfensterÖffnen(Ordner As String, Optional VersionsNr As Short = 2) As BuS
+    ''' <summary>Opens the main window behind the licence on the given folder list, on its row Index.</summary>
+    Public Function HauptfensterÖffnen(Ordner As String, Optional VersionsNr As Short = 2, Optional Index As Integer = 0) As BuS
         Programm(VersionsNr)
         Dim f As BuS = Nothing
         Ausführen(Sub()
                       Reg.Schreiben("BuS", "VerzeichnisListe", "Bibliothek|" & Ordner & "|Seite")
-                      Reg.Schreiben("BuS", "VerzeichnisListeIndex", 0)
+                      Reg.Schreiben("BuS", "VerzeichnisListeIndex", Index)
                       Reg.Schreiben("Einstellungen", "BeimStartPrüfen", False)
                       Reg.Schreiben("Update", "Prüfen", False)
                       f = Global.SelvoTra.My.MyProject.Forms.BuS

@@ -24,6 +24,27 @@ Public Class ListenTest
         Return Offen
     End Function
 
+    ''' <summary>
+    ''' The folder list shows its rows, as in the standard layout: an earlier test may leave a panel
+    ''' open above it or its splitter low, and Mono's grid then fails to remove the current row
+    ''' (inside the code's Try).
+    ''' </summary>
+    Private Sub Standardansicht()
+        Ausführen(Sub()
+                      Reg.Schreiben("BuS", "mnuTsWahl", 0)
+                      Reg.Schreiben("BuS", "TsErw", True)
+                      Reg.Schreiben("BuS", "SD2", 120)
+                  End Sub)
+    End Sub
+
+    ''' <summary>A mouse click on the folder list's row.</summary>
+    Private Sub Klicken(f As BuS, Zeile As Integer)
+        Dim r = f.SVL.GetCellDisplayRectangle(0, Zeile, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0)
+        Auslösen(f.SVL, "MouseDown", e)
+        Auslösen(f.SVL, "MouseUp", e)
+    End Sub
+
     ''' <summary>Makes the cell of the first page current, opens the page menu and clicks the item.</summary>
     Private Sub Menü(f As BuS, Spalte As String, Punkt As ToolStripItem)
         f.SNL.CurrentCell = f.SNL.Rows(0).Cells(Spalte)
@@ -71,30 +92,27 @@ Public Class ListenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 4: an entry is removed after the question, folders that vanished are dropped, the
-    ''' standard list comes back, and opening the folder in Explorer shows the code's own error
-    ''' message (Explorer is Windows only).
+    ''' JOBS.md 4: an entry is removed after the question, a vanished folder clicked is removed after
+    ''' its question, folders that vanished are dropped, the standard list comes back, and opening
+    ''' the folder in Explorer shows the code's own error message (Explorer is Windows only).
     ''' </summary>
     <Fact>
     Public Sub Ordnerliste_pflegen()
         Dim Ordner = BibliothekAnlegen()
         Dim Weg = Path.Combine(Path.GetTempPath, "SelvoTra.Weg." & Guid.NewGuid.ToString("N")) & "\"
-        ' The folder list shows its rows, as in the standard layout: an earlier test may leave a panel
-        ' open above it or its splitter low, and Mono's grid then fails to remove the current row
-        ' (inside the code's Try).
-        Ausführen(Sub()
-                      Reg.Schreiben("BuS", "mnuTsWahl", 0)
-                      Reg.Schreiben("BuS", "TsErw", True)
-                      Reg.Schreiben("BuS", "SD2", 120)
-                  End Sub)
-        ' "Bibliothek|<Ordner>|Seite♪Weg|<Weg>|Seite♪Zweite|<Ordner>|Seite", Bibliothek selected.
-        Dim f = HauptfensterÖffnen(Ordner & "|Seite♪Weg|" & Weg & "|Seite♪Zweite|" & Ordner)
+        Standardansicht()
+        ' "Bibliothek|<Ordner>|Seite♪Weg|<Weg>|Seite♪Wegzwei|<Weg>|Seite♪Zweite|<Ordner>|Seite", Bibliothek selected.
+        Dim f = HauptfensterÖffnen(Ordner & "|Seite♪Weg|" & Weg & "|Seite♪Wegzwei|" & Weg & "|Seite♪Zweite|" & Ordner)
         Dim Namen = Function() f.SVL.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("SVL_Bezeichnung").Value))
         Meldungen.Clear()
         Ausführen(Sub()
                       f.mnuSVLlöschen.PerformClick()
                       Assert.StartsWith(Sp.Lv(4), Meldungen.Single)
+                      Assert.Equal({"Weg", "Wegzwei", "Zweite"}, Namen())
+                      Klicken(f, 1)
+                      Assert.StartsWith("Fehler: Falsches Verzeichnis!", Meldungen.Last)
                       Assert.Equal({"Weg", "Zweite"}, Namen())
+                      Assert.Equal("Weg|" & Weg & "|Seite♪Zweite|" & Ordner & "|Seite", Reg.Lesen("BuS", "VerzeichnisListe"))
                       f.mnuSVLNurAktuelle.PerformClick()
                       Assert.Equal({"Zweite"}, Namen())
                       Assert.Equal("Zweite|" & Ordner & "|Seite", Reg.Lesen("BuS", "VerzeichnisListe"))
@@ -121,7 +139,7 @@ Public Class ListenTest
 
     ''' <summary>
     ''' JOBS.md 5: a new page gets its file, renaming a page in the list moves all its files and a
-    ''' name in use is refused (Sp.Ln(14)), deleting a page removes its files.
+    ''' name in use is refused (Sp.Ln(14)), deleting a page removes its files after Yes, not after No.
     ''' </summary>
     <Fact>
     Public Sub Seite_anlegen_umbenennen_löschen()
@@ -129,7 +147,6 @@ Public Class ListenTest
         Dim f = HauptfensterÖffnen(Ordner)
         Meldungen.Clear()
         Ausführen(Sub()
-                      Directory.CreateDirectory(Reg.Lesen("Pfad", "Temp")) ' as the start does; renaming copies through it
                       f.mnuListeNeueSeiteErstellen.PerformClick()
                       Dim Neu = Sp.Ln(15) & "0"
                       Assert.True(File.Exists(Ordner & "AskPbl_" & Neu & "_.TXT"))
@@ -144,6 +161,12 @@ Public Class ListenTest
                       Assert.Equal("Neu", f.SNL.Rows(0).Cells("SNL_SP1").Value)
                       Assert.Empty(Directory.GetFiles(Ordner, "AskPbl_Seite_*"))
                       Assert.Equal(5, Directory.GetFiles(Ordner, "AskPbl_Neu_*").Length)
+                      ' No keeps the page, and the page list still answers a click.
+                      Antworten.Enqueue(DialogResult.No)
+                      f.mnuListeSeiteLöschen.PerformClick()
+                      f.SNL.CurrentCell = f.SNL.Rows(1).Cells("SNL_SP1")
+                      Assert.Equal(Neu, f.SVL.Rows(0).Cells("SVL_SNgewählt").Value)
+                      f.SNL.CurrentCell = f.SNL.Rows(0).Cells("SNL_SP1")
                       f.mnuListeSeiteLöschen.PerformClick()
                       Assert.Empty(Directory.GetFiles(Ordner, "AskPbl_Neu_*"))
                       Assert.Equal(Neu, f.SNL.Rows.Cast(Of DataGridViewRow).Single.Cells("SNL_SP1").Value)
@@ -219,20 +242,34 @@ Public Class ListenTest
                   End Sub)
     End Sub
     ''' <summary>
-    ''' JOBS.md 15: the toolbar's folder combo switches the folder, its pages and tiles. (The page combo
-    ''' cannot switch under Mono: selecting a grid cell there raises no SelectionChanged.)
+    ''' JOBS.md 4, 15: the window opens on the stored folder and page with that page's grid; the
+    ''' toolbar's folder and page combos switch back and forth, and so does a click on a folder row.
     ''' </summary>
     <Fact>
-    Public Sub Ordner_über_die_Werkzeugleiste()
-        Dim Zweiter = BibliothekAnlegen()
-        File.Move(Zweiter & "AskPbl_Seite_.TXT", Zweiter & "AskPbl_Blatt_.TXT")
+    Public Sub Ordner_und_Seite_wechseln()
+        Dim Erster = BibliothekAnlegen()
+        ' The second folder: the page "Blatt" of 2 x 2 tiles before the stored page "Seite" of 4 x 4.
+        Dim Zweiter = BibliothekAnlegen("False|False|False|4|4|False|0|False")
+        File.WriteAllLines(Zweiter & "AskPbl_Blatt_.TXT", "Blatt|01.01.2017|False|False|False|2|2|False|0|False".Split("|"c))
+        Standardansicht()
         ' A second folder record rides on the folder argument.
-        Dim f = HauptfensterÖffnen(BibliothekAnlegen() & "|Seite♪Zweite|" & Zweiter)
+        Dim f = HauptfensterÖffnen(Erster & "|Seite♪Zweite|" & Zweiter, Index:=1)
         Ausführen(Sub()
-                      f.mnuTsSVL.SelectedIndex = f.mnuTsSVL.Items.IndexOf("Zweite")
-                      Assert.Equal("Zweite", f.SVL.SelectedRows(0).Cells("SVL_Bezeichnung").Value)
-                      Assert.Equal({"Blatt"}, f.mnuTsSNL.Items.Cast(Of String))
+                      Assert.Equal("Zweite", f.SVL.SelectedRows.Cast(Of DataGridViewRow).Single.Cells("SVL_Bezeichnung").Value)
+                      Assert.Equal("Seite", f.SNL.SelectedCells.Cast(Of DataGridViewCell).Single.Value)
+                      Assert.Equal(Zweiter & "AskPbl_Seite_00003", f.PB4.Tag)
+                      f.mnuTsSNL.SelectedIndex = f.mnuTsSNL.Items.IndexOf("Blatt")
+                      Assert.Equal(Zweiter & "AskPbl_Blatt_00000", f.PB1.Tag)
+                      f.mnuTsSNL.SelectedIndex = f.mnuTsSNL.Items.IndexOf("Seite")
                       Assert.Equal(Zweiter & "AskPbl_Seite_00000", f.PB1.Tag)
+                      f.mnuTsSVL.SelectedIndex = f.mnuTsSVL.Items.IndexOf("Bibliothek")
+                      Assert.Equal(Erster & "AskPbl_Seite_00000", f.PB1.Tag)
+                      f.mnuTsSVL.SelectedIndex = f.mnuTsSVL.Items.IndexOf("Zweite")
+                      Assert.Equal({"Blatt", "Seite"}, f.mnuTsSNL.Items.Cast(Of String))
+                      Assert.Equal(Zweiter & "AskPbl_Seite_00000", f.PB1.Tag)
+                      Klicken(f, 0)
+                      Assert.Equal("Bibliothek", f.SVL.SelectedRows.Cast(Of DataGridViewRow).Single.Cells("SVL_Bezeichnung").Value)
+                      Assert.Equal(Erster & "AskPbl_Seite_00000", f.PB1.Tag)
                   End Sub)
     End Sub
 End Class

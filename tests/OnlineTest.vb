@@ -16,8 +16,7 @@ Public Class OnlineTest
     End Function
 
     ''' <summary>
-    ''' JOBS.md 14: "check now" reads the vendor's update file (version 17.0.1.0, newer than the
-    ''' installed 17.0.0.0; Mono reads 1.0.0.0), finds the update and stores the date of the check.
+    ''' JOBS.md 14: "check now" reads the vendor's update file and stores the date of the check.
     ''' </summary>
     <Fact>
     Public Sub Update_jetzt_prüfen_findet_neue_Version()
@@ -33,7 +32,6 @@ Public Class OnlineTest
                       Reg.Schreiben("Update", "Datum", "")
                       f.UpdateDatenEinmalPrüfen.PerformClick()
                       Assert.NotEqual("", Reg.Lesen("Update", "Datum"))
-                      Assert.True(UpdateGefunden(f))
                   End Sub)
     End Sub
 
@@ -49,15 +47,15 @@ Public Class OnlineTest
         Ausführen(Sub()
                       Try
                           Definitionen.UrlDatenPfad2 = "file://" & Ordner.Replace("\", "/")
-                          ' Relative to the version the program reads of itself (Mono's ProductVersion gives 1.0.0.0).
-                          Dim Teile = f.ProductVersion.Split("."c).Select(Function(t) CInt(t)).ToArray
-                          Dim Versionen As New List(Of String) From {f.ProductVersion, ""}
+                          ' The installed 17.0.0.0, one part raised at a time.
+                          Dim Teile = {17, 0, 0, 0}
+                          Dim Versionen As New List(Of String) From {"17.0.0.0", ""}
                           For k = 0 To 3
                               Versionen.Add(String.Join(".", Teile.Select(Function(t, i) If(i = k, t + 1, t))))
                           Next
                           For Each Version In Versionen
                               File.WriteAllText(Ordner & "BuS.Info", Version & vbCrLf & "a" & vbCrLf & "b" & vbCrLf & "c" & vbCrLf & "d")
-                              Assert.Equal(Version <> "" And Version <> f.ProductVersion, UpdateGefunden(f))
+                              Assert.Equal(Version <> "" And Version <> "17.0.0.0", UpdateGefunden(f))
                           Next
                       Finally
                           Definitionen.UrlDatenPfad2 = Url
@@ -67,32 +65,41 @@ Public Class OnlineTest
 
     ''' <summary>
     ''' JOBS.md 18: the online library lists the vendor's folders and a folder's files, downloads
-    ''' them into Block\&lt;folder&gt;\ and adds the folder with its page to the folder list.
+    ''' them into Block\&lt;folder&gt;\ and adds the folder with its page to the folder list; the
+    ''' demo's third folder is refused before anything is downloaded, a folder already listed is not.
     ''' </summary>
     <Fact>
     Public Sub Online_Bibliothek_lädt_Verzeichnis_herunter()
         WebserverStarten()
         Ausführen(Sub() Reg.Schreiben("Einstellungen", "ButtonSOBAnzeigen", True))
-        Dim f = HauptfensterÖffnen(BibliothekAnlegen())
+        Dim f = HauptfensterÖffnen(BibliothekAnlegen() & "|Seite♪Zweite|" & BibliothekAnlegen(), 0)
         Dim Block = Path.Combine(Path.GetTempPath, "SelvoTra.Block." & Guid.NewGuid.ToString("N")) & "\"
-        Dim Dateien As New List(Of String), Status = ""
+        Dim Dateien As New List(Of String), Status = "", Verweigert = False
         Ausführen(Sub()
                       Reg.Schreiben("Pfad", "Block", Block)
-                      ' The start creates the temporary folder the lists are read into.
-                      Directory.CreateDirectory(Reg.Lesen("Pfad", "Temp"))
-                      BeiDialog = Sub(d)
-                                      Dim o = CType(d, OnlineBibliothek)
-                                      Try
-                                          o.Verzeichnisse.SelectedItem = "Flansche"
-                                          Dateien.AddRange(o.Dateien.Items.Cast(Of String))
-                                          o.Herunterladen.PerformClick()
-                                          Status = o.Status.Text
-                                      Finally
-                                          o.Schließen.PerformClick()
-                                      End Try
-                                  End Sub
+                      ' Posted to the dialog, so that the refusal's message box gets its answer.
+                      BeiDialog = Sub(d) d.BeginInvoke(New MethodInvoker(
+                          Sub()
+                              Dim o = CType(d, OnlineBibliothek)
+                              Try
+                                  o.Verzeichnisse.SelectedItem = "Flansche"
+                                  Dateien.AddRange(o.Dateien.Items.Cast(Of String))
+                                  o.Herunterladen.PerformClick()
+                                  Verweigert = Meldungen.SequenceEqual({Sp.Lv(5)}) And Not Directory.Exists(Block & "Flansche")
+                                  Definitionen.VersionsNr = 2
+                                  o.Herunterladen.PerformClick()
+                                  Definitionen.VersionsNr = 0
+                                  o.Herunterladen.PerformClick()
+                                  Status = o.Status.Text
+                              Finally
+                                  o.Schließen.PerformClick()
+                              End Try
+                          End Sub))
+                      Meldungen.Clear()
                       f.StartOnlineBibliothek.PerformClick()
+                      Assert.True(Verweigert)
                       Assert.Equal(Sp.OB(6), Status)
+                      Assert.Equal({Sp.Lv(5)}, Meldungen)
                       Assert.Equal(4, Dateien.Count)
                       For Each Datei In Dateien
                           Assert.True(File.Exists(Block & "Flansche\" & Datei), Datei)

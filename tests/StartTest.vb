@@ -9,7 +9,7 @@ Public Class StartTest
     Public Sub Start_zeigt_abgelaufene_Demo_und_endet_selbst()
         Dim Heim = Path.Combine(Path.GetTempPath, "SelvoTra.Start." & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(Heim)
-        Dim Info As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SelvoTra.exe") & """") With {.UseShellExecute = False}
+        Dim Info As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BusManger16.exe") & """") With {.UseShellExecute = False}
         Info.EnvironmentVariables("HOME") = Heim
         Info.EnvironmentVariables("MONO_IOMAP") = "all"
         Dim Uhr = Stopwatch.StartNew

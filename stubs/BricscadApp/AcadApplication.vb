@@ -1,12 +1,13 @@
 ' Stand-in für die BricsCAD-COM-Automatisierungsbibliothek (BricscadApp, BricscadDb): ein schlichtes
 ' Ersatz-Programm ohne Geometrie und ohne Lisp-Interpreter. Es führt nur Buch über das, was das
 ' Programm aufruft: Zeichnungen, Bereiche mit ihren Objekten, Systemvariablen, BKS, Layer, Menügruppen,
-' die gesendeten Befehle und die Eingaben des Anwenders. Diese Datei: die Anwendung, ihre
-' Zeichnungsliste, die Menügruppen und GetObject für die laufende Anwendung.
+' die gesendeten Befehle und die Eingaben des Anwenders. Was nur Code nennt, den nichts aufruft
+' (CAD.AddWBlock, CAD.ZoomVorher, CAD.Regen), steht allein für den Build da und tut nichts. Diese
+' Datei: die Anwendung, ihre Zeichnungsliste, die Menügruppen und GetObject für die laufende Anwendung.
 '
 ' Für Tests (alles öffentlich):
 '   Dim App As New AcadApplication                  ' oder CreateObject("BricscadApp.AcadApplication.17.0");
-'                                                   ' die zuletzt erzeugte gilt als laufend, App.Quit() beendet sie
+'                                                   ' die zuletzt erzeugte gilt als laufend
 '   Dim Doc As AcadDocument = App.ActiveDocument    ' eine leere Zeichnung ist offen
 '   Doc.ModelSpace.Add(New AcadBlockReference("Teil", {New AcadLWPolyline(True, New AcadLine, New AcadLine) With {.Layer = "Teil_01"},
 '                                                      New AcadCircle With {.Layer = "Teil_02"}},
@@ -77,15 +78,12 @@ Namespace BricscadApp
             End Get
         End Property
 
-        ' Ohne Ansicht gibt es nichts zu zoomen oder neu zu zeichnen.
+        ' Nur für den Build (CAD.ZoomVorher).
         Public Sub ZoomPrevious()
         End Sub
 
+        ' Ohne Ansicht gibt es nichts neu zu zeichnen.
         Public Sub Update()
-        End Sub
-
-        Public Sub Quit()
-            If Laufend Is Me Then Laufend = Nothing
         End Sub
 
         Friend Sub BefehlBeendet(ByVal Name As String)
@@ -137,11 +135,6 @@ Namespace BricscadApp
             Aktiv = Doc
             Return Doc
         End Function
-
-        Friend Sub Schließen(ByVal Doc As AcadDocument)
-            Liste.Remove(Doc)
-            If Aktiv Is Doc Then Aktiv = If(Liste.Count > 0, Liste(Liste.Count - 1), Nothing)
-        End Sub
     End Class
 
     Public Class AcadMenuGroups

@@ -17,7 +17,6 @@ Namespace BricscadApp
 
     Public Enum AcRegenType
         acActiveViewport = 0
-        acAllViewports = 1
     End Enum
 
     Public Class AcadDocument
@@ -112,21 +111,12 @@ Namespace BricscadApp
             Variablen(Name) = Value
         End Sub
 
-        ' Ohne DWG-Format: die Datei hält die Objektnamen der Auswahl, einen je Zeile.
+        ' Nur für den Build: CAD.AddWBlock, das nichts aufruft, nennt es.
         Public Sub Wblock(ByVal FileName As String, ByVal SelectionSet As Object)
-            Dim Zeilen As New List(Of String)
-            For Each Element As AcadEntity In SelectionSet
-                Zeilen.Add(Element.ObjectName)
-            Next
-            IO.File.WriteAllLines(FileName, Zeilen)
         End Sub
 
-        ' Ohne Ansicht gibt es nichts neu zu zeichnen.
+        ' Nur für den Build (CAD.Regen).
         Public Sub Regen(ByVal WhichViewports As AcRegenType)
-        End Sub
-
-        Public Sub Close()
-            App.Documents.Schließen(Me)
         End Sub
 
         Public Sub SendCommand(ByVal Command As String)
@@ -211,12 +201,6 @@ Namespace BricscadDb
 
     Public Class AcadUCSs
         Private ReadOnly Liste As New List(Of AcadUCS)
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Liste.Count
-            End Get
-        End Property
 
         ' Ein unbekannter Name ist ein Fehler.
         Public Function Item(ByVal Index As String) As AcadUCS

@@ -56,10 +56,6 @@ Namespace BricscadDb
             End Get
         End Property
 
-        ' Ohne Geometrie gibt es nichts zu verschieben.
-        Public Sub Move(ByVal FromPoint As Object, ByVal ToPoint As Object)
-        End Sub
-
         ' Ohne Ansicht gibt es nichts neu zu zeichnen.
         Public Sub Update()
         End Sub
@@ -258,12 +254,6 @@ Namespace BricscadDb
 
     Public Class AcadHyperlinks
         Private ReadOnly Liste As New List(Of AcadHyperlink)
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return Liste.Count
-            End Get
-        End Property
 
         Public Function Item(ByVal Index As Integer) As AcadHyperlink
             Return Liste(Index)
