@@ -17,7 +17,7 @@ Partial Class BuS
         For ZA As Int16 = 0 To SVL.Rows.Count - 1
             If SelectedPath & "\" = SVL.Rows(ZA).Cells("SVL_Pfad").Value.ToString Then
                 ee = True
-                SVL.Rows(ZA).Selected = True
+                SVL.CurrentCell = SVL.Rows(ZA).Cells("SVL_Bezeichnung")
                 ' If the first list refresh fails, the page list and the preview grid are left as
                 ' they are.
                 If Not VN_ListeAK(False) Then Exit For

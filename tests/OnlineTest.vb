@@ -104,7 +104,9 @@ Public Class OnlineTest
                       For Each Datei In Dateien
                           Assert.True(File.Exists(Block & "Flansche\" & Datei), Datei)
                       Next
-                      Dim Zeile = f.SVL.Rows.Cast(Of DataGridViewRow).Single(Function(z) CStr(z.Cells("SVL_Pfad").Value) = Block & "Flansche\")
+                      ' The folder downloaded again is the one selected.
+                      Dim Zeile = f.SVL.SelectedRows.Cast(Of DataGridViewRow).Single
+                      Assert.Equal(Block & "Flansche\", Zeile.Cells("SVL_Pfad").Value)
                       Assert.Equal("Flansche", Zeile.Cells("SVL_Bezeichnung").Value)
                       Assert.Equal("Flansche", Zeile.Cells("SVL_SNgewählt").Value)
                   End Sub)
