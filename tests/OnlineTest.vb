@@ -47,15 +47,16 @@ Public Class OnlineTest
         Ausführen(Sub()
                       Try
                           Definitionen.UrlDatenPfad2 = "file://" & Ordner.Replace("\", "/")
-                          ' The installed 17.0.0.0, one part raised at a time.
-                          Dim Teile = {17, 0, 0, 0}
-                          Dim Versionen As New List(Of String) From {"17.0.0.0", ""}
+                          ' The installed version, one part raised at a time.
+                          Const Installiert = "17.0.0.0"
+                          Dim Teile = Installiert.Split("."c).Select(Function(t) CInt(t)).ToArray
+                          Dim Versionen As New List(Of String) From {Installiert, ""}
                           For k = 0 To 3
                               Versionen.Add(String.Join(".", Teile.Select(Function(t, i) If(i = k, t + 1, t))))
                           Next
                           For Each Version In Versionen
                               File.WriteAllText(Ordner & "BuS.Info", Version & vbCrLf & "a" & vbCrLf & "b" & vbCrLf & "c" & vbCrLf & "d")
-                              Assert.Equal(Version <> "" And Version <> "17.0.0.0", UpdateGefunden(f))
+                              Assert.Equal(Version <> "" And Version <> Installiert, UpdateGefunden(f))
                           Next
                       Finally
                           Definitionen.UrlDatenPfad2 = Url
