@@ -10,7 +10,7 @@ Partial Friend Class BuS
 	Private Function Umwandeln2Din3D(ByVal obj As Object, ByVal Außenkontur As Boolean) As Object
 		Dim PolyFullBilden As Object = Nothing
 
-		' Any failure is swallowed, so callers receive Nothing or a partly built result.
+		' Any failure is reported, and callers receive Nothing or a partly built result.
 		Try
 
 			'Layer splitten
@@ -33,9 +33,8 @@ Partial Friend Class BuS
                         If obj.Closed Then
 
                             Dim Linien As Object = obj.explode
-                            ' The source is deleted right after exploding; the exploded lines stay
-                            ' in the drawing until the region exists and are deleted afterwards.
-                            obj.delete()
+                            ' The exploded lines stay in the drawing until the region exists; then
+                            ' the source and the lines are deleted.
 
                             Dim ShpArr(Linien.Length - 1) As AcadObject
                             For i As Short = 0 To Linien.Length - 1
@@ -48,6 +47,7 @@ Partial Friend Class BuS
                             note(0).Update()
                             PolyFullBilden = note(0)
                             PolyFullBilden.Layer = Einfärben
+                            obj.delete()
 
                             For i As Short = 0 To Linien.Length - 1
                                 ShpArr(i).Delete()
@@ -72,6 +72,7 @@ Partial Friend Class BuS
                 End Select
             End If
 		Catch ex As Exception
+			FehlerMeldung("Umwandeln2Din3D")
 		End Try
 
 		Return PolyFullBilden

@@ -66,7 +66,10 @@ Partial Class BuS
                                    MsgBoxStyle.Exclamation + MsgBoxStyle.SystemModal + MsgBoxStyle.YesNo + MsgBoxStyle.MsgBoxSetForeground, Me.Text)
                     Case MsgBoxResult.Yes
                         'Verzeichnis aus der Liste entfernen
+                        ' As in mnuSVLlöschen_Click, SelectionChanged does nothing while the row goes.
+                        aktuall = False
                         SVL.Rows.Remove(SVL.SelectedRows.Item(0))
+                        aktuall = True
                         ' The list is persisted after the row is removed, so the missing folder
                         ' does not come back on the next reload.
                         VN_EinträgeSichern()
@@ -413,86 +416,91 @@ Partial Class BuS
         Dim File As String
         Dim Filename As String
         Dim i As Short
-        Dim Selektierun = SVL.Rows.Item(index:=SVL.SelectedRows.Item(0).Index).Cells("SVL_Pfad").Value.ToString
-        ' The file list is read once, before any rename. Both the duplicate check and the rename
-        ' loop work on this snapshot.
-        Dim StringcollectionDateien() As String = Directory.GetFiles(Selektierun, "*.*")
+        Dim AskTemp As String = Reg.Lesen("Pfad", "Temp") & "temp.ASK"
+        Try
+            Dim Selektierun = SVL.Rows.Item(index:=SVL.SelectedRows.Item(0).Index).Cells("SVL_Pfad").Value.ToString
+            ' The file list is read once, before any rename. Both the duplicate check and the rename
+            ' loop work on this snapshot.
+            Dim StringcollectionDateien() As String = Directory.GetFiles(Selektierun, "*.*")
 
-        'Gab es überhaupt eine Namensänderung?
-        SeitennamenNach = SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value
-        If SeitennamenVor <> SeitennamenNach Then
-            ' A cleared cell yields Nothing, and the old name is put back.
-            If SeitennamenNach Is Nothing Then
-                SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value = SeitennamenVor
-            Else
-                ' These characters are not allowed in Windows file names. "_" is replaced as well
-                ' because it delimits the page name inside file names, as the searches below rely
-                ' on. For example, "Seite_1?" becomes "Seite 1 ".
-                SeitennamenNach = SeitennamenNach.Replace("\", " ")
-                SeitennamenNach = SeitennamenNach.Replace("/", " ")
-                SeitennamenNach = SeitennamenNach.Replace(":", " ")
-                SeitennamenNach = SeitennamenNach.Replace("*", " ")
-                SeitennamenNach = SeitennamenNach.Replace("?", " ")
-                SeitennamenNach = SeitennamenNach.Replace("<", " ")
-                SeitennamenNach = SeitennamenNach.Replace(">", " ")
-                SeitennamenNach = SeitennamenNach.Replace("_", " ")
-                SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value = SeitennamenNach
+            'Gab es überhaupt eine Namensänderung?
+            SeitennamenNach = SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value.ToString
+            If SeitennamenVor <> SeitennamenNach Then
+                ' A cleared cell yields an empty name, the old name is put back and no file is
+                ' renamed.
+                If SeitennamenNach = "" Then
+                    SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value = SeitennamenVor
+                Else
+                    ' These characters are not allowed in Windows file names. "_" is replaced as well
+                    ' because it delimits the page name inside file names, as the searches below rely
+                    ' on. For example, "Seite_1?" becomes "Seite 1 ".
+                    SeitennamenNach = SeitennamenNach.Replace("\", " ")
+                    SeitennamenNach = SeitennamenNach.Replace("/", " ")
+                    SeitennamenNach = SeitennamenNach.Replace(":", " ")
+                    SeitennamenNach = SeitennamenNach.Replace("*", " ")
+                    SeitennamenNach = SeitennamenNach.Replace("?", " ")
+                    SeitennamenNach = SeitennamenNach.Replace("<", " ")
+                    SeitennamenNach = SeitennamenNach.Replace(">", " ")
+                    SeitennamenNach = SeitennamenNach.Replace("_", " ")
+                    SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value = SeitennamenNach
 
-                'Jetzt noch prüvieren ob es diesen Seitennamen schon gibt
-                'und wenn dann die Ursprungseinstellung wieder geben
-                For i = 0 To StringcollectionDateien.Length - 1
-                    ' Nach Dateinamen suchen
-                    If InStr(StringcollectionDateien(i).ToString, "_" & SeitennamenNach & "_") Then
-                        MsgBox(Sp.Ln(14), MsgBoxStyle.Information + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, Sp.BuS(0))
-                        'Ursprungszustand wiederherstellen
-                        SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value = SeitennamenVor
-                        aktuall = True
-                        mnuSNL.Enabled = True
-                        SLD.Enabled = True
+                    'Jetzt noch prüvieren ob es diesen Seitennamen schon gibt
+                    'und wenn dann die Ursprungseinstellung wieder geben
+                    For i = 0 To StringcollectionDateien.Length - 1
+                        ' Nach Dateinamen suchen
+                        If InStr(StringcollectionDateien(i).ToString, "_" & SeitennamenNach & "_") Then
+                            MsgBox(Sp.Ln(14), MsgBoxStyle.Information + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, Sp.BuS(0))
+                            'Ursprungszustand wiederherstellen
+                            SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value = SeitennamenVor
+                            aktuall = True
+                            mnuSNL.Enabled = True
+                            SLD.Enabled = True
 
-                        ' This early exit skips the common tail at 433, so flags and menus are
-                        ' restored just above.
-                        Exit Sub
-                    End If
-                Next
-
-                'Neue Seite festschreiben
-                SVL.Rows.Item(index:=SVL.SelectedRows.Item(0).Index).Cells("SVL_SNgewählt").Value = SNL.Rows.Item(index:=e.RowIndex).Cells("SNL_SP1").Value
-            End If
-            'Die zugehörigen Bilder auch ändern
-            Dim AskTemp As String = Reg.Lesen("Pfad", "Temp") & "temp.ASK"
-            For i = 0 To StringcollectionDateien.Length - 1
-                ' Nach Dateinamen suchen
-                If InStr(StringcollectionDateien(i).ToString.ToUpper, "_" & SeitennamenVor.ToUpper & "_") Then
-                    Filename = StringcollectionDateien(i)
-                    'Jetzt wird es kicklich, erst muss die zuumbennende Datei gesichert werden
-                    'dann löschen, dann die Temp-Datei auf den eigentlichen Namen kopieren, dann Temp löschen
-
-                    File = Selektierun + DateiKennung + SeitennamenNach + StringcollectionDateien(i).ToString.Substring(InStrRev(Filename, "_") - 1)
-                    ' The file is copied to temp.ASK, the original is deleted, and then temp.ASK
-                    ' is copied to the new name. Between 420 and 422, temp.ASK is the only copy of
-                    ' the file. If a step throws, the exception leaves this handler with aktuall
-                    ' still False.
-                    If IO.File.Exists(Filename) Then
-                        If IO.File.Exists(AskTemp) Then
-                            IO.File.Delete(AskTemp)
+                            ' This early exit skips the common tail at 433, so flags and menus are
+                            ' restored just above.
+                            Exit Sub
                         End If
-                        IO.File.Copy(Filename, AskTemp, True)
-                        If IO.File.Exists(Filename) Then
-                            IO.File.Delete(Filename)
+                    Next
+
+                    'Neue Seite festschreiben
+                    SVL.Rows.Item(index:=SVL.SelectedRows.Item(0).Index).Cells("SVL_SNgewählt").Value = SNL.Rows.Item(index:=e.RowIndex).Cells("SNL_SP1").Value
+                    'Die zugehörigen Bilder auch ändern
+                    For i = 0 To StringcollectionDateien.Length - 1
+                        ' Nach Dateinamen suchen
+                        If InStr(StringcollectionDateien(i).ToString.ToUpper, "_" & SeitennamenVor.ToUpper & "_") Then
+                            Filename = StringcollectionDateien(i)
+                            'Jetzt wird es kicklich, erst muss die zuumbennende Datei gesichert werden
+                            'dann löschen, dann die Temp-Datei auf den eigentlichen Namen kopieren, dann Temp löschen
+
+                            File = Selektierun + DateiKennung + SeitennamenNach + StringcollectionDateien(i).ToString.Substring(InStrRev(Filename, "_") - 1)
+                            ' The file is copied to temp.ASK, the original is deleted, and then temp.ASK
+                            ' is copied to the new name. Between these steps temp.ASK is the only copy of
+                            ' the file; if a step throws, the Catch below puts it back under its old name.
+                            If IO.File.Exists(Filename) Then
+                                If IO.File.Exists(AskTemp) Then
+                                    IO.File.Delete(AskTemp)
+                                End If
+                                IO.File.Copy(Filename, AskTemp, True)
+                                If IO.File.Exists(Filename) Then
+                                    IO.File.Delete(Filename)
+                                End If
+                                IO.File.Copy(AskTemp, File, True)
+                                If IO.File.Exists(AskTemp) Then
+                                    IO.File.Delete(AskTemp)
+                                End If
+                            End If
                         End If
-                        IO.File.Copy(AskTemp, File, True)
-                        If IO.File.Exists(AskTemp) Then
-                            IO.File.Delete(AskTemp)
-                        End If
-                    End If
+                    Next
+                    'Die Diaansicht aktuallisieren
+                    DIA_ListeAk()
                 End If
-            Next
-            'Die Diaansicht aktuallisieren
-            DIA_ListeAk()
-        End If
+            End If
+        Catch ex As Exception
+            If Filename <> "" AndAlso Not IO.File.Exists(Filename) AndAlso IO.File.Exists(AskTemp) Then IO.File.Move(AskTemp, Filename)
+            MsgBox(Err.Description)
+        End Try
 
-        ' Menu and SLD are re-enabled on the normal exit as well.
+        ' Menu and SLD are re-enabled on the normal exit and after an error as well.
         aktuall = True
         mnuSNL.Enabled = True
         SLD.Enabled = True

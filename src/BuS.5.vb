@@ -108,7 +108,7 @@ Partial Friend Class BuS
 
         If NeueSeite = True Then
             ' Handlers that check aktuall skip their registry writes while the lists are rebuilt.
-            ' It is set back to True only on the path that creates a page.
+            ' It is set back to True also when the folder is missing and no page is created.
             aktuall = False
 
             snlPfad = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_Pfad").Value.ToString
@@ -196,8 +196,8 @@ Partial Friend Class BuS
 
                 ' DIA_ListeAk runs only when SN_ListeAK returns True.
                 If SN_ListeAK() = True Then DIA_ListeAk()
-                aktuall = True
             End If
+            aktuall = True
         End If
 
     End Sub
@@ -210,7 +210,6 @@ Partial Friend Class BuS
 
         ' Any answer other than No continues to the deletion.
         If MsgBox(Sp.Ln(16) & ControlChars.CrLf & ControlChars.CrLf & VB.Chr(9) & "(" & SnlName & ")", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, Sp.BuS(0)) = vbNo Then Exit Sub
-        aktuall = False
 
         '--------------------------------------------------------------------------------------------------------------------------------------
         '               SEITEN DATEIEN LÖSCHEN
@@ -228,6 +227,7 @@ Partial Friend Class BuS
             My.Computer.FileSystem.DeleteFile(SmlDateien.GetValue(i), FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.ThrowException)
         Next i
 
+        aktuall = False
         Dim objectRow = SNL.Rows(SNL.SelectedCells(0).RowIndex)
         SNL.Rows.Remove(objectRow)
 

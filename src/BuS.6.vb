@@ -140,21 +140,21 @@ Partial Class BuS
                             & "Die vorhandene Version wird nicht überschrieben." & TrennzeichenSatz
                         inter(0) = True
 
-                    ElseIf CInt(installV(1)) < CInt(updateV(1)) Then
+                    ElseIf CInt(installV(0)) = CInt(updateV(0)) AndAlso CInt(installV(1)) < CInt(updateV(1)) Then
                         ' B = neue Nebeversion (kleine Änderungen)
                         text = text & Leerschritte _
                             & "Es gibt eine neue Nebenversion des Produktes." & TrennzeichenSatz & Leerschritte _
                             & "Wir enpfehlen Ihnen sehr dringend das Update durch zuführen." & TrennzeichenSatz
                         inter(0) = True
 
-                    ElseIf CInt(installV(2)) < CInt(updateV(2)) Then
+                    ElseIf CInt(installV(0)) = CInt(updateV(0)) AndAlso CInt(installV(1)) = CInt(updateV(1)) AndAlso CInt(installV(2)) < CInt(updateV(2)) Then
                         ' C = neur Build   (LSHG, Holzbox Update, 3D, Gravurscabllone)
                         text = text & Leerschritte _
                             & "Es gibt eine neuer Build des Produktes." & TrennzeichenSatz & Leerschritte _
                             & "Wir enpfehlen Ihnen dringend das Update durch zuführen." & TrennzeichenSatz
                         inter(0) = True
 
-                    ElseIf CInt(installV(3)) < CInt(updateV(3)) Then
+                    ElseIf CInt(installV(0)) = CInt(updateV(0)) AndAlso CInt(installV(1)) = CInt(updateV(1)) AndAlso CInt(installV(2)) = CInt(updateV(2)) AndAlso CInt(installV(3)) < CInt(updateV(3)) Then
                         ' D = neue Revision   (bug's)
                         text = text & Leerschritte _
                             & "Es gibt eine Revison des Produktes." & TrennzeichenSatz & Leerschritte _
@@ -399,7 +399,6 @@ Partial Class BuS
                 MsgBox(Sp.Ts(12),
                        MsgBoxStyle.ApplicationModal +
                        MsgBoxStyle.Critical +
-                       MsgBoxStyle.Question +
                        MsgBoxStyle.SystemModal +
                        MsgBoxStyle.MsgBoxSetForeground,
                        Sp.BuS(0))

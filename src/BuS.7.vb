@@ -328,6 +328,8 @@ Partial Class BuS
                     Dim fBName As String = AckzW & AckNR.ToString.PadLeft(5, "0"c)
                     pBox = SLD.GetControlFromPosition(X, Y)
                     pBox.Tag = fBName
+                    ' The picture replaced below is released, with its file.
+                    Dim AltesBild As Image = pBox.Image
 
                     editWFM = System.IO.File.Exists(fBName & DateiNamen(0))
                     editDWG = System.IO.File.Exists(fBName & DateiNamen(1))
@@ -355,6 +357,7 @@ Partial Class BuS
                     Else
                         pBox.Image = Image.FromFile((Reg.Lesen("Pfad", "App") & "Error.wmf").Replace("\", "/"))
                     End If
+                    If AltesBild IsNot Nothing Then AltesBild.Dispose()
                 End If
                 '-----------------------öffnen_Inhalt_rein
                 AckNR += 1

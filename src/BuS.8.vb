@@ -17,6 +17,7 @@ Partial Friend Class BuS
         Dim iier2 As Boolean
         Dim LG As Double
         Dim Pfad As String
+        Dim ATTREQ As Object = Nothing
 
         ' With no selected cell this throws before the Try, so the error is not caught in this
         ' method.
@@ -44,7 +45,7 @@ Partial Friend Class BuS
                 End If
 
                 CAD.BksSichernWsetzen()
-                Dim ATTREQ As Object = CAD.ParameterGet("ATTREQ")
+                ATTREQ = CAD.ParameterGet("ATTREQ")
 
                 ' With ATTREQ at 0 the insert does not prompt for attribute values; the saved
                 ' value is set back further down.
@@ -125,6 +126,9 @@ Partial Friend Class BuS
                             Else
 
                                 MsgBox(Sp.CAD(38), MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground + MsgBoxStyle.Critical, Sp.BuS(0))
+                                CAD.ParameterSet("ATTREQ", ATTREQ)
+                                CAD.BksSetzen()
+                                CAD.StatusAnzeige("")
                                 Me.Visible = True
                                 AppActivate(Me.Text)
                                 Exit Sub
@@ -133,10 +137,13 @@ Partial Friend Class BuS
 
                         Case Else
                             MsgBox(Sp.Fe(6), MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground + MsgBoxStyle.Information, Sp.BuS(0))
+                            CAD.ParameterSet("ATTREQ", ATTREQ)
+                            CAD.BksSetzen()
+                            CAD.StatusAnzeige("")
                             Me.Visible = True
                             AppActivate(Me.Text)
                             ' Other versions cannot use the .ASK file; leaving the Try skips the
-                            ' insert and all later steps.
+                            ' insert and all later steps, with ATTREQ, UCS and status line set back.
                             Exit Try
 
                     End Select
@@ -372,7 +379,7 @@ Partial Friend Class BuS
 
         Catch ex3 As Exception
 
-            ' This error number gets no message, but the UCS and status line are still reset.
+            ' This error number gets no message, but ATTREQ, the UCS and status line are still reset.
             If Err.Number <> -2145386408 Then
 
                 FehlerMeldung(Sp.BuS(0) & " #1")
@@ -380,6 +387,8 @@ Partial Friend Class BuS
             End If
 
             Try
+
+                If ATTREQ IsNot Nothing Then CAD.ParameterSet("ATTREQ", ATTREQ)
 
                 CAD.BksSetzen()
 

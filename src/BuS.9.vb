@@ -46,7 +46,7 @@ Partial Class BuS
                         SVL.CurrentCell = SVL.Rows(SVL_index).Cells("SVL_Bezeichnung")
                     Else
                         SVL.CurrentCell = SVL.Rows(SVL.Rows.Count - 1).Cells("SVL_Bezeichnung")
-                        Reg.Schreiben(Key, "VerzeichnisListeIndex", SVL_index)
+                        Reg.Schreiben(Key, "VerzeichnisListeIndex", SVL.Rows.Count - 1)
                     End If
                     '=======================================================================
                     If Reg.Lesen(Key, "SVL_Sort") = "Descending" Then                               's.S
@@ -108,7 +108,7 @@ Partial Class BuS
             ' stays empty.
             Dim SVL_Pfad1 As String = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_Pfad").Value
             If SVL_Pfad1 = "" Then
-                Dim PfadzuSVL_Gewählt = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_Pfad").Value.ToString
+                Dim PfadzuSVL_Gewählt = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_Bezeichnung").Value.ToString
                 Dim x = MsgBox(Sp.Fe(7) & vbCr & vbCr & "( " & SVL_Pfad1 & " )" & vbCr & vbCr & Sp.Ln(21) & vbCr & vbLf & vbCr & vbLf & vbTab & "(" & PfadzuSVL_Gewählt & ")", vbQuestion + vbYesNo + vbSystemModal + vbMsgBoxSetForeground, Sp.BuS(0)) '? aus Verzeichnisliste löschen
 
                 If x = vbYes Then
@@ -208,8 +208,7 @@ Partial Class BuS
     End Sub
     Private Sub InfoTextSichern()
         Try
-            ' On a failed write the exception is swallowed before the flag is reset, so the next
-            ' call asks again.
+            ' A failed write is reported before the flag is reset, so the next call asks again.
             If InfoTextGeändert Then                                                                'Sicherheitsabfrage
                 If MsgBox(Sp.Te(8), vbQuestion + vbYesNo + vbSystemModal + vbMsgBoxSetForeground, Nothing) = vbYes Then
                     Dim TeileInfo As String = DiaSelectObj.Tag.ToString & ".INFO"
@@ -224,7 +223,7 @@ Partial Class BuS
                 InfoTextGeändert = False
             End If
         Catch ex As Exception
-
+            MsgBox(Err.Description)
         End Try
     End Sub
     Private Sub InfoTextLesen()            'Teileinfo übertragen
@@ -395,11 +394,14 @@ Partial Class BuS
     End Sub
     Private Sub mnuTsFixAk()
         If CBool(Reg.Lesen(Key, "TsFix")) = True Then
-            Me.FormBorderStyle = FormBorderStyle.None
-            ' Without a border the window grows by 16 in width and 36 in height in normal state.
-            If Me.WindowState = FormWindowState.Normal Then
-                Me.Width += 16
-                Me.Height += 16 + 20
+            ' Without a border the window grows by 16 in width and 36 in height in normal state,
+            ' only when the style actually changes.
+            If Me.FormBorderStyle <> FormBorderStyle.None Then
+                Me.FormBorderStyle = FormBorderStyle.None
+                If Me.WindowState = FormWindowState.Normal Then
+                    Me.Width += 16
+                    Me.Height += 16 + 20
+                End If
             End If
             If Me.WindowState = FormWindowState.Maximized Then
                 ' Restoring and maximizing again makes the maximized bounds apply to the new

@@ -289,13 +289,13 @@ Friend Class CAD
 
 	Public Shared Function Layer0Setzen() As Boolean
 		Try
-			' Layer 0 becomes current first, so the With block unlocks, shows and thaws layer 0.
-			BCadObj.ActiveDocument.SetVariable("clayer", "0")
-			With BCadObj.ActiveDocument.ActiveLayer
+			' Layer 0 is unlocked, shown and thawed first, since a frozen layer cannot become current.
+			With BCadObj.ActiveDocument.Layers.Item("0")
 				.Lock = False
 				.LayerOn = True
 				.Freeze = False
 			End With
+			BCadObj.ActiveDocument.SetVariable("clayer", "0")
 			Return True
 		Catch ex As Exception
 			Layer0Setzen = False

@@ -44,7 +44,8 @@ Public Class BilderTest
 
     ''' <summary>
     ''' JOBS.md 6: a .WMF without .DWG or .ASK shows the program's ErrorDWG picture, a .DWG without
-    ''' .WMF its ErrorWMF picture (both read from Pfad\App; here told apart by their widths).
+    ''' .WMF its ErrorWMF picture (both read from Pfad\App; here told apart by their widths); a
+    ''' rebuilt page releases the pictures it replaces.
     ''' </summary>
     <Fact>
     Public Sub Unvollständige_Kacheln_zeigen_Fehlerbilder()
@@ -58,8 +59,10 @@ Public Class BilderTest
         Dim f = HauptfensterÖffnen(Ordner)
         Ausführen(Sub()
                       Reg.Schreiben("Pfad", "App", App)
+                      Dim Alt = f.PB1.Image
                       ' The folder already listed: the page is shown again.
                       f.SeitenVerzeichnisHinzu(Ordner.TrimEnd("\"c))
+                      Assert.Throws(Of ArgumentException)(Function() Alt.Width)
                       Assert.Equal(500, f.PB9.Image.Width)
                       Assert.Equal(250, f.PB10.Image.Width)
                       Assert.Equal(1000, f.PB1.Image.Width)

@@ -69,8 +69,9 @@ Public Class CadTest
 
     ''' <summary>
     ''' JOBS.md 8: inserting a tile sends _insert with its path, the scale and the page's angle with
-    ''' ATTREQ 0 and INSUNITS from the setting, restores ATTREQ, and with the page's 3D option turns
-    ''' the inserted block into one solid of height LG, the inner piece cut out, with the part number.
+    ''' ATTREQ 0 and INSUNITS from the setting, restores ATTREQ, makes a frozen layer 0 current, and
+    ''' with the page's 3D option turns the inserted block into one solid of height LG, the inner piece
+    ''' cut out, with the part number; an outer contour that makes no region is reported.
     ''' </summary>
     <Fact>
     Public Sub Einfügen_macht_Körper_mit_Teilenummer()
@@ -78,10 +79,13 @@ Public Class CadTest
         File.WriteAllText(Ordner & "AskPbl_Seite_00000.INFO", "Flansch|4711|DN50")
         Dim Doc = App.ActiveDocument
         Doc.ModelSpace.Add(New AcadBlockReference("Teil", {New AcadLWPolyline(True, New AcadLine, New AcadLine) With {.Layer = "Teil_01"}, New AcadCircle With {.Layer = "Teil_02"}}))
+        Doc.Layers.Item("0").Freeze = True
+        Doc.SetVariable("CLAYER", "Teil")
         Dim Attreq As Object = Nothing
         AddHandler App.EndLisp, Sub() Attreq = Doc.GetVariable("ATTREQ")
         Ausführen(Sub()
                       Reg.Schreiben("CAD", "InsUnits", 0)
+                      Reg.Schreiben("Einstellungen", "Layer0", True)
                       f.ScaleW.Value = 2.5D
                       f.LG_Wert.Value = 30
                       Auslösen(f.PB1, "Click", EventArgs.Empty)
@@ -97,11 +101,17 @@ Public Class CadTest
         Assert.Equal(30.0, Körper.Height)
         Assert.Equal("Teil_02", Körper.Abgezogen.Single.Profile.Kurven.Single.Layer)
         Assert.Equal(New Object() {"ASK_PM_TEILE_NR", "4711", "DN50", 30.0, 0.0, 0.0}, CType(Körper.XDataValue, Object()))
+        Assert.Equal("0", Doc.GetVariable("CLAYER"))
+        Assert.False(Doc.Layers.Item("0").Freeze)
+        Doc.ModelSpace.Add(New AcadBlockReference("Leer", {New AcadLWPolyline(True) With {.Layer = "Teil_01"}}))
+        Ausführen(Sub() f.mnuDiaEinfügen.PerformClick())
+        Assert.Contains(Meldungen, Function(m) m.Contains("Umwandeln2Din3D"))
     End Sub
 
     ''' <summary>
     ''' JOBS.md 8: a full version turns a tile with only .ASK into a temporary .DWG (version bytes
-    ''' from byte 9, last byte from byte 3), inserts and deletes it; byte 10 of 18 or more is refused.
+    ''' from byte 9, last byte from byte 3), inserts and deletes it; byte 10 of 18 or more is refused, a
+    ''' missing .ASK reported, and both leave ATTREQ and the status line as they were.
     ''' </summary>
     <Fact>
     Public Sub ASK_Feld_wird_umgewandelt_oder_abgelehnt()
@@ -126,6 +136,13 @@ Public Class CadTest
         Assert.Contains(Sp.CAD(38), Meldungen)
         Assert.Equal(Gesendet, App.ActiveDocument.Verlauf.Count)
         Assert.True(File.Exists(Ask))
+        Dim Doc = App.ActiveDocument
+        Assert.Equal(1, CInt(Doc.GetVariable("ATTREQ")))
+        Assert.Equal("", Doc.GetVariable("MODEMACRO"))
+        File.Delete(Ask)
+        Ausführen(Sub() f.mnuTsOK.PerformClick())
+        Assert.Contains(Meldungen, Function(m) m.Contains(Sp.BuS(0) & " #1"))
+        Assert.Equal(1, CInt(Doc.GetVariable("ATTREQ")))
     End Sub
 
     ''' <summary>
@@ -141,6 +158,8 @@ Public Class CadTest
                       Auslösen(f.PB2, "Click", EventArgs.Empty)
                       f.mnuTsOK.PerformClick()
                       Assert.Contains(Sp.Fe(6), Meldungen)
+                      Assert.Equal(1, CInt(App.ActiveDocument.GetVariable("ATTREQ")))
+                      Assert.Equal("", App.ActiveDocument.GetVariable("MODEMACRO"))
                       Assert.Throws(Of ArgumentOutOfRangeException)(Function() Teil.Hyperlinks.Item(0))
                       Auslösen(f.PB1, "Click", EventArgs.Empty)
                       f.mnuTsOK.PerformClick()

@@ -138,8 +138,9 @@ Public Class ListenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 5: a new page gets its file, renaming a page in the list moves all its files and a
-    ''' name in use is refused (Sp.Ln(14)), deleting a page removes its files after Yes, not after No.
+    ''' JOBS.md 5: a new page gets its file, renaming a page in the list moves all its files, a name
+    ''' in use is refused (Sp.Ln(14)) and a cleared one put back, deleting a page removes its files
+    ''' after Yes, not after No; a rename that fails keeps the file and the lists working.
     ''' </summary>
     <Fact>
     Public Sub Seite_anlegen_umbenennen_löschen()
@@ -151,7 +152,7 @@ Public Class ListenTest
                       Dim Neu = Sp.Ln(15) & "0"
                       Assert.True(File.Exists(Ordner & "AskPbl_" & Neu & "_.TXT"))
                       Assert.Equal(2, f.SNL.Rows.Count)
-                      For Each Name In {"Neu", Neu}
+                      For Each Name In {"Neu", Neu, ""}
                           f.SNL.CurrentCell = f.SNL.Rows(0).Cells("SNL_SP1") ' "Seite", then "Neu"
                           f.mnuListeUmbenennen.PerformClick()
                           f.SNL.EditingControl.Text = Name
@@ -172,6 +173,15 @@ Public Class ListenTest
                       Assert.Equal(Neu, f.SNL.Rows.Cast(Of DataGridViewRow).Single.Cells("SNL_SP1").Value)
                       Assert.Equal(Neu, f.SVL.Rows(0).Cells("SVL_SNgewählt").Value)
                       Assert.Equal("Bibliothek", f.SVL.Rows(0).Cells("SVL_Bezeichnung").Value)
+                      ' A name too long for a file name fails at the page's file.
+                      Dim Zahl = Meldungen.Count
+                      f.mnuListeUmbenennen.PerformClick()
+                      f.SNL.EditingControl.Text = New String("x"c, 300)
+                      f.SNL.EndEdit()
+                      Assert.Equal(Zahl + 1, Meldungen.Count)
+                      Assert.True(File.Exists(Ordner & "AskPbl_" & Neu & "_.TXT"))
+                      f.LG_Wert.Value = 7
+                      Assert.Equal(7, CInt(Reg.Lesen("BuS", "LG")))
                   End Sub)
     End Sub
 

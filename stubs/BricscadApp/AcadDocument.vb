@@ -27,7 +27,7 @@ Namespace BricscadApp
         Private ReadOnly mUCSs As New AcadUCSs
         Private mActiveUCS As AcadUCS
         Private ReadOnly Variablen As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
-        Private ReadOnly Ebenen As New Dictionary(Of String, AcadLayer)(StringComparer.OrdinalIgnoreCase)
+        Private ReadOnly mLayers As New AcadLayers
         ' Die Befehle, die geladene Lisp-Dateien mit (defun C:Name …) festgelegt haben.
         Private ReadOnly LispBefehle As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
 
@@ -90,12 +90,9 @@ Namespace BricscadApp
             End Set
         End Property
 
-        ' Der Layer, den CLAYER nennt.
-        Public ReadOnly Property ActiveLayer As AcadLayer
+        Public ReadOnly Property Layers As AcadLayers
             Get
-                Dim Name As String = CStr(Variablen("CLAYER"))
-                If Not Ebenen.ContainsKey(Name) Then Ebenen(Name) = New AcadLayer(Name)
-                Return Ebenen(Name)
+                Return mLayers
             End Get
         End Property
 
@@ -108,6 +105,8 @@ Namespace BricscadApp
 
         Public Sub SetVariable(ByVal Name As String, ByVal Value As Object)
             If Not Variablen.ContainsKey(Name) Then Throw New ArgumentException("Unbekannte Systemvariable: " & Name)
+            ' Wie im Host wird ein gefrorener Layer nicht aktuell.
+            If Name.Equals("CLAYER", StringComparison.OrdinalIgnoreCase) AndAlso mLayers.Item(CStr(Value)).Freeze Then Throw New ArgumentException("Gefrorener Layer: " & CStr(Value))
             Variablen(Name) = Value
         End Sub
 
@@ -230,6 +229,16 @@ Namespace BricscadDb
         Friend Sub New(ByVal Name As String)
             Me.Name = Name
         End Sub
+    End Class
+
+    ' Item legt einen noch unbekannten Layer an.
+    Public Class AcadLayers
+        Private ReadOnly Ebenen As New Dictionary(Of String, AcadLayer)(StringComparer.OrdinalIgnoreCase)
+
+        Public Function Item(ByVal Index As String) As AcadLayer
+            If Not Ebenen.ContainsKey(Index) Then Ebenen(Index) = New AcadLayer(Index)
+            Return Ebenen(Index)
+        End Function
     End Class
 
     Public Class AcadLayer
