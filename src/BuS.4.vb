@@ -47,15 +47,13 @@ Partial Class BuS
             If Directory.Exists(selektiertesVerzeichnis) Then
                 ' Info text is saved before the lists reload, while the old page is still current.
                 InfoTextSichern()
-                If SVL.SelectedRows.Count > 0 Then
-                    'Verzeichnisliste aktueller Seitenpfad sichern
-                    Reg.Schreiben(Key, "VerzeichnisListeIndex", SVL.SelectedRows.Item(0).Index)
-                    'Die Verzeichnisliste und die Seitenliste aktuallisieren
-                    If VN_ListeAK(False) Then
-                        If SN_ListeAK() Then
-                            'Die Diaansicht aktuallisieren
-                            DIA_ListeAk()
-                        End If
+                'Verzeichnisliste aktueller Seitenpfad sichern
+                Reg.Schreiben(Key, "VerzeichnisListeIndex", SVL.SelectedRows.Item(0).Index)
+                'Die Verzeichnisliste und die Seitenliste aktuallisieren
+                If VN_ListeAK(False) Then
+                    If SN_ListeAK() Then
+                        'Die Diaansicht aktuallisieren
+                        DIA_ListeAk()
                     End If
                 End If
             Else
