@@ -1,4 +1,3 @@
-Imports Basics
 Imports BricscadApp
 Imports BricscadDb
 Imports System.Math
