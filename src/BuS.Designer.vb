@@ -232,7 +232,7 @@ Partial Class BuS
         Me.mnuSVLNurAktuelle = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuSVLts2 = New System.Windows.Forms.ToolStripSeparator
         Me.mnuDiaS1 = New System.Windows.Forms.ToolStripSeparator
-        Me.nmuDiaHilfe = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuDiaHilfe = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuSVLts3 = New System.Windows.Forms.ToolStripSeparator
         Me.mnuSVLhilfe = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuListeSeiteHilfe = New System.Windows.Forms.ToolStripMenuItem
@@ -2101,7 +2101,7 @@ Partial Class BuS
         'mnuDia
         '
         Me.mnuDia.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
-        Me.mnuDia.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuDiaEinfügen, Me.mnuDiaÖffnen, Me.mnuDiaErstellen, Me.mnuDiaLöschen, Me.mnuDiaS0, Me.mnuDiaZoom, Me.mnuDiaS1, Me.nmuDiaHilfe})
+        Me.mnuDia.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuDiaEinfügen, Me.mnuDiaÖffnen, Me.mnuDiaErstellen, Me.mnuDiaLöschen, Me.mnuDiaS0, Me.mnuDiaZoom, Me.mnuDiaS1, Me.mnuDiaHilfe})
         Me.mnuDia.Name = "mnuDia"
         Me.mnuDia.ShowItemToolTips = False
         Me.mnuDia.Size = New System.Drawing.Size(122, 148)
@@ -2151,12 +2151,12 @@ Partial Class BuS
         Me.mnuDiaS1.Name = "mnuDiaS1"
         Me.mnuDiaS1.Size = New System.Drawing.Size(118, 6)
         '
-        'nmuDiaHilfe
+        'mnuDiaHilfe
         '
-        Me.nmuDiaHilfe.Image = My.Resources.Resources.mnuTsHil
-        Me.nmuDiaHilfe.Name = "nmuDiaHilfe"
-        Me.nmuDiaHilfe.Size = New System.Drawing.Size(121, 22)
-        Me.nmuDiaHilfe.Text = "Hilfe"
+        Me.mnuDiaHilfe.Image = My.Resources.Resources.mnuTsHil
+        Me.mnuDiaHilfe.Name = "mnuDiaHilfe"
+        Me.mnuDiaHilfe.Size = New System.Drawing.Size(121, 22)
+        Me.mnuDiaHilfe.Text = "Hilfe"
         '
         'ToolTip1
         '
@@ -3724,7 +3724,7 @@ Partial Class BuS
     Friend WithEvents mnuSVLNurAktuelle As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuSVLts2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuDiaS1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents nmuDiaHilfe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDiaHilfe As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuSVLts3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuSVLhilfe As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuListeSeiteHilfe As System.Windows.Forms.ToolStripMenuItem

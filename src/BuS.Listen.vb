@@ -20,7 +20,7 @@ Partial Class BuS
         DIA_ListeAk()
     End Sub
 
-    Private Sub Hilfe_Click(sender As Object, e As EventArgs) Handles nmuDiaHilfe.Click
+    Private Sub Hilfe_Click(sender As Object, e As EventArgs) Handles mnuDiaHilfe.Click
         Dim datei = "bildliste.html"
         Call HilfeDateiStart(datei)
     End Sub
@@ -646,7 +646,7 @@ Partial Class BuS
                 If aktuelleCell.Value <> NeueTagBez Then
                     aktuelleCell.Value = NeueTagBez
                     SNL.SelectedCells(0).Value = NeueTagBez
-                    Call SNLsichen(CShort(aktuelleCell.RowIndex))
+                    Call SNLSichern(CShort(aktuelleCell.RowIndex))
                     'Die Diaansicht aktuallisieren
                     DIA_ListeAk()
                 End If
@@ -675,7 +675,7 @@ Partial Class BuS
                 If aktuelleCell.Value <> NeueTagBez Then
                     aktuelleCell.Value = NeueTagBez
                     SNL.SelectedCells(0).Value = NeueTagBez
-                    Call SNLsichen(CShort(aktuelleCell.RowIndex))
+                    Call SNLSichern(CShort(aktuelleCell.RowIndex))
                 End If
         End Select
 

@@ -6,14 +6,14 @@ Partial Class BuS
     ''' Bezeichnung|Pfad|SNgewählt, e.g. "A|C:\X|12♪B|\\srv\Y|3". aktuall is kept false while the
     ''' lists are rebuilt and restored at the end, also after an exception.
     ''' </summary>
-    Private Function VN_ListeAK(vonRegEinlesn As Boolean) As Boolean      'Verzeichnisliste Aktualisieren
+    Private Function VN_ListeAK(vonRegEinlesen As Boolean) As Boolean      'Verzeichnisliste Aktualisieren
         Dim SpeakerKurzaktiv As Boolean = aktuall                           'wird am Ende zurückgesetzt
         Dim SVL_index As Int16 = 0
 
         aktuall = False
 
         Try
-            If vonRegEinlesn Then                                       'das Zielverzeichnis von einem regkey einlesen
+            If vonRegEinlesen Then                                       'das Zielverzeichnis von einem regkey einlesen
 
                 SVL.Rows.Clear()                                        'Zweig Löschen
 

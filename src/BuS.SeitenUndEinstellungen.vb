@@ -43,10 +43,10 @@ Partial Friend Class BuS
         End Select
 
         ' Saves the changed row to its page file right away.
-        SNLsichen(IndexR)
+        SNLSichern(IndexR)
     End Sub
 
-    Private Sub SNLsichen(ByVal index As Short)
+    Private Sub SNLSichern(ByVal index As Short)
         Dim pfaddatei As String
         Dim SnlPfad As String
         Dim snlnummer As String
@@ -167,7 +167,7 @@ Partial Friend Class BuS
 
 
                 ' Only seven lines are written here. Lines for SNL_SP7 to SNL_SP9 appear once
-                ' SNLsichen saves the page. The Boolean False values are stored as the text
+                ' SNLSichern saves the page. The Boolean False values are stored as the text
                 ' "False".
                 Dim ZSNLDaten(6) As String
 
@@ -214,17 +214,17 @@ Partial Friend Class BuS
         '--------------------------------------------------------------------------------------------------------------------------------------
         '               SEITEN DATEIEN LÖSCHEN
         '--------------------------------------------------------------------------------------------------------------------------------------
-        Dim SmlDateien As Array
+        Dim SnlDateien As Array
         Dim i As Short
 
         ' For a page named S1 this matches DateiKennung & "S1_.TXT" and any DateiKennung & "S1_" &
         ' more, but not DateiKennung & "S10_.TXT".
-        SmlDateien = System.IO.Directory.GetFiles(SnlPfad, DateiKennung & SnlName & "_*.*")
+        SnlDateien = System.IO.Directory.GetFiles(SnlPfad, DateiKennung & SnlName & "_*.*")
 
-        For i = 0 To CShort(SmlDateien.Length - 1)
+        For i = 0 To CShort(SnlDateien.Length - 1)
             ' Files go to the recycle bin. If the user cancels, an exception leaves the handler
             ' before the row is removed, and files already sent stay deleted.
-            My.Computer.FileSystem.DeleteFile(SmlDateien.GetValue(i), FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.ThrowException)
+            My.Computer.FileSystem.DeleteFile(SnlDateien.GetValue(i), FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.ThrowException)
         Next i
 
         aktuall = False
@@ -314,7 +314,7 @@ Partial Friend Class BuS
         If aktuall = True Then Reg.Schreiben(Key, "LG", LG_Wert.Value)
     End Sub
 
-    Private Sub D1M_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LG_Messen.Click
+    Private Sub LG_Messen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LG_Messen.Click
         If aktuall = True Then CAD.Eingabe_Messen(Me, Me.LG_Wert)
     End Sub
 
@@ -519,7 +519,7 @@ Partial Friend Class BuS
         End If
     End Sub
 
-    Private Sub InfoEdit_Text_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles InfoEditTeileText.TextChanged
+    Private Sub InfoEditTeileText_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles InfoEditTeileText.TextChanged
         If aktuall = True Then
             InfoTextGeändert = True
             InfoTextMnuAnzeigen()
@@ -696,7 +696,7 @@ Partial Friend Class BuS
         If aktuall = True Then Reg.Schreiben("Einstellungen", "InfoEin", DIA_InfoEinAus.Checked)
     End Sub
 
-    Private Sub DIA_HintergrundFarbe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DIA_HintergrundFarbeBelegt.Click
+    Private Sub DIA_HintergrundFarbeBelegt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DIA_HintergrundFarbeBelegt.Click
         Dim FB As New ColorDialog
 
         If FB.ShowDialog <> DialogResult.Cancel Then

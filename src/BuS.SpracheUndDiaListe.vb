@@ -87,7 +87,7 @@ Partial Class BuS
         mnuDiaZoom.Text = Sp.Dia(1)
         mnuDiaLöschen.Text = Sp.Dia(2)
         mnuDiaErstellen.Text = Sp.Dia(3)
-        nmuDiaHilfe.Text = Sp.Ts(6)
+        mnuDiaHilfe.Text = Sp.Ts(6)
         SVL_Bezeichnung.HeaderText = Sp.Lv(0)
         SVL_Pfad.HeaderText = Sp.Lv(1)
 
@@ -272,7 +272,7 @@ Partial Class BuS
     ''' the row count, each at most 8.
     ''' </summary>
     Private Sub DIA_ListeAk()
-        Dim editWFM As Boolean
+        Dim editWMF As Boolean
         Dim editDWG As Boolean
         Dim editASK As Boolean
         Dim editINFO As Boolean
@@ -331,26 +331,26 @@ Partial Class BuS
                     ' The picture replaced below is released, with its file.
                     Dim AltesBild As Image = pBox.Image
 
-                    editWFM = System.IO.File.Exists(fBName & DateiNamen(0))
+                    editWMF = System.IO.File.Exists(fBName & DateiNamen(0))
                     editDWG = System.IO.File.Exists(fBName & DateiNamen(1))
                     editASK = System.IO.File.Exists(fBName & DateiNamen(2))
                     editINFO = System.IO.File.Exists(fBName & DateiNamen(3))
 
                     ' No file at all marks a free cell. A WMF together with a DWG or an ASK shows
                     ' the preview.
-                    If editWFM = False And editDWG = False And editASK = False And editINFO = False Then
+                    If editWMF = False And editDWG = False And editASK = False And editINFO = False Then
                         pBox.BackColor = tcolout
                         pBox.Image = Nothing
                         pBox.Refresh()
-                    ElseIf editWFM = True And editDWG = True Then
+                    ElseIf editWMF = True And editDWG = True Then
 
                         pBox.BackColor = tcolinp
                         pBox.Image = Image.FromFile((fBName & DateiNamen(0)).Replace("\", "/"))
-                    ElseIf editWFM = True And editASK = True Then
+                    ElseIf editWMF = True And editASK = True Then
 
                         pBox.BackColor = tcolinp
                         pBox.Image = Image.FromFile((fBName & DateiNamen(0)).Replace("\", "/"))
-                    ElseIf editWFM = False Then
+                    ElseIf editWMF = False Then
                         pBox.Image = Image.FromFile((Reg.Lesen("Pfad", "App") & "ErrorWMF.wmf").Replace("\", "/"))
                     ElseIf editDWG = False Or editASK = False Then
                         pBox.Image = Image.FromFile((Reg.Lesen("Pfad", "App") & "ErrorDWG.wmf").Replace("\", "/"))

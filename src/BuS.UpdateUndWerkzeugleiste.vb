@@ -241,21 +241,21 @@ Partial Class BuS
 
     End Function
 
-    Private Sub mnuTsBack_Back_Click_1(ByVal sender As System.Object, ByVal e As EventArgs) Handles mnuTeBack.Click
+    Private Sub mnuTeBack_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles mnuTeBack.Click
         InfoTextVorZurück(False)
     End Sub
 
-    Private Sub mnuTsNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeNext.Click
+    Private Sub mnuTeNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeNext.Click
         InfoTextVorZurück(True)
     End Sub
 
-    Private Sub mnuTsSichern_Click_(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeSichern.Click
+    Private Sub mnuTeSichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeSichern.Click
         InfoTextSichern()
         InfoTextMnuAnzeigen()
     End Sub
 
-    Private Sub mnuTsLöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeLöschen.Click
-        Dim Dateinamme As String
+    Private Sub mnuTeLöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeLöschen.Click
+        Dim Dateiname As String
 
         If MsgBox(Sp.Te(10),
                   MsgBoxStyle.YesNo +
@@ -265,11 +265,11 @@ Partial Class BuS
                   Sp.BuS(0)) = MsgBoxResult.Yes Then
             '"Infotext löschen?"
             ' Datei löschen 
-            Dateinamme = DiaSelectObj.Tag.ToString & ".INFO"
-            If System.IO.File.Exists(Dateinamme) Then
+            Dateiname = DiaSelectObj.Tag.ToString & ".INFO"
+            If System.IO.File.Exists(Dateiname) Then
                 ' The file goes to the recycle bin. If the user cancels the deletion dialog, an
                 ' exception is thrown and the steps below do not run.
-                My.Computer.FileSystem.DeleteFile(Dateinamme,
+                My.Computer.FileSystem.DeleteFile(Dateiname,
                                                       FileIO.UIOption.OnlyErrorDialogs,
                                                       FileIO.RecycleOption.SendToRecycleBin,
                                                       FileIO.UICancelOption.ThrowException)
@@ -302,7 +302,7 @@ Partial Class BuS
     End Sub
 
     '' **** Variablenliste aufrufen *****************************************************************************************************************
-    Private Sub mnuTsRefListe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeRefListe.Click
+    Private Sub mnuTeRefListe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeRefListe.Click
 
         Dim ProgPfad As String = Reg.PmLesen("Pfad", "App")
         Dim iStart As Boolean = True

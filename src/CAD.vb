@@ -7,7 +7,7 @@ Friend Class CAD
 	''' Never launches the program. Returns True only for codes 1 and 2, and for 1 only when
 	''' PrüfenZeichnungVorhanden is False.
 	''' </summary>
-	Public Shared Function Start(ByVal InVordergund As Boolean, Optional ByVal PrüfenZeichnungVorhanden As Boolean = False) As Boolean
+	Public Shared Function Start(ByVal InVordergrund As Boolean, Optional ByVal PrüfenZeichnungVorhanden As Boolean = False) As Boolean
 		Dim BcadSchlüsselName As Array
 		Dim PfadApplikation As String
 		Dim BricscadPrg As Boolean = False
@@ -37,7 +37,7 @@ Friend Class CAD
 					Try
 						' A failed AppActivate is ignored, so a found instance still counts as
 						' started.
-						If InVordergund = True Then AppActivate(BCadObj.Caption)
+						If InVordergrund = True Then AppActivate(BCadObj.Caption)
 					Catch ex As Exception
 					End Try
 					BricscadPrg = True
@@ -449,7 +449,7 @@ Friend Class CAD
 	''' number and dimension text as 1000 strings, then length, width, height as 1040 reals. Returns
 	''' False without a message on failure.
 	''' </summary>
-	Public Shared Function ASK_TeileNrSchreiben(ByVal Elemet As Object, ByVal TeileNr As String, ByVal Maß As String, ByVal Länge As Double, ByVal Breite As Double, ByVal Höhe As Double) As Boolean
+	Public Shared Function ASK_TeileNrSchreiben(ByVal Element As Object, ByVal TeileNr As String, ByVal Maß As String, ByVal Länge As Double, ByVal Breite As Double, ByVal Höhe As Double) As Boolean
 		Try
 			Dim XType(5) As Integer
 			Dim XData(5) As Object
@@ -465,7 +465,7 @@ Friend Class CAD
 			XData(4) = (Breite)
 			XType(5) = 1040 '31.5=1040=Höhe
 			XData(5) = (Höhe)
-            Dim xEntName As AcadEntity = Elemet
+            Dim xEntName As AcadEntity = Element
             xEntName.SetXData(XType, XData)
 			Return True
 		Catch ex As Exception
@@ -507,16 +507,16 @@ Friend Class CAD
             Dim ClickName As String
             Dim ClickBild As String
             Dim ClickBildEnde As String
-            Dim ClickEdnde As String
+            Dim ClickEnde As String
             Dim Kopfdaten As String
             Dim Menü As String
             Dim Symbole As String
             Dim Status As String
 
             ' ^C^C cancels running commands and ^P turns off menu echo; startapp launches the
-            ' program, and ClickEdnde closes the macro and the line.
+            ' program, and ClickEnde closes the macro and the line.
             ClickBack = "]^C^C^P(startapp" & Chr(34) & PfadApp & Chr(34)
-            ClickEdnde = ")(princ) ^P" & vbCrLf
+            ClickEnde = ")(princ) ^P" & vbCrLf
             ClickName = "[_Button(" & Chr(34)
             ClickBild = Chr(34) & ", " & Chr(34)
             ClickBildEnde = Chr(34) & ")" & ClickBack
@@ -535,13 +535,13 @@ Friend Class CAD
             Menü = "***MENUGROUP=BuS_Manger" & vbCrLf & vbCrLf & _
                 "***POP1" & vbCrLf & _
                 "[BuS Manager]" & vbCrLf & _
-                "ID_TE_START [" & Sp.BuS(0) & ClickBack & ClickEdnde & _
+                "ID_TE_START [" & Sp.BuS(0) & ClickBack & ClickEnde & _
                 "ID_TE_L1    [--]" & vbCrLf & _
-                "ID_TE_TBE   [" & Sp.CAD(9) & "]^C^C^P(command" & Chr(34) & "_toolbar" & Chr(34) & Chr(34) & "BuS_Manger.TB1" & Chr(34) & Chr(34) & "_show" & Chr(34) & ClickEdnde
+                "ID_TE_TBE   [" & Sp.CAD(9) & "]^C^C^P(command" & Chr(34) & "_toolbar" & Chr(34) & Chr(34) & "BuS_Manger.TB1" & Chr(34) & Chr(34) & "_show" & Chr(34) & ClickEnde
             Symbole = "***TOOLBARS" & vbCrLf & _
                 "**TB1" & vbCrLf & _
                 "ID_TE_TB    [_Toolbar(" & Chr(34) & Sp.BuS(0) & Chr(34) & ", _Floating, _Show, 100, 100, 1)]" & vbCrLf & _
-                "ID_TE_START " & ClickName & Sp.BuS(0) & ClickBild & "ASK_BUS_START.bmp" & ClickBild & "ASK_BUS_START_G.bmp" & ClickBildEnde & ClickEdnde
+                "ID_TE_START " & ClickName & Sp.BuS(0) & ClickBild & "ASK_BUS_START.bmp" & ClickBild & "ASK_BUS_START_G.bmp" & ClickBildEnde & ClickEnde
             Status = "***HELPSTRINGS" & vbCrLf & _
                 "ID_TE_START [" & Sp.CAD(10) & "]" & vbCrLf & _
                 "ID_TE_TBE   [" & Sp.CAD(11) & "]" & vbCrLf & _

@@ -32,7 +32,7 @@ Module Definitionen
     }
 
 
-    Public ProjekDateiNamen As String
+    Public ProjektDateiNamen As String
 
 
     Public UrlDatenPfad1 As String = "http://www.vendor.example/Download/BuS-Daten/"
