@@ -5,16 +5,16 @@ Partial Friend Class BuS
 
     Private Sub DiaEinfügen(ByVal obj As PictureBox)
 
-        Dim FehText As String
+        Dim Befehl As String
         Dim obArt0 As Object = Nothing
         Dim obLetzt As Object = Nothing
         Dim DateiNameDWG As String
         Dim DateiNameASK As String
         Dim LS As Integer ' Letzte Objekt Nr
         Dim i As Integer
-        Dim SP2 As Boolean
+        Dim AlsKörper As Boolean
         Dim zIndex As Integer
-        Dim iier2 As Boolean
+        Dim MitHöhe As Boolean
         Dim LG As Double
         Dim Pfad As String
         Dim ATTREQ As Object = Nothing
@@ -23,8 +23,8 @@ Partial Friend Class BuS
         ' method.
         zIndex = CShort(SNL.SelectedCells(0).RowIndex)
         LG = CDbl(LG_Wert.Value)
-        SP2 = CBool(SNL.Rows(zIndex).Cells("SNL_SP4").Value)
-        iier2 = CBool(SNL.Rows(zIndex).Cells("SNL_SP3").Value)
+        AlsKörper = CBool(SNL.Rows(zIndex).Cells("SNL_SP4").Value)
+        MitHöhe = CBool(SNL.Rows(zIndex).Cells("SNL_SP3").Value)
 
         ' Backslashes would be escape characters inside the Lisp strings, so the path uses forward
         ' slashes.
@@ -170,7 +170,7 @@ Partial Friend Class BuS
                     End Select
 
 
-                    Dim hatAttributes As Boolean
+                    Dim Filter As Boolean
 
                     If CBool(Reg.Lesen("Einstellungen", "AttEditAnzeigen")) = True AndAlso obArt0.hasAttributes Then
 
@@ -178,12 +178,12 @@ Partial Friend Class BuS
 
                         If UBound(obA, 1) >= 0 Then
 
-                            FehText = "" ' Antwort an CAD
+                            Befehl = "" ' Antwort an CAD
 
-                            FehText = "_ddatte (entlast) "
+                            Befehl = "_ddatte (entlast) "
 
-                            hatAttributes = False
-                            CAD.CommandSend(FehText, hatAttributes)
+                            Filter = False
+                            CAD.CommandSend(Befehl, Filter)
 
                         End If
 
@@ -191,7 +191,7 @@ Partial Friend Class BuS
 
                     'http://www.autodesk.de/ds/acadmap/2007/files/acadmap2007_intro_und_dokumentation.pdf Seite 220,225
 
-                    If SP2 Then
+                    If AlsKörper Then
 
                         ' explode und in 3D Umwandeln 
                         ' Stutzen müssen in 3d extrudiert werden 
@@ -210,13 +210,13 @@ Partial Friend Class BuS
 
                                 Dim layer As String = CStr(obArt2.Layer)
 
-                                If iier2 Then
+                                If MitHöhe Then
 
                                     obArt2 = CAD.addExtruded(obArt2, LG, 0)
 
                                 Else
 
-                                    ' Without iier2 the body still gets a height of 0.0001, not
+                                    ' Without MitHöhe the body still gets a height of 0.0001, not
                                     ' zero, so it is extruded to a solid.
                                     obArt2 = CAD.addExtruded(obArt2, 0.0001, 0)
 
@@ -245,7 +245,7 @@ Partial Friend Class BuS
 
                                 If ObArt Is Nothing = False Then
 
-                                    If iier2 Then
+                                    If MitHöhe Then
 
                                         ObArt = CAD.addExtruded(ObArt, LG, 0)
 
@@ -289,7 +289,7 @@ Partial Friend Class BuS
                         End Try
 
 
-                    ElseIf iier2 And SP2 = False Then
+                    ElseIf MitHöhe And AlsKörper = False Then
 
                         Dim ARR As Array = obArt0.explode
 
@@ -347,7 +347,7 @@ Partial Friend Class BuS
 
                         obLetzt = CAD.Bereich().Item(LS - 1)
 
-                        If iier2 Then
+                        If MitHöhe Then
 
                             If TeileNr <> "" Then
 

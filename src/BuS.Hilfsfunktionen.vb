@@ -14,7 +14,7 @@ Partial Friend Class BuS
 
 			'Layer splitten
 			Dim Layer As Array = obj.Layer.ToString.Split("_"c)
-			Dim Einfärben As String = obj.Layer.ToString
+			Dim LayerName As String = obj.Layer.ToString
 			Dim Konvertieren As Boolean = False
 			' The last "_" segment of the layer name selects the contour: "01" converts outer
 			' contours, "02" inner ones, so "Teil_01" passes only when Außenkontur is True.
@@ -41,11 +41,11 @@ Partial Friend Class BuS
                             Next
 
                             ' Only the first region of the result is kept, on the source layer.
-                            Dim note As Array = CType(Definitionen.BCadObj.ActiveDocument.ModelSpace.AddRegion(ShpArr), Array)
-                            note(0).Layer = Einfärben
-                            note(0).Update()
-                            PolyFullBilden = note(0)
-                            PolyFullBilden.Layer = Einfärben
+                            Dim Regionen As Array = CType(Definitionen.BCadObj.ActiveDocument.ModelSpace.AddRegion(ShpArr), Array)
+                            Regionen(0).Layer = LayerName
+                            Regionen(0).Update()
+                            PolyFullBilden = Regionen(0)
+                            PolyFullBilden.Layer = LayerName
                             obj.delete()
 
                             For i As Short = 0 To Linien.Length - 1
@@ -59,11 +59,11 @@ Partial Friend Class BuS
 
                         Dim ShpArr(0) As AcadObject
                         ShpArr(0) = obj
-                        Dim note As Array = CType(Definitionen.BCadObj.ActiveDocument.ModelSpace.AddRegion(ShpArr), Array)
-                        note(0).Layer = Einfärben
-                        note(0).Update()
+                        Dim Regionen As Array = CType(Definitionen.BCadObj.ActiveDocument.ModelSpace.AddRegion(ShpArr), Array)
+                        Regionen(0).Layer = LayerName
+                        Regionen(0).Update()
                         obj.delete()
-                        PolyFullBilden = note(0)
+                        PolyFullBilden = Regionen(0)
 
 					Case "AcDbRegion"
                         PolyFullBilden = obj.copy

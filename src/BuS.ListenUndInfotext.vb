@@ -7,7 +7,7 @@ Partial Class BuS
     ''' lists are rebuilt and restored at the end, also after an exception.
     ''' </summary>
     Private Function VN_ListeAK(vonRegEinlesen As Boolean) As Boolean      'Verzeichnisliste Aktualisieren
-        Dim SpeakerKurzaktiv As Boolean = aktuall                           'wird am Ende zurückgesetzt
+        Dim aktuallVorher As Boolean = aktuall                           'wird am Ende zurückgesetzt
         Dim SVL_index As Int16 = 0
 
         aktuall = False
@@ -79,7 +79,7 @@ Partial Class BuS
             VN_ListeAK = False
         End Try
 
-        aktuall = SpeakerKurzaktiv                      't.Tick Bremse aufheben
+        aktuall = aktuallVorher                      't.Tick Bremse aufheben
 
     End Function
     Private Sub VN_EinträgeSichern()
@@ -100,7 +100,7 @@ Partial Class BuS
         Next
     End Sub
     Private Function SN_ListeAK() As Boolean
-        Dim SpeakerKurzaktiv As Boolean = aktuall
+        Dim aktuallVorher As Boolean = aktuall
         Try
             aktuall = False
             SNL.Rows.Clear()
@@ -189,7 +189,7 @@ Partial Class BuS
             SN_ListeAK = False
         End Try
 
-        aktuall = SpeakerKurzaktiv
+        aktuall = aktuallVorher
     End Function
     Private Sub SN_mnuTsSNL_DropdownAK()
         Dim SNgewählt As String = ""
@@ -201,10 +201,10 @@ Partial Class BuS
             End If
         Next
         ' aktuall is false only while Text is set, as in VN_ListeAK, and restored right after.
-        Dim aktSv = aktuall
+        Dim aktuallVorher = aktuall
         aktuall = False
         mnuTsSNL.Text = SNgewählt
-        aktuall = aktSv
+        aktuall = aktuallVorher
     End Sub
     Private Sub InfoTextSichern()
         Try
@@ -229,7 +229,7 @@ Partial Class BuS
     Private Sub InfoTextLesen()            'Teileinfo übertragen
         Dim TeileInfo As String
         Dim InfoText() As String
-        Dim SpeakerKurzaktiv As Boolean = aktuall
+        Dim aktuallVorher As Boolean = aktuall
 
         Try
             TeileInfo = DiaSelectObj.Tag & ".INFO"
@@ -257,9 +257,9 @@ Partial Class BuS
                     Else : InfoEditTeileMaß.Text = ""
                     End If
             End Select
-            aktuall = SpeakerKurzaktiv
+            aktuall = aktuallVorher
         Catch ex As Exception
-            aktuall = SpeakerKurzaktiv
+            aktuall = aktuallVorher
         End Try
     End Sub
     Public Sub InfoTextMnuAnzeigen()
@@ -285,7 +285,7 @@ Partial Class BuS
         End If
     End Sub
     ''' <summary>
-    ''' Walks the grid row by row over InF1 columns and InF2 rows, wrapping at both ends and
+    ''' Walks the grid row by row over Spalten columns and Zeilen rows, wrapping at both ends and
     ''' skipping cells without an image. With 3 columns and 2 rows, forward from row 0 col 2 goes to
     ''' row 1 col 0, and from row 1 col 2 to row 0 col 0. Backward from row 0 col 0 goes to row 1
     ''' col 2.
@@ -294,20 +294,20 @@ Partial Class BuS
         ' Must run before DiaMarkieren changes DiaSelectObj, so the pending text is written to the
         ' old part's .INFO file.
         InfoTextSichern()                                                                           'erst Alten Text sichern
-        Dim PB_Alt As Windows.Forms.PictureBox = Nothing                                            '1. PB
+        Dim PB_Neu As Windows.Forms.PictureBox = Nothing                                            '1. PB
         Dim NewPic As Image = Nothing                                                               '2. NewImage
         Dim cnt As Int32 = 0                                                                        'Fehlerzähler (Endlosschleife)
-        Dim DOC = DiaSelectObj
-        Dim LG_1, LG_2 As Int16                                                                     '1.RowIndex , 2. ColIndex
+        Dim PB_Akt = DiaSelectObj
+        Dim ZeileNr, SpalteNr As Int16                                                                     '1.RowIndex , 2. ColIndex
 
         '---1
-        LG_1 = SLD.GetRow(DOC)
-        LG_2 = SLD.GetColumn(DOC)
+        ZeileNr = SLD.GetRow(PB_Akt)
+        SpalteNr = SLD.GetColumn(PB_Akt)
         ' Grid size comes from the SNL row of the first selected cell; SP5 is columns, SP6 rows.
         Dim x As Int16 = Me.SNL.SelectedCells(0).RowIndex
         '---2
-        Dim InF1 As Int16 = SNL.Rows(x).Cells("SNL_SP5").Value   '#      Spalten
-        Dim InF2 As Int16 = SNL.Rows(x).Cells("SNL_SP6").Value   '#      Zeilen
+        Dim Spalten As Int16 = SNL.Rows(x).Cells("SNL_SP5").Value   '#      Spalten
+        Dim Zeilen As Int16 = SNL.Rows(x).Cells("SNL_SP6").Value   '#      Zeilen
         '---3
         Dim HBakt As Color = Color.FromArgb(Reg.Lesen("Einstellungen", "HFB"))
         Dim HVakt As Color = Color.FromArgb(Reg.Lesen("Einstellungen", "HFF"))
@@ -316,19 +316,19 @@ Partial Class BuS
         If vor = True Then                                                                          '@      Richtung vorwärts
 
             Do Until Not NewPic Is Nothing                                                          'Suchen bis Neupic´gefunden
-                If LG_2 = InF1 - 1 Then
-                    LG_2 = 0
-                    LG_1 += 1
+                If SpalteNr = Spalten - 1 Then
+                    SpalteNr = 0
+                    ZeileNr += 1
                 Else
-                    LG_2 += 1
+                    SpalteNr += 1
                 End If
-                If LG_1 > InF2 - 1 Then
-                    LG_2 = 0
-                    LG_1 = 0
+                If ZeileNr > Zeilen - 1 Then
+                    SpalteNr = 0
+                    ZeileNr = 0
                 End If
                 ' GetControlFromPosition takes column first, then row.
-                PB_Alt = SLD.GetControlFromPosition(LG_2, LG_1)                                    'neue Bildposition
-                NewPic = PB_Alt.Image                                                                 'neues Image austauschen
+                PB_Neu = SLD.GetControlFromPosition(SpalteNr, ZeileNr)                                    'neue Bildposition
+                NewPic = PB_Neu.Image                                                                 'neues Image austauschen
                 cnt += 1                                                                            'Zähler weiterschalten
                 ' Stops after 100 steps without finding an image, so a grid with no images cannot
                 ' loop forever. DiaSelectObj then stays unchanged.
@@ -341,18 +341,18 @@ Partial Class BuS
 
             Do
                 If NewPic Is Nothing Then
-                    If LG_2 <= 0 Then
-                        LG_2 = InF1 - 1
-                        LG_1 -= 1
+                    If SpalteNr <= 0 Then
+                        SpalteNr = Spalten - 1
+                        ZeileNr -= 1
                     Else
-                        LG_2 -= 1
+                        SpalteNr -= 1
                     End If
-                    If LG_1 < 0 Then
-                        LG_2 = InF1 - 1
-                        LG_1 = InF2 - 1
+                    If ZeileNr < 0 Then
+                        SpalteNr = Spalten - 1
+                        ZeileNr = Zeilen - 1
                     End If
-                    PB_Alt = SLD.GetControlFromPosition(LG_2, LG_1)          'neue Bildposition
-                    NewPic = PB_Alt.Image                                               'neues Image austauschen
+                    PB_Neu = SLD.GetControlFromPosition(SpalteNr, ZeileNr)          'neue Bildposition
+                    NewPic = PB_Neu.Image                                               'neues Image austauschen
                     cnt += 1
                     If cnt > 100 Then
                         Exit Sub
@@ -364,10 +364,10 @@ Partial Class BuS
 
         End If                                                                          'ENDE RichtungsLooops
 
-        ' PB_Alt is set only after an image was found, since running out of tries leaves the Sub
+        ' PB_Neu is set only after an image was found, since running out of tries leaves the Sub
         ' earlier.
-        If PB_Alt Is Nothing = False Then
-            DiaMarkieren(PB_Alt)                                                        'Farben aktualisieren + TeileInfoName zuweisen.
+        If PB_Neu Is Nothing = False Then
+            DiaMarkieren(PB_Neu)                                                        'Farben aktualisieren + TeileInfoName zuweisen.
         End If
     End Sub
 

@@ -276,10 +276,10 @@ Partial Class BuS
         Dim editDWG As Boolean
         Dim editASK As Boolean
         Dim editINFO As Boolean
-        Dim tcolout, tcolinp As Color
-        Dim gew, dew As Int16
-        Dim AckNR As Int16
-        Dim DateiNamen() As String = {".WMF", ".DWG", ".ASK", ".INFO"}
+        Dim FarbeFrei, FarbeBelegt As Color
+        Dim Spalten, Zeilen As Int16
+        Dim LaufNr As Int16
+        Dim DateiNameEnd() As String = {".WMF", ".DWG", ".ASK", ".INFO"}
         Dim pBox As PictureBox
         Dim X, Y As Int16
         Dim ausgewählteZeile As Int16
@@ -289,67 +289,67 @@ Partial Class BuS
         Catch ex As Exception
             ausgewählteZeile = 0
         End Try
-        gew = SNL.Rows(ausgewählteZeile).Cells("SNL_SP5").Value
-        dew = SNL.Rows(ausgewählteZeile).Cells("SNL_SP6").Value
-        tcolinp = Color.FromArgb(Reg.Lesen("Einstellungen", "HFB"))
-        tcolout = Color.FromArgb(Reg.Lesen("Einstellungen", "HFF"))
+        Spalten = SNL.Rows(ausgewählteZeile).Cells("SNL_SP5").Value
+        Zeilen = SNL.Rows(ausgewählteZeile).Cells("SNL_SP6").Value
+        FarbeBelegt = Color.FromArgb(Reg.Lesen("Einstellungen", "HFB"))
+        FarbeFrei = Color.FromArgb(Reg.Lesen("Einstellungen", "HFF"))
         ' The grid is hidden while sizes and images change and shown again after the first preview
         ' is marked.
         SLD.Visible = False
         Anhalten(0.05)
 
-        SC1.Panel1.BackColor = tcolinp
-        For AckNR = 0 To 7
+        SC1.Panel1.BackColor = FarbeBelegt
+        For LaufNr = 0 To 7
             ' Tracks past the count collapse to 0, and used tracks get 12.5, so eight tracks add
             ' up to 100.
-            If dew <= AckNR Then SLD.RowStyles(AckNR).Height = 0
+            If Zeilen <= LaufNr Then SLD.RowStyles(LaufNr).Height = 0
 
-            If dew > AckNR Then SLD.RowStyles(AckNR).Height = 12.5
+            If Zeilen > LaufNr Then SLD.RowStyles(LaufNr).Height = 12.5
 
-            If gew <= AckNR Then SLD.ColumnStyles(AckNR).Width = 0
+            If Spalten <= LaufNr Then SLD.ColumnStyles(LaufNr).Width = 0
 
-            If gew > AckNR Then SLD.ColumnStyles(AckNR).Width = 12.5
+            If Spalten > LaufNr Then SLD.ColumnStyles(LaufNr).Width = 12.5
         Next
-        AckNR = 0
+        LaufNr = 0
 
         ' This needs a selected folder row. The file names are folder path, DateiKennung, chosen
         ' name, "_" and a five-digit number.
-        Dim AckzW As String = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_Pfad").Value.ToString & DateiKennung & SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_SNgewählt").Value.ToString & "_"
+        Dim DateiStamm As String = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_Pfad").Value.ToString & DateiKennung & SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_SNgewählt").Value.ToString & "_"
 
-        For Y = 0 To dew - 1
+        For Y = 0 To Zeilen - 1
 
-            For X = 0 To gew - 1
+            For X = 0 To Spalten - 1
 
                 '-----------------------öffnen_Inhalt_raus
 
                 If SLD.RowStyles(Y).Height = 12.5 Then
                     ' Numbers run row by row across the grid. For example, with 4 columns the cell
                     ' X=2, Y=1 gets 1*4+2 = 6, which is "00006".
-                    Dim fBName As String = AckzW & AckNR.ToString.PadLeft(5, "0"c)
+                    Dim fBName As String = DateiStamm & LaufNr.ToString.PadLeft(5, "0"c)
                     pBox = SLD.GetControlFromPosition(X, Y)
                     pBox.Tag = fBName
                     ' The picture replaced below is released, with its file.
                     Dim AltesBild As Image = pBox.Image
 
-                    editWMF = System.IO.File.Exists(fBName & DateiNamen(0))
-                    editDWG = System.IO.File.Exists(fBName & DateiNamen(1))
-                    editASK = System.IO.File.Exists(fBName & DateiNamen(2))
-                    editINFO = System.IO.File.Exists(fBName & DateiNamen(3))
+                    editWMF = System.IO.File.Exists(fBName & DateiNameEnd(0))
+                    editDWG = System.IO.File.Exists(fBName & DateiNameEnd(1))
+                    editASK = System.IO.File.Exists(fBName & DateiNameEnd(2))
+                    editINFO = System.IO.File.Exists(fBName & DateiNameEnd(3))
 
                     ' No file at all marks a free cell. A WMF together with a DWG or an ASK shows
                     ' the preview.
                     If editWMF = False And editDWG = False And editASK = False And editINFO = False Then
-                        pBox.BackColor = tcolout
+                        pBox.BackColor = FarbeFrei
                         pBox.Image = Nothing
                         pBox.Refresh()
                     ElseIf editWMF = True And editDWG = True Then
 
-                        pBox.BackColor = tcolinp
-                        pBox.Image = Image.FromFile((fBName & DateiNamen(0)).Replace("\", "/"))
+                        pBox.BackColor = FarbeBelegt
+                        pBox.Image = Image.FromFile((fBName & DateiNameEnd(0)).Replace("\", "/"))
                     ElseIf editWMF = True And editASK = True Then
 
-                        pBox.BackColor = tcolinp
-                        pBox.Image = Image.FromFile((fBName & DateiNamen(0)).Replace("\", "/"))
+                        pBox.BackColor = FarbeBelegt
+                        pBox.Image = Image.FromFile((fBName & DateiNameEnd(0)).Replace("\", "/"))
                     ElseIf editWMF = False Then
                         pBox.Image = Image.FromFile((Reg.Lesen("Pfad", "App") & "ErrorWMF.wmf").Replace("\", "/"))
                     ElseIf editDWG = False Or editASK = False Then
@@ -360,7 +360,7 @@ Partial Class BuS
                     If AltesBild IsNot Nothing Then AltesBild.Dispose()
                 End If
                 '-----------------------öffnen_Inhalt_rein
-                AckNR += 1
+                LaufNr += 1
             Next
         Next
         Anhalten(0.05)
