@@ -5,7 +5,7 @@ Imports System.Drawing.Drawing2D
 Partial Class BuS
     Inherits System.Windows.Forms.Form
 
-    Sub BV_Load(eventSender As System.Object, eventArgs As System.EventArgs) Handles MyBase.Load
+    Sub BuS_Load(eventSender As System.Object, eventArgs As System.EventArgs) Handles MyBase.Load
         Dim sh As Short
         Dim ar As Array
         Dim sicht As Boolean
@@ -262,7 +262,7 @@ Partial Class BuS
         VN_EinträgeSichern()
         ' Bounds are saved only in Normal state, so a maximized or minimized session keeps the
         ' last normal size and position. The state itself is always saved and is reapplied after
-        ' the bounds in BV_Load.
+        ' the bounds in BuS_Load.
         If Me.WindowState = FormWindowState.Normal Then
             Reg.Schreiben(Key, "L", Me.Left)
             Reg.Schreiben(Key, "T", Me.Top)
@@ -287,7 +287,7 @@ Partial Class BuS
         Dim ra As Integer
         Dim ob As Integer
         Dim bR As Integer
-        Dim bh As Integer
+        Dim Fangabstand As Integer
         Dim bro As Integer
         Dim fl As Integer
 
@@ -316,7 +316,7 @@ Partial Class BuS
                 ' Snap distance in pixels: an edge within 10 px of a screen edge, on either side,
                 ' is pulled onto it. For a FixedSingle border, fl keeps the window 6 px inside
                 ' that edge.
-                bh = 10
+                Fangabstand = 10
                 sBr = Me.Width : ob = Me.Height
                 sL = Me.Left : sr = Me.Left + sBr
                 so = Me.Top : ra = so + ob
@@ -326,22 +326,22 @@ Partial Class BuS
                 ' A left edge past the primary's right edge minus 10 counts as being on the second
                 ' screen, which is treated as lying to the right of the primary. That screen's
                 ' height then replaces hi. With no second screen, bro stays 0.
-                If sL > bR - bh Then
+                If sL > bR - Fangabstand Then
                     If Not SE Is Nothing Then
                         bro = SE.WorkingArea.Width : hi = SE.WorkingArea.Height
                     End If
-                    If sL < bR + bh And sL > bR - bh Then Me.Left = bR + fl
-                    If sr > bR + bro - bh And sr < bR + bro + bh Then Me.Left = bR + bro - sBr - fl
+                    If sL < bR + Fangabstand And sL > bR - Fangabstand Then Me.Left = bR + fl
+                    If sr > bR + bro - Fangabstand And sr < bR + bro + Fangabstand Then Me.Left = bR + bro - sBr - fl
                 Else
-                    If sL < bh And sL > 0 - bh Then Me.Left = fl
+                    If sL < Fangabstand And sL > 0 - Fangabstand Then Me.Left = fl
                     ' Example: primary working width 1920, window width 800, right edge at 1925.
                     ' With fl 0, Left becomes 1920 - 800 = 1120.
-                    If sr > bR - bh And sr < bR + bh Then Me.Left = bR - sBr - fl
+                    If sr > bR - Fangabstand And sr < bR + Fangabstand Then Me.Left = bR - sBr - fl
                 End If
-                If so < bh And so > 0 - bh Then Me.Top = fl
+                If so < Fangabstand And so > 0 - Fangabstand Then Me.Top = fl
                 ' The bottom snap uses hi, the working-area height of the screen chosen above. The
                 ' top is measured from 0 in both cases.
-                If ra > hi - bh And ra < hi + bh Then Me.Top = hi - ob - fl
+                If ra > hi - Fangabstand And ra < hi + Fangabstand Then Me.Top = hi - ob - fl
 
                 aktuall = True
             End If
@@ -349,22 +349,22 @@ Partial Class BuS
     End Sub
 
     Private Sub PB_Click(sender As System.Object, e As System.EventArgs) Handles PB1.Click, PB2.Click, PB3.Click, PB4.Click, PB5.Click, PB6.Click, PB7.Click, PB8.Click, PB9.Click, PB10.Click, PB11.Click, PB12.Click, PB13.Click, PB14.Click, PB15.Click, PB16.Click, PB17.Click, PB18.Click, PB19.Click, PB20.Click, PB21.Click, PB22.Click, PB23.Click, PB24.Click, PB25.Click, PB26.Click, PB27.Click, PB28.Click, PB29.Click, PB30.Click, PB31.Click, PB32.Click, PB33.Click, PB34.Click, PB35.Click, PB36.Click, PB37.Click, PB38.Click, PB39.Click, PB40.Click, PB41.Click, PB42.Click, PB43.Click, PB44.Click, PB45.Click, PB46.Click, PB47.Click, PB48.Click, PB49.Click, PB50.Click, PB51.Click, PB52.Click, PB53.Click, PB54.Click, PB55.Click, PB56.Click, PB57.Click, PB58.Click, PB59.Click, PB60.Click, PB61.Click, PB62.Click, PB63.Click, PB64.Click
-        ' DoppelKickOK pairs each double click with a preceding click. PB_DoubleClick acts only
+        ' DoppelKlickOK pairs each double click with a preceding click. PB_DoubleClick acts only
         ' while the flag is True and then clears it, so one click sequence creates or inserts only
         ' once.
-        DoppelKickOK = True
+        DoppelKlickOK = True
         DiaMarkieren(sender)
     End Sub
 
     Private Sub PB_DoubleClick(sender As System.Object, e As System.EventArgs) Handles PB1.DoubleClick, PB2.DoubleClick, PB3.DoubleClick, PB4.DoubleClick, PB5.DoubleClick, PB6.DoubleClick, PB7.DoubleClick, PB8.DoubleClick, PB9.DoubleClick, PB10.DoubleClick, PB11.DoubleClick, PB12.DoubleClick, PB13.DoubleClick, PB14.DoubleClick, PB15.DoubleClick, PB16.DoubleClick, PB17.DoubleClick, PB18.DoubleClick, PB19.DoubleClick, PB20.DoubleClick, PB21.DoubleClick, PB22.DoubleClick, PB23.DoubleClick, PB24.DoubleClick, PB25.DoubleClick, PB26.DoubleClick, PB27.DoubleClick, PB28.DoubleClick, PB29.DoubleClick, PB30.DoubleClick, PB31.DoubleClick, PB32.DoubleClick, PB33.DoubleClick, PB34.DoubleClick, PB35.DoubleClick, PB36.DoubleClick, PB37.DoubleClick, PB38.DoubleClick, PB39.DoubleClick, PB40.DoubleClick, PB41.DoubleClick, PB42.DoubleClick, PB43.DoubleClick, PB44.DoubleClick, PB45.DoubleClick, PB46.DoubleClick, PB47.DoubleClick, PB48.DoubleClick, PB49.DoubleClick, PB50.DoubleClick, PB51.DoubleClick, PB52.DoubleClick, PB53.DoubleClick, PB54.DoubleClick, PB55.DoubleClick, PB56.DoubleClick, PB57.DoubleClick, PB58.DoubleClick, PB59.DoubleClick, PB60.DoubleClick, PB61.DoubleClick, PB62.DoubleClick, PB63.DoubleClick, PB64.DoubleClick
-        If DoppelKickOK = True Then
+        If DoppelKlickOK = True Then
             ' An empty tile creates a new entry, and a filled one inserts its block.
             If sender.Image Is Nothing Then
                 DiaAnlegen(sender)
             Else
                 DiaEinfügen(sender)
             End If
-            DoppelKickOK = False
+            DoppelKlickOK = False
         End If
     End Sub
 
@@ -431,8 +431,8 @@ Partial Class BuS
     ''' </summary>
     Private Sub PB_DragDrop(sender As System.Object, e As System.Windows.Forms.DragEventArgs) Handles PB1.DragDrop, PB2.DragDrop, PB3.DragDrop, PB4.DragDrop, PB5.DragDrop, PB6.DragDrop, PB7.DragDrop, PB8.DragDrop, PB9.DragDrop, PB10.DragDrop, PB11.DragDrop, PB12.DragDrop, PB13.DragDrop, PB14.DragDrop, PB15.DragDrop, PB16.DragDrop, PB17.DragDrop, PB18.DragDrop, PB19.DragDrop, PB20.DragDrop, PB21.DragDrop, PB22.DragDrop, PB23.DragDrop, PB24.DragDrop, PB25.DragDrop, PB26.DragDrop, PB27.DragDrop, PB28.DragDrop, PB29.DragDrop, PB30.DragDrop, PB31.DragDrop, PB32.DragDrop, PB33.DragDrop, PB34.DragDrop, PB35.DragDrop, PB36.DragDrop, PB37.DragDrop, PB38.DragDrop, PB39.DragDrop, PB40.DragDrop, PB41.DragDrop, PB42.DragDrop, PB43.DragDrop, PB44.DragDrop, PB45.DragDrop, PB46.DragDrop, PB47.DragDrop, PB48.DragDrop, PB49.DragDrop, PB50.DragDrop, PB51.DragDrop, PB52.DragDrop, PB53.DragDrop, PB54.DragDrop, PB55.DragDrop, PB56.DragDrop, PB57.DragDrop, PB58.DragDrop, PB59.DragDrop, PB60.DragDrop, PB61.DragDrop, PB62.DragDrop, PB63.DragDrop, PB64.DragDrop
         Dim i As Short
-        Dim zl As String
-        Dim nz As String
+        Dim Quelle As String
+        Dim Ziel As String
 
         Dim exten() As String = {".DWG", ".ASK", ".INFO", ".WMF"}
         ' Only an empty tile accepts a drop, the same test PB_DragOver uses for the cursor effect.
@@ -446,18 +446,18 @@ Partial Class BuS
             ' The four files of a tile move together, and any that do not exist are skipped
             ' without error.
             For i = 0 To 3
-                zl = DiaMoveObj.Tag.ToString & exten(i)
-                nz = sender.Tag.ToString & exten(i)
+                Quelle = DiaMoveObj.Tag.ToString & exten(i)
+                Ziel = sender.Tag.ToString & exten(i)
                 ' RenameFile throws when the new name already exists, so any file with the target
                 ' name is deleted first. Whatever the target tile still had on disk under that
                 ' extension is lost.
-                If File.Exists(nz) Then File.Delete(nz)
+                If File.Exists(Ziel) Then File.Delete(Ziel)
                 ' RenameFile takes a bare name, not a path, so the target's name is cut after its
                 ' last backslash. Example: Tag "C:\Lib\12" gives InStrRev 7, and Substring(7) is
                 ' "12". The file stays in the source's folder, so it lands at the target's path
                 ' only when both tags share a folder.
-                nz = sender.Tag.ToString.Substring(InStrRev(sender.Tag.ToString, "\", , CompareMethod.Binary)) & exten(i)
-                If File.Exists(zl) Then My.Computer.FileSystem.RenameFile(zl, nz)
+                Ziel = sender.Tag.ToString.Substring(InStrRev(sender.Tag.ToString, "\", , CompareMethod.Binary)) & exten(i)
+                If File.Exists(Quelle) Then My.Computer.FileSystem.RenameFile(Quelle, Ziel)
             Next
             DiaMarkieren(sender)
         End If
@@ -500,7 +500,7 @@ Partial Class BuS
         DiaEinfügen(DiaSelectObj)
     End Sub
 
-    Private Sub mnuÖffnen_Click(sender As System.Object, e As System.EventArgs) Handles mnuDiaÖffnen.Click
+    Private Sub mnuDiaÖffnen_Click(sender As System.Object, e As System.EventArgs) Handles mnuDiaÖffnen.Click
         DiaÖffnen(DiaSelectObj)
     End Sub
 

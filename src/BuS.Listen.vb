@@ -20,9 +20,8 @@ Partial Class BuS
         DIA_ListeAk()
     End Sub
 
-    Private Sub Hilfe_Click(sender As Object, e As EventArgs) Handles mnuDiaHilfe.Click
-        Dim datei = "bildliste.html"
-        Call HilfeDateiStart(datei)
+    Private Sub mnuDiaHilfe_Click(sender As Object, e As EventArgs) Handles mnuDiaHilfe.Click
+        Call HilfeDateiStart("bildliste.html")
     End Sub
 
     ''' <summary>
@@ -216,10 +215,9 @@ Partial Class BuS
     End Sub
 
     Private Sub mnuSVLStandard_Click(sender As Object, e As EventArgs) Handles mnuSVLStandard.Click
-        Dim Verzeichnis As String = Sp.Lv(9) + "?"
-        If MsgBox(Verzeichnis, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, Me.Text) = MsgBoxResult.Yes Then
+        If MsgBox(Sp.Lv(9) + "?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, Me.Text) = MsgBoxResult.Yes Then
             Reg.Schreiben(Key, "VerzeichnisListe", StandardVerzeichnisListe)
-            ' True is passed here and at 225, right after the saved list was replaced in the
+            ' True is passed here and in mnuSVLNurAktuelle_Click, right after the saved list was replaced in the
             ' registry. Row-level handlers pass False.
             If VN_ListeAK(True) Then
                 If SN_ListeAK() Then
@@ -233,22 +231,21 @@ Partial Class BuS
     Private Sub mnuSVLNurAktuelle_Click(sender As Object, e As EventArgs) Handles mnuSVLNurAktuelle.Click
         Dim i As Short 'Zähler für Verzeichnisse
         Dim VerzeichnisSonstige As String = ""
-        Dim File As String
+        Dim Pfad As String
 
-        Dim Verzeichnis As String = Sp.Lv(10) + "?"
-        If MsgBox(Verzeichnis, MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, Me.Text) = MsgBoxResult.Yes Then
+        If MsgBox(Sp.Lv(10) + "?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, Me.Text) = MsgBoxResult.Yes Then
             'Jetzt die noch vorhandenen Verzeichnisse in die VerzeichnisListe übernehmen
             For i = 0 To SVL.Rows.Count - 1
                 ' Directory.Exists is also False when access is denied, so such folders are
                 ' dropped too.
-                File = SVL.Rows.Item(i).Cells("SVL_Pfad").Value.ToString 'Pfadangabe
+                Pfad = SVL.Rows.Item(i).Cells("SVL_Pfad").Value.ToString 'Pfadangabe
                 'Jetzt prüfen ob das Verzeichnis noch vorhanden ist??
-                If Directory.Exists(File) Then
+                If Directory.Exists(Pfad) Then
                     ' Each record is "Bezeichnung|Pfad|SNgewählt", and records are joined by "♪".
                     ' For example, "A|C:\x|S1♪B|D:\y|S2♪".
                     VerzeichnisSonstige = VerzeichnisSonstige _
                         & SVL.Rows.Item(i).Cells("SVL_Bezeichnung").Value.ToString & "|" _
-                        & File & "|" _
+                        & Pfad & "|" _
                         & SVL.Rows.Item(i).Cells("SVL_SNgewählt").Value.ToString _
                         & "♪"
                 End If
@@ -279,8 +276,7 @@ Partial Class BuS
     End Sub
 
     Private Sub mnuSVLhilfe_Click(sender As Object, e As EventArgs) Handles mnuSVLhilfe.Click
-        Dim datei = "verzeichnissliste.html"
-        Call HilfeDateiStart(datei)
+        Call HilfeDateiStart("verzeichnissliste.html")
     End Sub
 
     ''' <summary>
@@ -313,7 +309,7 @@ Partial Class BuS
             '976,s,1,Vita,1,Vita,1,1,0,0
             '934,s,1,Vita,1,Vita,1,1,0,0
             Select Case SNL.Columns.Item(e.ColumnIndex).Name
-                Case CStr(0) 'muss hier stehen, um eine Reihenfolge zu gewährleisten -> im Code mag der range-test sonst, wenn er zuerst kommt
+                Case "0" 'muss hier stehen, um eine Reihenfolge zu gewährleisten -> im Code mag der range-test sonst, wenn er zuerst kommt
                     'Nur der Name wird geändert
                 Case "SNL_SP2" 'Eigenständig
                     ' The string is converted to Boolean. "True" and "False" work, and any other
@@ -408,29 +404,29 @@ Partial Class BuS
     Private Sub SNL_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles SNL.CellEndEdit
 
         ' aktuall stays False for the whole rename, so SelectionChanged handlers do nothing while
-        ' cells and files change. It is reset on both exits, here and at 393.
+        ' cells and files change. It is reset on both exits, before Exit Sub and at the end.
         aktuall = False
 
-        Dim File As String
+        Dim NeueDatei As String
         Dim Filename As String
         Dim i As Short
         Dim AskTemp As String = Reg.Lesen("Pfad", "Temp") & "temp.ASK"
         Try
-            Dim Selektierun = SVL.Rows.Item(index:=SVL.SelectedRows.Item(0).Index).Cells("SVL_Pfad").Value.ToString
-            ' The file list is read once, before any rename. Both the duplicate check and the rename
+            Dim Verzeichnis = SVL.Rows.Item(index:=SVL.SelectedRows.Item(0).Index).Cells("SVL_Pfad").Value.ToString
+            ' The NeueDatei list is read once, before any rename. Both the duplicate check and the rename
             ' loop work on this snapshot.
-            Dim StringcollectionDateien() As String = Directory.GetFiles(Selektierun, "*.*")
+            Dim Dateien() As String = Directory.GetFiles(Verzeichnis, "*.*")
 
             'Gab es überhaupt eine Namensänderung?
             SeitennamenNach = SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value.ToString
             If SeitennamenVor <> SeitennamenNach Then
-                ' A cleared cell yields an empty name, the old name is put back and no file is
+                ' A cleared cell yields an empty name, the old name is put back and no NeueDatei is
                 ' renamed.
                 If SeitennamenNach = "" Then
                     SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value = SeitennamenVor
                 Else
-                    ' These characters are not allowed in Windows file names. "_" is replaced as well
-                    ' because it delimits the page name inside file names, as the searches below rely
+                    ' These characters are not allowed in Windows NeueDatei names. "_" is replaced as well
+                    ' because it delimits the page name inside NeueDatei names, as the searches below rely
                     ' on. For example, "Seite_1?" becomes "Seite 1 ".
                     SeitennamenNach = SeitennamenNach.Replace("\", " ")
                     SeitennamenNach = SeitennamenNach.Replace("/", " ")
@@ -444,9 +440,9 @@ Partial Class BuS
 
                     'Jetzt noch prüvieren ob es diesen Seitennamen schon gibt
                     'und wenn dann die Ursprungseinstellung wieder geben
-                    For i = 0 To StringcollectionDateien.Length - 1
+                    For i = 0 To Dateien.Length - 1
                         ' Nach Dateinamen suchen
-                        If InStr(StringcollectionDateien(i).ToString, "_" & SeitennamenNach & "_") Then
+                        If InStr(Dateien(i), "_" & SeitennamenNach & "_") Then
                             MsgBox(Sp.Ln(14), MsgBoxStyle.Information + MsgBoxStyle.SystemModal + MsgBoxStyle.MsgBoxSetForeground, Sp.BuS(0))
                             'Ursprungszustand wiederherstellen
                             SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value = SeitennamenVor
@@ -454,7 +450,7 @@ Partial Class BuS
                             mnuSNL.Enabled = True
                             SLD.Enabled = True
 
-                            ' This early exit skips the common tail at 433, so flags and menus are
+                            ' This early exit skips the common tail at the end, so flags and menus are
                             ' restored just above.
                             Exit Sub
                         End If
@@ -463,17 +459,17 @@ Partial Class BuS
                     'Neue Seite festschreiben
                     SVL.Rows.Item(index:=SVL.SelectedRows.Item(0).Index).Cells("SVL_SNgewählt").Value = SNL.Rows.Item(index:=e.RowIndex).Cells("SNL_SP1").Value
                     'Die zugehörigen Bilder auch ändern
-                    For i = 0 To StringcollectionDateien.Length - 1
+                    For i = 0 To Dateien.Length - 1
                         ' Nach Dateinamen suchen
-                        If InStr(StringcollectionDateien(i).ToString.ToUpper, "_" & SeitennamenVor.ToUpper & "_") Then
-                            Filename = StringcollectionDateien(i)
+                        If InStr(Dateien(i).ToUpper, "_" & SeitennamenVor.ToUpper & "_") Then
+                            Filename = Dateien(i)
                             'Jetzt wird es kicklich, erst muss die zuumbennende Datei gesichert werden
                             'dann löschen, dann die Temp-Datei auf den eigentlichen Namen kopieren, dann Temp löschen
 
-                            File = Selektierun + DateiKennung + SeitennamenNach + StringcollectionDateien(i).ToString.Substring(InStrRev(Filename, "_") - 1)
-                            ' The file is copied to temp.ASK, the original is deleted, and then temp.ASK
+                            NeueDatei = Verzeichnis + DateiKennung + SeitennamenNach + Dateien(i).Substring(InStrRev(Filename, "_") - 1)
+                            ' The NeueDatei is copied to temp.ASK, the original is deleted, and then temp.ASK
                             ' is copied to the new name. Between these steps temp.ASK is the only copy of
-                            ' the file; if a step throws, the Catch below puts it back under its old name.
+                            ' the NeueDatei; if a step throws, the Catch below puts it back under its old name.
                             If IO.File.Exists(Filename) Then
                                 If IO.File.Exists(AskTemp) Then
                                     IO.File.Delete(AskTemp)
@@ -482,7 +478,7 @@ Partial Class BuS
                                 If IO.File.Exists(Filename) Then
                                     IO.File.Delete(Filename)
                                 End If
-                                IO.File.Copy(AskTemp, File, True)
+                                IO.File.Copy(AskTemp, NeueDatei, True)
                                 If IO.File.Exists(AskTemp) Then
                                     IO.File.Delete(AskTemp)
                                 End If
@@ -604,19 +600,19 @@ Partial Class BuS
                     mnuListeNeueSeiteErstellen.Visible = True
                     mnuListeSeiteLöschen.Visible = True
 
-                    Dim i = SNL.Rows(index:=SNL.SelectedCells(0).RowIndex)
+                    Dim Zeile = SNL.Rows(index:=SNL.SelectedCells(0).RowIndex)
 
                     mnuSeiteOpD.Visible = True
                     ' CBool of an empty cell (Nothing) gives False, so the option shows unchecked.
-                    mnuSeiteOpD.Checked = CBool(i.Cells("SNL_SP7").Value)
+                    mnuSeiteOpD.Checked = CBool(Zeile.Cells("SNL_SP7").Value)
                     mnuSeiteOpE.Visible = True
-                    mnuSeiteOpE.Checked = CBool(i.Cells("SNL_SP2").Value)
+                    mnuSeiteOpE.Checked = CBool(Zeile.Cells("SNL_SP2").Value)
                     mnuSeiteOpL.Visible = True
-                    mnuSeiteOpL.Checked = CBool(i.Cells("SNL_SP3").Value)
+                    mnuSeiteOpL.Checked = CBool(Zeile.Cells("SNL_SP3").Value)
                     mnuSeiteOpF.Visible = True
-                    mnuSeiteOpF.Checked = CBool(i.Cells("SNL_SP4").Value)
+                    mnuSeiteOpF.Checked = CBool(Zeile.Cells("SNL_SP4").Value)
                     mnuSeiteOpX.Visible = True
-                    mnuSeiteOpX.Checked = CBool(i.Cells("SNL_SP9").Value)
+                    mnuSeiteOpX.Checked = CBool(Zeile.Cells("SNL_SP9").Value)
 
                     mnuSNL.Width = 245
                     mnuSNL.Height = 240
@@ -631,7 +627,7 @@ Partial Class BuS
         End If
     End Sub
 
-    Private Sub mnuListeSeite1_Click(sender As Object, e As EventArgs) Handles mnuSeite1.Click, mnuSeite2.Click, mnuSeite3.Click, mnuSeite4.Click,
+    Private Sub mnuSeite_Click(sender As Object, e As EventArgs) Handles mnuSeite1.Click, mnuSeite2.Click, mnuSeite3.Click, mnuSeite4.Click,
         mnuSeite5.Click, mnuSeite6.Click, mnuSeite7.Click, mnuSeite8.Click
 
         ' DirectCast throws if the selected cell is not a text box cell.

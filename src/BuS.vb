@@ -42,7 +42,7 @@ Partial Friend Class BuS
     ''' </summary>
     Private InfoTextGeändert As Boolean
     Private BilderVerschieben As Boolean
-    Private DoppelKickOK As Boolean
+    Private DoppelKlickOK As Boolean
     Public UpdateBeenden As Boolean
     ''' <summary>
     ''' Until it is assigned, this holds 0, which is FormWindowState.Normal. Restoring the window
