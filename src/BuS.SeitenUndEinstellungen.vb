@@ -127,7 +127,7 @@ Partial Friend Class BuS
                     Dim SnlPfadSplitt() As String
                     SnlPfadSplitt = SnlDatei(i).ToString.Split("\")
 
-                    ZSNLDatei &= SnlPfadSplitt(SnlPfadSplitt.Length - 1).ToString
+                    ZSNLDatei &= SnlPfadSplitt(SnlPfadSplitt.Length - 1)
                 Next i
 
                 Dim j As Short
@@ -143,7 +143,7 @@ Partial Friend Class BuS
                 Do
 
                     ZSNLNew = ZSNLDatei.ToUpper
-                    ZSNLnummer = DateiKennung & Sp.Ln(15) & j.ToString & "_.TXT".ToUpper
+                    ZSNLnummer = DateiKennung & Sp.Ln(15) & j.ToString & "_.TXT"
 
                     If InStr(ZSNLNew, ZSNLnummer, CompareMethod.Text) > 0 Then
                         j += 1
@@ -726,8 +726,8 @@ Partial Friend Class BuS
     ''' fails. A cell without an image gets the free colour.
     ''' </summary>
     Private Sub DiafarbeEinstellen()
-        Dim SeitenNr, SpaltenNr As Short
-        Dim SpaltenAnz, SeitenAnz As Short
+        Dim ZeilenNr, SpaltenNr As Short
+        Dim SpaltenAnz, ZeilenAnz As Short
         Dim ColorBelegt, ColorFrei As System.Drawing.Color
         Dim PicCell As PictureBox = Nothing
         Dim Index As Short
@@ -738,12 +738,12 @@ Partial Friend Class BuS
         Index = CShort(SNL.SelectedCells(0).RowIndex)
 
         SpaltenAnz = CShort(SNL.Rows(Index).Cells("SNL_SP5").Value)
-        SeitenAnz = CShort(SNL.Rows(Index).Cells("SNL_SP6").Value)
+        ZeilenAnz = CShort(SNL.Rows(Index).Cells("SNL_SP6").Value)
         AktCell = 0
 
-        For SeitenNr = 0 To SeitenAnz - 1
+        For ZeilenNr = 0 To ZeilenAnz - 1
             For SpaltenNr = 0 To SpaltenAnz - 1
-                PicCell = DirectCast(SLD.GetControlFromPosition(SpaltenNr, SeitenNr), PictureBox)
+                PicCell = DirectCast(SLD.GetControlFromPosition(SpaltenNr, ZeilenNr), PictureBox)
                 If PicCell.Image Is Nothing Then
                     PicCell.BackColor = ColorFrei
                 Else

@@ -305,7 +305,7 @@ Partial Class BuS
     Private Sub mnuTeRefListe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeRefListe.Click
 
         Dim ProgPfad As String = Reg.PmLesen("Pfad", "App")
-        Dim iStart As Boolean = True
+        Dim HinweisAnzeigen As Boolean = True
         Dim CmdZeile As String
 
         Try
@@ -316,15 +316,15 @@ Partial Class BuS
                     ' Shell starts the program with the argument O_RE and returns at once, without
                     ' waiting for it.
                     Shell(CmdZeile, AppWinStyle.NormalFocus, False, -1)
-                    iStart = False
+                    HinweisAnzeigen = False
                 End If
             End If
         Catch ex As Exception
             ' Any failure to start, like a missing path or file, shows the hint below instead.
-            iStart = True
+            HinweisAnzeigen = True
         End Try
 
-        If iStart Then
+        If HinweisAnzeigen Then
             MsgBox(Sp.BuS(2),
                    MsgBoxStyle.ApplicationModal +
                    MsgBoxStyle.Information +
@@ -567,14 +567,12 @@ Partial Class BuS
 
     '' *************** HiFe *****************************************************************************************************************************
     Private Sub mnuTsHilf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTsHilf.Click
-        Dim TsWahl As Object
         Dim Datei As String
 
         ' Only the expanded toolbar opens a help page fitting the current panel. Otherwise the
         ' general description always opens.
         If mnuTsErw.Checked Then
-            TsWahl = Reg.Lesen(Key, "mnuTsWahl")
-            Select Case TsWahl
+            Select Case Reg.Lesen(Key, "mnuTsWahl")
                 Case 0
                     Datei = "beschreibung.htm"
                     HilfeDateiStart(Datei)
