@@ -29,8 +29,8 @@ Public Class _start
 
         Dim DateiInfo As String, QuellVerzeichnis As String
         Dim Aufgeteilt As System.Array
-        Dim GeneratedDirectory As String
-        Dim ZielVerzeichnis As String
+        Dim ZielOrdner As String
+        Dim ZielDatei As String
         Dim Dateien As System.Array, Ordner As System.Array
 
 
@@ -77,7 +77,7 @@ Public Class _start
         End If
 
         ' The ampersand is doubled so the label shows it instead of taking it as a mnemonic.
-        T1.Text = Sp.BuS(0).Replace("&", "&&") & Chr(13) & Chr(10) & Sp.Info(1) & "  " & My.Application.Info.Version.ToString & " - " & OS64Bit()
+        T1.Text = Sp.BuS(0).Replace("&", "&&") & vbCrLf & Sp.Info(1) & "  " & My.Application.Info.Version.ToString & " - " & OS64Bit()
         T1.Visible = True
         T2.Text = Versionstext(Definitionen.VersionsNr)
         T2.Visible = True
@@ -96,44 +96,44 @@ Public Class _start
         '------- OBERER TEIL ENDE --------------------------------------------------------------------------
 
         QuellVerzeichnis = CStr(Reg.Lesen("Pfad", "Vorgaben"))
-        Dim BlockName As String = CStr(Reg.Lesen("Pfad", "Block"))
+        Dim BlockPfad As String = CStr(Reg.Lesen("Pfad", "Block"))
         If DatenVorhanden Then
             'Verzeichnis-Prüfung, ob es ein Ordner mit den Dateien gibt
-            Dateien = System.IO.Directory.GetDirectories(QuellVerzeichnis, "*.*")
+            Ordner = System.IO.Directory.GetDirectories(QuellVerzeichnis, "*.*")
             T3.Visible = True
             ' The counters are Short, so CShort throws if there are more than 32767 entries.
-            For i As Short = 0 To CShort(Dateien.Length - 1)
+            For i As Short = 0 To CShort(Ordner.Length - 1)
                 PB1.Visible = True : PB1.Value = 0
-                Aufgeteilt = CType(CStr(Dateien(i)).TrimEnd("\"c).Split("\"c, "/"c), System.Array)
-                ' BlockName is joined without a separator, so the registry path must end in a
+                Aufgeteilt = CStr(Ordner(i)).TrimEnd("\"c).Split("\"c, "/"c)
+                ' BlockPfad is joined without a separator, so the registry path must end in a
                 ' backslash.
-                GeneratedDirectory = BlockName & CStr(Aufgeteilt(Aufgeteilt.Length - 1))
+                ZielOrdner = BlockPfad & CStr(Aufgeteilt(Aufgeteilt.Length - 1))
                 ' InStrRev is 1-based and Substring is 0-based, so the text starts right after the
                 ' last backslash. For example, "C:\Data\Block\Fahrten" gives 14 and then
                 ' "Fahrten".
-                T3.Text = GeneratedDirectory.Substring(InStrRev(GeneratedDirectory, "\")) & " - " & Sp.Info(14)
+                T3.Text = ZielOrdner.Substring(InStrRev(ZielOrdner, "\")) & " - " & Sp.Info(14)
                 T3.Refresh()
 
-                If System.IO.Directory.Exists(GeneratedDirectory) = False Then System.IO.Directory.CreateDirectory(GeneratedDirectory)
-                Ordner = System.IO.Directory.GetFiles(CStr(Dateien(i)), "*.*")
+                If System.IO.Directory.Exists(ZielOrdner) = False Then System.IO.Directory.CreateDirectory(ZielOrdner)
+                Dateien = System.IO.Directory.GetFiles(CStr(Ordner(i)), "*.*")
                 ' The bar counts one step per file, so it ends at Maximum. An empty folder leaves
                 ' it at zero.
-                PB1.Maximum = Ordner.Length
-                For j As Short = 0 To CShort(Ordner.Length - 1)
+                PB1.Maximum = Dateien.Length
+                For j As Short = 0 To CShort(Dateien.Length - 1)
                     Anhalten(0.01) '!!!Nicht löschen!!!
 
-                    Aufgeteilt = CType(CStr(Ordner(j)).split("\"c, "/"c), System.Array)
-                    ZielVerzeichnis = GeneratedDirectory & "\" & CStr(Aufgeteilt(Aufgeteilt.Length - 1))
+                    Aufgeteilt = CStr(Dateien(j)).Split("\"c, "/"c)
+                    ZielDatei = ZielOrdner & "\" & CStr(Aufgeteilt(Aufgeteilt.Length - 1))
                     ' The question is asked only once, at the first target file that already
                     ' exists. Its answer holds for every later file in every folder. If no target
                     ' exists, EinMal keeps its default 0 and only missing files are copied.
                     If EinMalOk Then
-                        If System.IO.File.Exists(ZielVerzeichnis) Then
-                            DateiInfo = Sp.Info(15) & Chr(13) & Chr(10) & Chr(13) & Chr(10) _
-                                      & Sp.Info(16) & Chr(13) & Chr(10) _
-                                      & Sp.Info(17) & Chr(13) & Chr(10) _
-                                      & Sp.Info(18) & Chr(13) & Chr(10) & Chr(13) & Chr(10) _
-                                      & "(" & CStr(BlockName) & ")"
+                        If System.IO.File.Exists(ZielDatei) Then
+                            DateiInfo = Sp.Info(15) & vbCrLf & vbCrLf _
+                                      & Sp.Info(16) & vbCrLf _
+                                      & Sp.Info(17) & vbCrLf _
+                                      & Sp.Info(18) & vbCrLf & vbCrLf _
+                                      & "(" & BlockPfad & ")"
 
                             ' OkCancel (1) plus AbortRetryIgnore (2) gives 3, which is
                             ' YesNoCancel, and Critical (16) plus Question (32) gives 48, the
@@ -154,12 +154,12 @@ Public Class _start
                         'AktleDatei vorher Löschen !!!
                         Select Case EinMal
                             Case 1
-                                If System.IO.File.Exists(ZielVerzeichnis) Then _
-                                    My.Computer.FileSystem.DeleteFile(ZielVerzeichnis, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.ThrowException)
-                                System.IO.File.Copy(CStr(Ordner(j)), ZielVerzeichnis, True)
+                                If System.IO.File.Exists(ZielDatei) Then _
+                                    My.Computer.FileSystem.DeleteFile(ZielDatei, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.ThrowException)
+                                System.IO.File.Copy(CStr(Dateien(j)), ZielDatei, True)
                             Case 0
-                                If System.IO.File.Exists(ZielVerzeichnis) = False Then
-                                    System.IO.File.Copy(CStr(Ordner(j)), ZielVerzeichnis, False)
+                                If System.IO.File.Exists(ZielDatei) = False Then
+                                    System.IO.File.Copy(CStr(Dateien(j)), ZielDatei, False)
                                 End If
                             ' Exit For here leaves only the file loop. The check after the file
                             ' loop then ends the folder loop too, so no further files are copied.
