@@ -288,11 +288,11 @@ Friend Class BsFu
 
 
     Public Shared Function OS64Bit() As String
-        Dim kai As System.Reflection.Assembly
+        Dim Baugruppe As System.Reflection.Assembly
         OS64Bit = "32 Bit"
         Try
-            For Each kai In My.Application.Info.LoadedAssemblies
-                If kai.Location.ToLower.Contains("framework64") Then
+            For Each Baugruppe In My.Application.Info.LoadedAssemblies
+                If Baugruppe.Location.ToLower.Contains("framework64") Then
                     OS64Bit = "64 Bit"
                     Exit For
                 End If
@@ -302,10 +302,10 @@ Friend Class BsFu
         End Try
     End Function
     Public Shared Function System64Bit() As Boolean
-        Dim kai As System.Reflection.Assembly
+        Dim Baugruppe As System.Reflection.Assembly
         Try
-            For Each kai In My.Application.Info.LoadedAssemblies
-                If kai.Location.ToLower.Contains("framework64") Then
+            For Each Baugruppe In My.Application.Info.LoadedAssemblies
+                If Baugruppe.Location.ToLower.Contains("framework64") Then
                     System64Bit = True
                     Exit For
                 End If

@@ -256,7 +256,6 @@ Friend Class CAD
 	''' 3. msg is ByRef, so the caller's text gets the breaks too.
 	''' </summary>
 	Public Shared Sub Prompt(ByRef msg As String, ByVal Wie As Short)
-		msg = msg
 		Select Case Wie
 			Case 0 'Mit Leerzeichen davor
 				msg = vbCrLf & msg
@@ -265,7 +264,6 @@ Friend Class CAD
 			Case 2 '	Mit Leerzeichen danach
 				msg = msg & vbCrLf
 			Case 3 '	Ohne Leerzeichen
-				msg = msg
 		End Select
 		Try
 			BCadObj.ActiveDocument.Utility.Prompt(msg)
@@ -454,7 +452,7 @@ Friend Class CAD
 			Dim XType(5) As Integer
 			Dim XData(5) As Object
 			XType(0) = 1001
-			XData(0) = "ASK_PM_TEILE_NR"
+			XData(0) = AppName2
 			XType(1) = 1000
 			XData(1) = (TeileNr)
 			XType(2) = 1000
@@ -583,8 +581,7 @@ Friend Class CAD
 		Dim DateiPfadName As String
 
 		Temp = Reg.Lesen("Pfad", "Temp").ToString
-		Dim Jetzt As DateTime = DateTime.Now
-		DateiPfadName = Temp & Jetzt.Ticks.ToString & ".LSP"
+		DateiPfadName = Temp & DateTime.Now.Ticks.ToString & ".LSP"
 
         CAD.ParameterSet("CMDECHO", 0)
         If FilediaAus = True Then
