@@ -417,10 +417,9 @@ Partial Friend Class BuS
 
         If CInt(Reg.Lesen("CAD", "InsUnits")) = 0 Then ' Nicht NULL die Einheiten werden aus der Datei gelesen
 
-            Dim ScaleMM As Decimal = ScaleW.Value
             ' Decimal.ToString follows the current culture, and Lisp needs a dot: 2,5 becomes
             ' "2.5".
-            Scale1 = ScaleMM.ToString.Replace(",", ".")
+            Scale1 = ScaleW.Value.ToString.Replace(",", ".")
 
         Else
 
@@ -521,9 +520,7 @@ Partial Friend Class BuS
 
         Catch ex1 As Exception
 
-            Dim Text As String = Sp.BuS(0) & ": Fehler beim Löschen"
-
-            FehlerMeldung(Text)
+            FehlerMeldung(Sp.BuS(0) & ": Fehler beim Löschen")
 
         End Try
 
@@ -639,9 +636,7 @@ Partial Friend Class BuS
 
             Catch ex As Exception
 
-                Dim Text As String = Sp.BuS(0) & " #4"
-
-                FehlerMeldung(Text)
+                FehlerMeldung(Sp.BuS(0) & " #4")
 
                 Me.Visible = True
 

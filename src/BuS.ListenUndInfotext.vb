@@ -119,12 +119,11 @@ Partial Class BuS
             ElseIf IO.Directory.Exists(SVL_Pfad1) Then
                 'Zeile: AskPbl_1-0-1-1-00-08-_1___0__0_False
 
-                For Each filename As String In IO.Directory.GetFiles(SVL_Pfad1, "AskPbl_*.TXT")             'Dateien
-                    Dim SNgeladen As String = filename.ToString
+                For Each filename As String In IO.Directory.GetFiles(SVL_Pfad1, DateiKennung & "*.TXT")             'Dateien
                     ' Counting from the end keeps underscores in the folder path from shifting the
                     ' key. For "...\AskPbl_a_b_17_x.TXT" the split ends in "17", "x.TXT", so the
                     ' key in SNL_SP1 is "17".
-                    Dim SN_Teil1() = SNgeladen.Split("_")
+                    Dim SN_Teil1() = filename.Split("_")
                     Dim SN_Teil2() As String = IO.File.ReadAllLines(filename)
                     Dim indx As Int16 = SNL.Rows.Add(SN_Teil1(SN_Teil1.Length - 2))
                     '####################################################################################################################################################

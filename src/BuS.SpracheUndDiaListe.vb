@@ -13,10 +13,10 @@ Partial Class BuS
     ''' second row is added.
     ''' </summary>
     Public Sub SeitenVerzeichnisHinzu(ByVal SelectedPath As String)
-        Dim ee As Boolean = False
+        Dim Vorhanden As Boolean = False
         For ZA As Int16 = 0 To SVL.Rows.Count - 1
             If SelectedPath & "\" = SVL.Rows(ZA).Cells("SVL_Pfad").Value.ToString Then
-                ee = True
+                Vorhanden = True
                 SVL.CurrentCell = SVL.Rows(ZA).Cells("SVL_Bezeichnung")
                 ' If the first list refresh fails, the page list and the preview grid are left as
                 ' they are.
@@ -25,7 +25,7 @@ Partial Class BuS
                 Exit For
             End If
         Next
-        If Not ee Then
+        If Not Vorhanden Then
             Reg.Schreiben(Key, "SVLhinzuPfad", SelectedPath & "\")
             Dim pflo() As String = Nothing
             Dim prob() As String = Nothing
@@ -42,7 +42,7 @@ Partial Class BuS
                 ' Only the first AskPbl_*.TXT file is read. The part before the last underscore is
                 ' the chosen name. For example, "...\AskPbl_A1_x.TXT" gives "A1". Underscores in
                 ' the folder path do not matter because the count starts from the end.
-                pflo = System.IO.Directory.GetFiles(SelectedPath, "AskPbl_*.TXT")
+                pflo = System.IO.Directory.GetFiles(SelectedPath, DateiKennung & "*.TXT")
                 If pflo.Length > 0 Then
                     prob = pflo(0).ToString.Split(New Char() {"_"c})
                     SVL.Rows(Zeile).Cells("SVL_SNgewählt").Value = prob(prob.Length - 2).ToString
