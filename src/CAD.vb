@@ -376,7 +376,7 @@ Friend Class CAD
 		Return CAD.Bereich.Count
 	End Function
 
-	Public Shared Sub Eingabe_Messen(ByRef objForm As Object, ByRef objText As Object)
+	Public Shared Sub Eingabe_Messen(ByRef objForm As Object, ByRef objWert As Object)
 		Try
 			If CAD.Start(False, True) = True Then
 				'Die Form für eine gewisse Zeit ausblenden
@@ -396,12 +396,12 @@ Friend Class CAD
                 dblSnap = BCadObj.ActiveDocument.Utility.getDistance(pntSnap, Sp.CAD(40))
                 ' The distance is clamped to the control's range; with 0..500 a measured 612.3
                 ' sets 500.
-                If CDec(dblSnap) > objText.maximum Then
-                    objText.value = objText.maximum
-                ElseIf CDec(dblSnap) < objText.minimum Then
-                    objText.value = objText.minimum
+                If CDec(dblSnap) > objWert.maximum Then
+                    objWert.value = objWert.maximum
+                ElseIf CDec(dblSnap) < objWert.minimum Then
+                    objWert.value = objWert.minimum
                 Else
-                    objText.value = CDec(dblSnap)
+                    objWert.value = CDec(dblSnap)
                 End If
 
                 objForm.Visible = True
@@ -598,7 +598,7 @@ Friend Class CAD
 
     End Sub
 
-    #Region "LIPS `SENDEN"
+    #Region "LISP SENDEN"
 
     Private Shared WithEvents BcadEventsLisp As AcadApplication
     Private Shared LispWeiter As Boolean
