@@ -130,7 +130,7 @@ Friend Class BsFu
         Dim Ticks As Double
         Dim StartZeitPunkt As Double
 
-        Ticks = VerweilZeitInSekunden * 10000000
+        Ticks = VerweilZeitInSekunden * TimeSpan.TicksPerSecond
         StartZeitPunkt = DateTime.Now.Ticks
         Application.DoEvents()
         Do While DateTime.Now.Ticks < StartZeitPunkt + Ticks

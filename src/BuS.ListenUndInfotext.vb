@@ -108,8 +108,8 @@ Partial Class BuS
             ' stays empty.
             Dim SVL_Pfad1 As String = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_Pfad").Value
             If SVL_Pfad1 = "" Then
-                Dim PfadzuSVL_Gewählt = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_Bezeichnung").Value.ToString
-                Dim x = MsgBox(Sp.Fe(7) & vbCr & vbCr & "( " & SVL_Pfad1 & " )" & vbCr & vbCr & Sp.Ln(21) & vbCr & vbLf & vbCr & vbLf & vbTab & "(" & PfadzuSVL_Gewählt & ")", vbQuestion + vbYesNo + vbSystemModal + vbMsgBoxSetForeground, Sp.BuS(0)) '? aus Verzeichnisliste löschen
+                Dim Bezeichnung = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_Bezeichnung").Value.ToString
+                Dim x = MsgBox(Sp.Fe(7) & vbCr & vbCr & "( " & SVL_Pfad1 & " )" & vbCr & vbCr & Sp.Ln(21) & vbCr & vbLf & vbCr & vbLf & vbTab & "(" & Bezeichnung & ")", vbQuestion + vbYesNo + vbSystemModal + vbMsgBoxSetForeground, Sp.BuS(0)) '? aus Verzeichnisliste löschen
 
                 If x = vbYes Then
                     Dim Row As DataGridViewRow = SVL.SelectedRows(0)
@@ -171,9 +171,9 @@ Partial Class BuS
                 SLD.Visible = True
                 ' Reselects the board whose key equals the stored SVL_SNgewählt. If none matches,
                 ' nothing is selected and LG keeps its state.
-                Dim PfadzuSN_Bezeichnung As String = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_SNgewählt").Value.ToString
+                Dim SNgewählt As String = SVL.Rows(SVL.SelectedRows(0).Index).Cells("SVL_SNgewählt").Value.ToString
                 For SN As Int16 = 0 To SNL.Rows.Count - 1
-                    If SNL.Rows(SN).Cells("SNL_SP1").Value.ToString = PfadzuSN_Bezeichnung Then
+                    If SNL.Rows(SN).Cells("SNL_SP1").Value.ToString = SNgewählt Then
                         SNL.CurrentCell = SNL.Rows(SN).Cells("SNL_SP1")
                         ' Column SP3 decides whether LG is shown.
                         LG.Visible = SNL.Rows(SN).Cells("SNL_SP3").Value         'Lagebesichtigung
