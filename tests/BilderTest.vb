@@ -13,7 +13,7 @@ Public Class BilderTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 6: a click selects a tile, hovering over it shows the first field of its .INFO, and
+    ''' A click selects a tile, hovering over it shows the first field of its .INFO, and
     ''' the zoom window shows the selected tile's picture and follows the selection.
     ''' </summary>
     <Fact>
@@ -43,7 +43,7 @@ Public Class BilderTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 6: a .WMF without .DWG or .ASK shows the program's ErrorDWG picture, a .DWG without
+    ''' A .WMF without .DWG or .ASK shows the program's ErrorDWG picture, a .DWG without
     ''' .WMF its ErrorWMF picture (both read from Pfad\App; here told apart by their widths); a
     ''' rebuilt page releases the pictures it replaces.
     ''' </summary>
@@ -70,7 +70,7 @@ Public Class BilderTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 6: dragging starts only when moving is allowed; a filled tile refuses the drop, an
+    ''' Dragging starts only when moving is allowed; a filled tile refuses the drop, an
     ''' empty one, here the last of an 8 x 8 page, takes it and the tile's four files are renamed into it.
     ''' </summary>
     <Fact>
@@ -107,7 +107,7 @@ Public Class BilderTest
                   End Sub)
     End Sub
 
-    ''' <summary>JOBS.md 6: deleting a tile asks first; No keeps its files, Yes removes all of them.</summary>
+    ''' <summary>Deleting a tile asks first; No keeps its files, Yes removes all of them.</summary>
     <Fact>
     Public Sub Kachel_löschen_nach_Rückfrage()
         Dim Ordner = BibliothekAnlegen()
@@ -129,7 +129,7 @@ Public Class BilderTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 10: edited info fields are saved after the question as Text|Nr|Maß in the tile's
+    ''' Edited info fields are saved after the question as Text|Nr|Maß in the tile's
     ''' .INFO and read back; next/previous skip empty tiles and wrap round.
     ''' </summary>
     <Fact>
@@ -158,7 +158,7 @@ Public Class BilderTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 10: leaving a changed text answered No discards it; copy and paste carry the fields
+    ''' Leaving a changed text answered No discards it; copy and paste carry the fields
     ''' to another tile; delete removes its .INFO; the variable list button without PM mechanical
     ''' shows its hint.
     ''' </summary>

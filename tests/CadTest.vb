@@ -36,7 +36,7 @@ Public Class CadTest
     End Function
 
     ''' <summary>
-    ''' JOBS.md 12: without BricsCAD the menu button says so; "BricsCAD starten" makes the running
+    ''' Without BricsCAD the menu button says so; "BricsCAD starten" makes the running
     ''' application with a drawing; the menu button then writes the .mns, whose button starts the
     ''' program beside it, and loads it.
     ''' </summary>
@@ -68,7 +68,7 @@ Public Class CadTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 8: inserting a tile sends _insert with its path, the scale and the page's angle with
+    ''' Inserting a tile sends _insert with its path, the scale and the page's angle with
     ''' ATTREQ 0 and INSUNITS from the setting, restores ATTREQ, makes a frozen layer 0 current, and
     ''' with the page's 3D option turns the inserted block into one solid of height LG, the inner piece
     ''' cut out, with the part number; an outer contour that makes no region is reported.
@@ -109,7 +109,7 @@ Public Class CadTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 8: a full version turns a tile with only .ASK into a temporary .DWG (version bytes
+    ''' A full version turns a tile with only .ASK into a temporary .DWG (version bytes
     ''' from byte 9, last byte from byte 3), inserts and deletes it; byte 10 of 18 or more is refused, a
     ''' missing .ASK reported, and both leave ATTREQ and the status line as they were.
     ''' </summary>
@@ -146,7 +146,7 @@ Public Class CadTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 8: without the full version a tile with only .ASK is refused and a .DWG insert gets
+    ''' Without the full version a tile with only .ASK is refused and a .DWG insert gets
     ''' the hyperlink.
     ''' </summary>
     <Fact>
@@ -168,7 +168,7 @@ Public Class CadTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 7: creating a block into an empty tile sends the BS_MakeBlock Lisp with wblock of the
+    ''' Creating a block into an empty tile sends the BS_MakeBlock Lisp with wblock of the
     ''' tile's .DWG and WMFOUT of its .Wmf, then runs it.
     ''' </summary>
     <Fact>
@@ -184,7 +184,7 @@ Public Class CadTest
         Assert.Equal("(BS_MakeBlock) ", App.ActiveDocument.Verlauf.Last)
     End Sub
 
-    ''' <summary>JOBS.md 9: a tile's drawing opens in BricsCAD; a missing .DWG is reported.</summary>
+    ''' <summary>A tile's drawing opens in BricsCAD; a missing .DWG is reported.</summary>
     <Fact>
     Public Sub Zeichnung_des_Feldes_öffnen()
         Öffnen()
@@ -200,7 +200,7 @@ Public Class CadTest
                   End Sub)
     End Sub
 
-    ''' <summary>JOBS.md 15: new drawing from the template, then purge and audit of the drawing.</summary>
+    ''' <summary>New drawing from the template, then purge and audit of the drawing.</summary>
     <Fact>
     Public Sub Neue_Zeichnung_und_Bereinigen()
         Öffnen()
@@ -214,7 +214,7 @@ Public Class CadTest
         Assert.Contains("(command""_purge""""_ALL""""*""""_N""""_AUDIT""""_Y""""_zoom""""_E"") ", App.ActiveDocument.Verlauf)
     End Sub
 
-    ''' <summary>JOBS.md 17: measuring takes the distance of two points into LG, at most its Maximum.</summary>
+    ''' <summary>Measuring takes the distance of two points into LG, at most its Maximum.</summary>
     <Fact>
     Public Sub Länge_messen_begrenzt()
         Öffnen("False|True|False|2|2|False|0|False")
@@ -231,7 +231,7 @@ Public Class CadTest
                   End Sub)
     End Sub
 
-    ''' <summary>JOBS.md 19: the attribute list shows block, tag and value; without BricsCAD it says so.</summary>
+    ''' <summary>The attribute list shows block, tag and value; without BricsCAD it says so.</summary>
     <Fact>
     Public Sub Attributliste_zeigt_Attribute()
         Öffnen()
@@ -251,7 +251,7 @@ Public Class CadTest
         Assert.Contains(Sp.BuS(7), Meldungen)
     End Sub
     ''' <summary>
-    ''' JOBS.md 12: the 21 insert units, the scale only for unitless, the stored CAD settings, the
+    ''' The 21 insert units, the scale only for unitless, the stored CAD settings, the
     ''' drawing's INSUNITS shown by its name, and a BricsCAD version that is not registered here.
     ''' </summary>
     <Fact>

@@ -11,7 +11,7 @@ Public Class EinstellungenTest
     End Function
 
     ''' <summary>
-    ''' JOBS.md 11: English and back to German switch the texts of the main window, ZoomWmf and
+    ''' English and back to German switch the texts of the main window, ZoomWmf and
     ''' Hilfe and store the language.
     ''' </summary>
     <Fact>
@@ -38,7 +38,7 @@ Public Class EinstellungenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 13: tile, list and program settings apply at once, are stored and apply again when
+    ''' Tile, list and program settings apply at once, are stored and apply again when
     ''' the window opens anew.
     ''' </summary>
     <Fact>
@@ -83,7 +83,7 @@ Public Class EinstellungenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 15: each panel button shows exactly its panel and stores BuS\mnuTsWahl (0 when
+    ''' Each panel button shows exactly its panel and stores BuS\mnuTsWahl (0 when
     ''' unchecked); collapsing hides the panels and shows the combos; fixing makes the window
     ''' borderless and 16 px wider, and back.
     ''' </summary>
@@ -129,7 +129,7 @@ Public Class EinstellungenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 16: the toolbar help opens a help page (Tag "HILFE"; Mono's engineless WebBrowser
+    ''' The toolbar help opens a help page (Tag "HILFE"; Mono's engineless WebBrowser
     ''' keeps no Url to tell which); the advertising timer opens the info page (Tag "INFO") and for
     ''' the demo shrinks its interval by 10 minutes down to 10, the registration code keeps it.
     ''' </summary>
@@ -165,7 +165,7 @@ Public Class EinstellungenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 20: bounds and splitters are restored from BuS\L,T,W,H,SD1,SD2, saved on closing and
+    ''' Bounds and splitters are restored from BuS\L,T,W,H,SD1,SD2, saved on closing and
     ''' restored on the next opening; a window moved within 10 px of the left edge snaps to it.
     ''' </summary>
     <Fact>

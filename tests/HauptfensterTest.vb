@@ -6,7 +6,7 @@ Public Class HauptfensterTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 6: behind the licence the main window opens on a library folder with a page of two
+    ''' Behind the licence the main window opens on a library folder with a page of two
     ''' tiles and shows the folder, the page and the tiles' pictures in the occupied colour.
     ''' </summary>
     <Fact>

@@ -53,7 +53,7 @@ Public Class ListenTest
         f.mnuSNL.Close()
     End Sub
 
-    ''' <summary>JOBS.md 3: a folder chosen in the folder dialog stands in the folder list with its page.</summary>
+    ''' <summary>A folder chosen in the folder dialog stands in the folder list with its page.</summary>
     <Fact>
     Public Sub Ordner_hinzufügen_zeigt_Ordner_mit_Seite()
         Dim f = HauptfensterÖffnen(BibliothekAnlegen())
@@ -69,7 +69,7 @@ Public Class ListenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 3: the folder dialog is refused past 2 folders in the demo (Sp.Lv(5)) and past 4
+    ''' The folder dialog is refused past 2 folders in the demo (Sp.Lv(5)) and past 4
     ''' with a registration code (Sp.Lv(6)); the full version has no limit.
     ''' </summary>
     <Fact>
@@ -92,7 +92,7 @@ Public Class ListenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 4: an entry is removed after the question, a vanished folder clicked is removed after
+    ''' An entry is removed after the question, a vanished folder clicked is removed after
     ''' its question, folders that vanished are dropped, the standard list comes back, and opening
     ''' the folder in Explorer shows the code's own error message (Explorer is Windows only).
     ''' </summary>
@@ -126,7 +126,7 @@ Public Class ListenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 4: on closing, the folder list is stored from the grid as "Bezeichnung|Pfad|SNgewählt"
+    ''' On closing, the folder list is stored from the grid as "Bezeichnung|Pfad|SNgewählt"
     ''' records joined by "♪", in the list's sorted order.
     ''' </summary>
     <Fact>
@@ -138,7 +138,7 @@ Public Class ListenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 5: a new page gets its file, renaming a page in the list moves all its files, a name
+    ''' A new page gets its file, renaming a page in the list moves all its files, a name
     ''' in use is refused (Sp.Ln(14)) and a cleared one put back, deleting a page removes its files
     ''' after Yes, not after No; a rename that fails keeps the file and the lists working.
     ''' </summary>
@@ -186,7 +186,7 @@ Public Class ListenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 5: an option by cell click and one by context menu, columns and angle by context
+    ''' An option by cell click and one by context menu, columns and angle by context
     ''' menu and all columns on/off; each change is written to the page file.
     ''' </summary>
     <Fact>
@@ -218,7 +218,7 @@ Public Class ListenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 5: new pages are refused past 2 in the demo and past 4 with a registration code
+    ''' New pages are refused past 2 in the demo and past 4 with a registration code
     ''' (Sp.Ln(26)); a new page gets 2, 4 or 6 columns and rows by version.
     ''' </summary>
     <Fact>
@@ -238,7 +238,7 @@ Public Class ListenTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 5: a page file of 7 lines, as a new page is written, reads with SP7 "true", SP8 "0"
+    ''' A page file of 7 lines, as a new page is written, reads with SP7 "true", SP8 "0"
     ''' and SP9 False.
     ''' </summary>
     <Fact>
@@ -252,7 +252,7 @@ Public Class ListenTest
                   End Sub)
     End Sub
     ''' <summary>
-    ''' JOBS.md 4, 15: the window opens on the stored folder and page with that page's grid; the
+    ''' The window opens on the stored folder and page with that page's grid; the
     ''' toolbar's folder and page combos switch back and forth, and so does a click on a folder row.
     ''' </summary>
     <Fact>

@@ -16,7 +16,7 @@ Public Class OnlineTest
     End Function
 
     ''' <summary>
-    ''' JOBS.md 14: "check now" reads the vendor's update file and stores the date of the check.
+    ''' "check now" reads the vendor's update file and stores the date of the check.
     ''' </summary>
     <Fact>
     Public Sub Update_jetzt_prüfen_findet_neue_Version()
@@ -36,7 +36,7 @@ Public Class OnlineTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 14: a newer major, minor, build or revision part is an update; the same version or
+    ''' A newer major, minor, build or revision part is an update; the same version or
     ''' an update file without a version is none.
     ''' </summary>
     <Fact>
@@ -65,7 +65,7 @@ Public Class OnlineTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 18: the online library lists the vendor's folders and a folder's files, downloads
+    ''' The online library lists the vendor's folders and a folder's files, downloads
     ''' them into Block\&lt;folder&gt;\ and adds the folder with its page to the folder list; the
     ''' demo's third folder is refused before anything is downloaded, a folder already listed is not.
     ''' </summary>

@@ -6,7 +6,7 @@ Public Class RegistrierungTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 2: the address fields are stored as typed, the request code is shown, typed codes
+    ''' The address fields are stored as typed, the request code is shown, typed codes
     ''' are stored and the version re-evaluated without passing the check, and the three buttons
     ''' show the requests; only the activation request carries the registration code.
     ''' </summary>

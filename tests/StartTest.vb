@@ -2,7 +2,7 @@ Imports System.Xml.Linq
 
 Public Class StartTest
     ''' <summary>
-    ''' JOBS.md 1: the program started as a user starts it shows the expired demo (its expiry year
+    ''' The program started as a user starts it shows the expired demo (its expiry year
     ''' has passed), fades it in and out and ends by itself; BsFu.Init has written the settings.
     ''' </summary>
     <Fact>
@@ -26,7 +26,7 @@ Public Class StartTest
     End Sub
 
     ''' <summary>
-    ''' JOBS.md 1: behind the licence, with "check at start" the start copies the template folders into
+    ''' Behind the licence, with "check at start" the start copies the template folders into
     ''' the user's Block folder and opens the main window; at a later such start it asks once whether to
     ''' overwrite, and No keeps the user's files.
     ''' </summary>
