@@ -295,8 +295,6 @@ Partial Friend Class BuS
 
                         For i = 0 To CShort(ARR.Length - 1)
 
-                            Dim obArtName As String = CStr(ARR(i).objectname)
-
                             Select Case ARR(i).objectname
 
                                 ' Regions, 3D solids and nested inserts are left unchanged; only
