@@ -413,20 +413,20 @@ Partial Class BuS
         Dim AskTemp As String = Reg.Lesen("Pfad", "Temp") & "temp.ASK"
         Try
             Dim Verzeichnis = SVL.Rows.Item(index:=SVL.SelectedRows.Item(0).Index).Cells("SVL_Pfad").Value.ToString
-            ' The NeueDatei list is read once, before any rename. Both the duplicate check and the rename
+            ' The file list is read once, before any rename. Both the duplicate check and the rename
             ' loop work on this snapshot.
             Dim Dateien() As String = Directory.GetFiles(Verzeichnis, "*.*")
 
             'Gab es überhaupt eine Namensänderung?
             SeitennamenNach = SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value.ToString
             If SeitennamenVor <> SeitennamenNach Then
-                ' A cleared cell yields an empty name, the old name is put back and no NeueDatei is
+                ' A cleared cell yields an empty name, the old name is put back and no file is
                 ' renamed.
                 If SeitennamenNach = "" Then
                     SNL.Rows.Item(e.RowIndex).Cells("SNL_SP1").Value = SeitennamenVor
                 Else
-                    ' These characters are not allowed in Windows NeueDatei names. "_" is replaced as well
-                    ' because it delimits the page name inside NeueDatei names, as the searches below rely
+                    ' These characters are not allowed in Windows file names. "_" is replaced as well
+                    ' because it delimits the page name inside file names, as the searches below rely
                     ' on. For example, "Seite_1?" becomes "Seite 1 ".
                     SeitennamenNach = SeitennamenNach.Replace("\", " ")
                     SeitennamenNach = SeitennamenNach.Replace("/", " ")
@@ -467,9 +467,9 @@ Partial Class BuS
                             'dann löschen, dann die Temp-Datei auf den eigentlichen Namen kopieren, dann Temp löschen
 
                             NeueDatei = Verzeichnis + DateiKennung + SeitennamenNach + Dateien(i).Substring(InStrRev(Filename, "_") - 1)
-                            ' The NeueDatei is copied to temp.ASK, the original is deleted, and then temp.ASK
+                            ' The file is copied to temp.ASK, the original is deleted, and then temp.ASK
                             ' is copied to the new name. Between these steps temp.ASK is the only copy of
-                            ' the NeueDatei; if a step throws, the Catch below puts it back under its old name.
+                            ' the file; if a step throws, the Catch below puts it back under its old name.
                             If IO.File.Exists(Filename) Then
                                 If IO.File.Exists(AskTemp) Then
                                     IO.File.Delete(AskTemp)
